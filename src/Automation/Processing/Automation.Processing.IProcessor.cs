@@ -1,0 +1,13 @@
+using System.Runtime.InteropServices;
+
+namespace Automation.Processing
+{
+	/// <summary>
+	/// Not ComImport: a COM-visible contract that managed handlers implement.
+	/// </summary>
+	[ComVisible(true)]
+	public interface IProcessor
+	{
+		bool Process(ProcessContext p0, ProcessOptions p1);
+	}
+}

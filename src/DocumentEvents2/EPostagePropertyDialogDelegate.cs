@@ -1,0 +1,12 @@
+using System.Runtime.InteropServices;
+
+namespace DocumentEvents2
+{
+    /// <summary>
+    /// Kept out of COM; Doc is passed in as an interface pointer.
+    /// </summary>
+    [ComVisible(false)]
+    public delegate void EPostagePropertyDialogDelegate(
+        [In, MarshalAs(UnmanagedType.Interface)]
+        Document Doc);
+}

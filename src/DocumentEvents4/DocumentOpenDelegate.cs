@@ -1,0 +1,10 @@
+using System.Runtime.InteropServices;
+
+namespace DocumentEvents4
+{
+	/// <summary>
+	/// Not exposed to COM. Doc arrives marshaled as an interface pointer.
+	/// </summary>
+	[ComVisible(false)]
+	public delegate void DocumentOpenDelegate([In][MarshalAs(UnmanagedType.Interface)] Document Doc);
+}

@@ -1,0 +1,10 @@
+namespace Interop.DocumentEvents2 {
+    using System.Runtime.InteropServices;
+    
+    
+    /// <summary>
+    /// Handled is passed by ref so that a handler's change reaches the caller.
+    /// </summary>
+    [ComVisible(false)]
+    public delegate void MailMergeDataSourceValidateDelegate([In()] [MarshalAs(UnmanagedType.Interface)] Document Doc, [In()] ref bool Handled);
+}

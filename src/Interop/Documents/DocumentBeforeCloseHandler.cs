@@ -1,0 +1,10 @@
+using System.Runtime.InteropServices;
+
+namespace Interop.Documents
+{
+    /// <summary>
+    /// Delegate for a COM connectable object's event sink.
+    /// </summary>
+    [global::System.Runtime.InteropServices.ComVisible(false)]
+    public delegate void DocumentBeforeCloseHandler([In, MarshalAs(UnmanagedType.Interface)] Document Doc, [In] ref bool Cancel);
+}
