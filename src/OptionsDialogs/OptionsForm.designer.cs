@@ -68,7 +68,7 @@ namespace OptionsDialogs
             this.uuh4tDeBEXU.Controls.Add(this.RMp4tNoK7fn);
             this.uuh4tDeBEXU.Location = new System.Drawing.Point(109, 142);
             this.uuh4tDeBEXU.Name = Resources2.StringTable.Ih82F7DFFXO(9104);
-            this.uuh4tDeBEXU.SelectedIndex = 80;
+            this.uuh4tDeBEXU.SelectedIndex = 0;
             this.uuh4tDeBEXU.Size = new System.Drawing.Size(487, 336);
             this.uuh4tDeBEXU.TabIndex = 183;
             //
