@@ -238,6 +238,9 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub btnOption_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Using options As New OptionsDialogs.OptionsForm()
+            options.ShowDialog(Me)
+        End Using
     End Sub
 
     Private Sub btnPages_Click(ByVal sender As Object, ByVal e As EventArgs)
