@@ -3,7 +3,7 @@ using System.Windows.Forms;
 
 namespace FormsUi
 {
-    public class MainForm : Form
+    public partial class MainForm : Form
     {
         private static readonly byte[] HomePageBytes =
         {

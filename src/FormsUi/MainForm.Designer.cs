@@ -283,7 +283,7 @@ namespace FormsUi
             settingsTabs.Controls.Add(tabPage4);
             settingsTabs.Location = new System.Drawing.Point(209, 221);
             settingsTabs.Name = Resources2.StringTable.GetString(21686);
-            settingsTabs.SelectedIndex = 252;
+            settingsTabs.SelectedIndex = 0;
             settingsTabs.Size = new System.Drawing.Size(216, 462);
             settingsTabs.TabIndex = 223;
             settingsTabs.Selected += new System.Windows.Forms.TabControlEventHandler(settingsTabs_Selected);
@@ -360,12 +360,12 @@ namespace FormsUi
             100000,
             200,
             154,
-            131});
+            0});
             audioSpeedUpDown.Minimum = new decimal(new int[] {
             87,
             101,
             105,
-            3});
+            0});
             audioSpeedUpDown.Name = Resources2.StringTable.GetString(22060);
             audioSpeedUpDown.Size = new System.Drawing.Size(159, 127);
             audioSpeedUpDown.TabIndex = 9;
@@ -373,7 +373,7 @@ namespace FormsUi
             223,
             141,
             29,
-            248});
+            0});
             volumeLabel.AutoSize = true;
             volumeLabel.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
             volumeLabel.Location = new System.Drawing.Point(222, 160);
