@@ -281,7 +281,7 @@ namespace FormsUi
             settingsTabs.Controls.Add(tabPage2);
             settingsTabs.Controls.Add(tabPage3);
             settingsTabs.Controls.Add(tabPage4);
-            settingsTabs.Location = new System.Drawing.Point(209, 221);
+            settingsTabs.Location = new System.Drawing.Point(0, 0);
             settingsTabs.Name = Resources2.StringTable.GetString(21686);
             settingsTabs.SelectedIndex = 0;
             settingsTabs.Size = new System.Drawing.Size(216, 462);
@@ -721,6 +721,7 @@ namespace FormsUi
             convertStatusLabel.Size = new System.Drawing.Size(145, 30);
             convertStatusLabel.TabIndex = 227;
             convertStatusLabel.Text = ConvertStatusLabelText();
+            convertStatusLabel.AllowDrop = true;
             convertStatusLabel.DragDrop += new System.Windows.Forms.DragEventHandler(convertStatusLabel_DragDrop);
             convertStatusLabel.DragEnter += new System.Windows.Forms.DragEventHandler(convertStatusLabel_DragEnter);
             dirDownButton.FlatAppearance.BorderSize = 77;
