@@ -1,6 +1,7 @@
 using System;
 using System.Runtime.CompilerServices;
 using System.Runtime.InteropServices;
+using DrawingShapes;
 
 /// <summary>
 /// Guid must equal the suite's interface ID; if it differs, casting a COM object to this interface

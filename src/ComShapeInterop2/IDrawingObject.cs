@@ -1,13 +1,5 @@
 namespace ComShapeInterop2
 {
-    using aBmecLkICqvOryf2PtgC;
-    using MFGsirkGrWrNCJoGLNau;
-    using nEVlumkkLoUaHgoBE6Wf;
-    using OA1UxWzlLXOjXmsqrAZ;
-    using UfkdWnkqihYSXxEKklvo;
-    using vwy3s6kqEEGbcFEQIbJi;
-    using xAnBcwkvNZFHLEr6mDwG;
-    using Yjsqf7k1b1rrIR2OOPPh;
     using System.Collections;
     using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;

@@ -2,6 +2,7 @@ namespace ComTextFrameModel
 {
     using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
+    using TextRangeInterop;
 
     /// <summary>
     /// Dual interface deriving from IOfficeObject; the vtable order of the members below must match

@@ -27,7 +27,7 @@ namespace ComponentCollections
         [return: MarshalAs(UnmanagedType.Interface)]
         [DispId(0)]
         [TypeLibFunc((short) 0x40)]
-        public virtual extern eaGZsv8kPGtaVJPj1pBA.IComponent Item([In][MarshalAs(UnmanagedType.Struct)] object index);
+        public virtual extern IComponent Item([In][MarshalAs(UnmanagedType.Struct)] object index);
         /// <summary>
         /// DispId -4 is the standard enumerator slot; the custom marshaler wraps the COM
         /// IEnumVARIANT so foreach works on this collection.
@@ -42,17 +42,17 @@ namespace ComponentCollections
         /// </summary>
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(11)]
-        public virtual extern void Remove([In][MarshalAs(UnmanagedType.Interface)] eaGZsv8kPGtaVJPj1pBA.IComponent Component);
+        public virtual extern void Remove([In][MarshalAs(UnmanagedType.Interface)] IComponent Component);
         [MethodImpl(MethodImplOptions.InternalCall)]
         [return: MarshalAs(UnmanagedType.Interface)]
         [DispId(12)]
-        public virtual extern eaGZsv8kPGtaVJPj1pBA.IComponent Add([In] xopvgV8kK2jFWu1qjKJY.ComponentKind ComponentType);
+        public virtual extern IComponent Add([In] ComponentKind ComponentType);
         /// <summary>
         /// FileName goes across as a BStr; a null reference is passed to the server as a null BSTR.
         /// </summary>
         [DispId(13)]
         [return: MarshalAs(UnmanagedType.Interface)]
         [MethodImpl(MethodImplOptions.InternalCall)]
-        public virtual extern eaGZsv8kPGtaVJPj1pBA.IComponent Import([MarshalAs(UnmanagedType.BStr)][In] string FileName);
+        public virtual extern IComponent Import([MarshalAs(UnmanagedType.BStr)][In] string FileName);
     }
 }

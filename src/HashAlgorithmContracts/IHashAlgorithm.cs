@@ -1,6 +1,6 @@
 namespace HashAlgorithmContracts
 {
-    using SIrAWlkigYESMJ7i9fo;
+    using CryptoTransforms;
     using System.Runtime.InteropServices;
 
     /// <summary>

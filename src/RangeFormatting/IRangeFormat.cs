@@ -5,6 +5,7 @@ namespace RangeFormatting
     using System;
     using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
+    using Word.Fonts;
 
     /// <summary>
     /// Member order here is the native vtable order. Moving, adding or removing a member shifts

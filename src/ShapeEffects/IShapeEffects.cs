@@ -19,7 +19,7 @@ namespace ShapeEffects
         /// resolve members by these numbers.
         /// </summary>
         [DispId(2001)]
-        iXKKjjk4xRrb3feHVT3U.FillFormat Fill { [MethodImpl(MethodImplOptions.InternalCall)]
+        FillFormat Fill { [MethodImpl(MethodImplOptions.InternalCall)]
             [DispId(2001)]
             [return: MarshalAs(UnmanagedType.Interface)]
             get; }

@@ -1,7 +1,5 @@
 namespace SpatialTransformContracts
 {
-    using Oo7X6WKWbwwkZhF1jen;
-    using zIT4AWylVwWyVtPouTb;
     using System.Runtime.InteropServices;
 
     /// <summary>

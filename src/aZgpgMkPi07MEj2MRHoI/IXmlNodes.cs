@@ -66,7 +66,7 @@ namespace aZgpgMkPi07MEj2MRHoI
         [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.Interface)]
         global::IXmlNode AddNode(
             [global::System.Runtime.InteropServices.In] [global::System.Runtime.InteropServices.Optional] [global::System.Runtime.InteropServices.DefaultParameterValue((short)(-1))] [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.Struct)] object Index, 
-            [global::System.Runtime.InteropServices.In] global::XmlNodeType NodeType = global::XmlNodeType.Element
+            [global::System.Runtime.InteropServices.In] XmlNodeType NodeType = XmlNodeType.Element
         );
 
         [global::System.Runtime.InteropServices.DispId(11)]

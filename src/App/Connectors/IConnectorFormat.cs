@@ -2,6 +2,7 @@ namespace App.Connectors
 {
 	using System.Runtime.InteropServices;
 	using System.Runtime.CompilerServices;
+	using DrawingShapes;
 
 	/// <summary>
 	/// Members are bound to the host's interface by DispId, so the numbers and member order must

@@ -4,11 +4,8 @@ namespace Interop.DiagramNodes
     using Word.SmartArt;
     using System;
     using System.Runtime.InteropServices;
-    using TnaQvNCsI21NFk765tZ;
     using tUEHqasCjpqngSmDbH5;
-    using wlCrQdkIoix9dja7JEiS;
     using w0ggrPsiRnWgPlwrKrX;
-    using XwrZCNsNrCAtdIuOml6;
 
     /// <summary>
     /// Represents a node in an organization chart.
@@ -48,7 +45,7 @@ namespace Interop.DiagramNodes
         /// </returns>
         [DispId(10)]
         [return: MarshalAs(UnmanagedType.Interface)]
-        IDiagramNode AddNode([In] w0ggrPsiRnWgPlwrKrX.NodePosition pos = (w0ggrPsiRnWgPlwrKrX.NodePosition)2, [In] XwrZCNsNrCAtdIuOml6.XmlNodeType nodeType = (XwrZCNsNrCAtdIuOml6.XmlNodeType)1);
+        IDiagramNode AddNode([In] w0ggrPsiRnWgPlwrKrX.NodePosition pos = (w0ggrPsiRnWgPlwrKrX.NodePosition)2, [In] aZgpgMkPi07MEj2MRHoI.XmlNodeType nodeType = (aZgpgMkPi07MEj2MRHoI.XmlNodeType)1);
 
         /// <summary>
         /// Deletes an organization chart node object.
@@ -134,7 +131,7 @@ namespace Interop.DiagramNodes
         /// Gets a value that represents the shape that an organization chart node object is anchored to.
         /// </summary>
         [DispId(0x66)]
-        wlCrQdkIoix9dja7JEiS.IShape Shape
+        global::DrawingShapes.IShape Shape
         {
             // Shape and TextShape both return IShape but under different DispIds, 0x66 and 0x6a.
             // Swapping the DispIds would change which shape a late-bound caller receives.
@@ -191,7 +188,7 @@ namespace Interop.DiagramNodes
         /// Gets the text shape of an organization chart node object.
         /// </summary>
         [DispId(0x6a)]
-        wlCrQdkIoix9dja7JEiS.IShape TextShape
+        global::DrawingShapes.IShape TextShape
         {
             [DispId(0x6a)]
             [return: MarshalAs(UnmanagedType.Interface)]

@@ -1,5 +1,6 @@
 namespace Interop.DocumentEvents2 {
     using System.Runtime.InteropServices;
+    using xf9pwPkNrKMxHgBClQm2;
     
     
     /// <summary>

@@ -2,6 +2,7 @@ using System.Runtime.InteropServices;
 
 namespace Interop.Documents
 {
+    using xf9pwPkNrKMxHgBClQm2;
     /// <summary>
     /// Delegate for a COM connectable object's event sink.
     /// </summary>

@@ -1,13 +1,10 @@
 namespace Interop.ItemCollections
 {
-    using qvyPwgkVbLbZdxftZ6I3;
     using System;
     using System.Collections;
     using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
     using System.Runtime.InteropServices.CustomMarshalers;
-    using xLDFoEkTlVU53L7t8yaL;
-    using mExCQyk4mJvdbUtI9fvx;
 
     /// <summary>
     /// Defines a collection of shape objects.

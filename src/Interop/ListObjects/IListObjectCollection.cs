@@ -1,15 +1,11 @@
 namespace Interop.ListObjects
 {
-    using sNGauekLvYuJQL8RLHTk;
     using System;
     using System.Collections;
     using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
     using System.Runtime.InteropServices.CustomMarshalers;
-    using Yjsqf7k1b1rrIR2OOPPh;
     using DO1N16k2PdZ2d2BeMYUr;
-    using OA1UxWzlLXOjXmsqrAZ;
-    using rApxGfkjvEeVBn2bRxex;
 
     /// <summary>
     /// Represents the collection of list objects on a worksheet.

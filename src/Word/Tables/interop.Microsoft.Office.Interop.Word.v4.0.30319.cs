@@ -236,6 +236,7 @@ namespace Word.NodeEvents {
 }
 
 namespace Word.SmartArt {
+    using ComInteropCollections;
     
     
     [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4304)))]
@@ -554,6 +555,7 @@ namespace Word.Fonts {
 }
 
 namespace WindowActivateEvents {
+    using xf9pwPkNrKMxHgBClQm2;
     
     
     /// <summary>

@@ -1,5 +1,6 @@
 namespace Interop.Office.Range
 {
+    using ShapeFormatting;
     /// <summary>
     /// The Guid and the member order are bound to the application's type library. Inserting or
     /// reordering members shifts every later vtable slot and sends calls to the wrong method.

@@ -1,0 +1,6 @@
+namespace RefInterop
+{
+    // Types IPdfReferenceHolder returns, not in the first commit; nothing calls a member of them.
+    public class ReferenceObject { }
+    public class EnumBase { }
+}
