@@ -80,6 +80,7 @@ public interface ReferencedObject { }
 public interface ShapeObject { }
 public interface SlideItem { }
 public interface SoundEffectInfo { }
+public interface Window { }
 public enum AdvanceModeKind { }
 public enum AfterEffectKind { }
 public enum AppearanceKind { xlPrinter = 2, Printer = 2 }
@@ -97,6 +98,7 @@ public enum CreatorCode { }
 public enum DataKind { }
 public enum DateStorageKind { }
 public enum DeliveryOptions { }
+public enum DocumentSyncState { }
 public enum EntryEffectKind { }
 public enum FillPattern { }
 public enum HorizontalAnchorType { }

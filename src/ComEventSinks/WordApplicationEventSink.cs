@@ -1,6 +1,10 @@
 using System;
 using System.Runtime.InteropServices;
 using System.Threading;
+using ConnectionEntries;
+using DocumentEvents2;
+using DocumentEvents4;
+using Interop.DocumentEvents2;
 
 namespace ComEventSinks
 {
@@ -9,7 +13,7 @@ namespace ComEventSinks
   /// gets its own sink object and its own Advise cookie, so each handler can be detached on its
   /// own.
   /// </summary>
-  sealed class WordApplicationEventSink : FFmtCwksuTBvSU0JXp1t.EventSinkBase, IDisposable
+  sealed partial class WordApplicationEventSink : FFmtCwksuTBvSU0JXp1t.EventSinkBase, IDisposable
   {
     /// <summary>
     /// Set once by the constructor. The connection point is looked up from it lazily, the first
@@ -50,7 +54,7 @@ namespace ComEventSinks
     /// this same object, so adding and removing on different events are serialized against each
     /// other as well.
     /// </summary>
-    public event rDpcPSkF9rswZ7G3wEmw.MailMergeDataSourceValidate2Delegate 
+    public event MailMergeDataSourceValidate2Delegate 
       MailMergeDataSourceValidate2 
     {
       add 
@@ -130,7 +134,7 @@ namespace ComEventSinks
     /// Same pattern as MailMergeDataSourceValidate2, storing the handler in
     /// EPostageInsertExHandler.
     /// </summary>
-    public event PBGjtvkFL6YCRF59W8Jw.EPostageInsertExDelegate 
+    public event EPostageInsertExDelegate 
       EPostageInsertEx 
     {
       add 
@@ -194,7 +198,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same add/remove pattern, storing the handler in DocumentSyncHandler.
     /// </summary>
-    public event uYfi4LkFI1MKxQx2MOwy.DocumentSyncDelegate DocumentSync
+    public event DocumentSyncDelegate DocumentSync
     {
       add 
       {
@@ -254,7 +258,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same pattern, storing the handler in XmlValidationErrorHandler.
     /// </summary>
-    public event Ut4M66kFxfQ57DJATnKb.XmlValidationErrorDelegate
+    public event XmlValidationErrorDelegate
       XMLValidationError 
     {
       add 
@@ -312,7 +316,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same pattern, storing the handler in XmlSelectionChangeHandler.
     /// </summary>
-    public event irXrUekFvEMTOxMIHDmU.XmlSelectionChangeDelegate 
+    public event XmlSelectionChangeDelegate 
       XMLSelectionChange 
     {
       add 
@@ -369,7 +373,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same pattern, storing the handler in WindowSizeHandler.
     /// </summary>
-    public event B0Xv3ykFKECy6KmvnxZP.WindowSizeDelegate 
+    public event WindowSizeDelegate 
       WindowSize 
     {
       add 
@@ -427,7 +431,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same pattern, storing the handler in MailMergeWizardStateChangeHandler.
     /// </summary>
-    public event YXLejmkFWwoGBFIg5QyV.MailMergeWizardStateChangeDelegate 
+    public event MailMergeWizardStateChangeDelegate 
       MailMergeWizardStateChange 
     {
       add 
@@ -484,7 +488,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same pattern, storing the handler in MailMergeWizardSendToCustomHandler.
     /// </summary>
-    public event gr5JkrkFHZS4XIGoFlXF.MailMergeWizardSendToCustomDelegate 
+    public event MailMergeWizardSendToCustomDelegate 
       MailMergeWizardSendToCustom 
     {
       add 
@@ -540,7 +544,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same pattern, storing the handler in MailMergeDataSourceValidateHandler.
     /// </summary>
-    public event lruV6tkFmDTjJOnfbgaG.MailMergeDataSourceValidateDelegate 
+    public event MailMergeDataSourceValidateDelegate 
       MailMergeDataSourceValidate 
     {
       add 
@@ -597,7 +601,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same pattern, storing the handler in MailMergeDataSourceLoadHandler.
     /// </summary>
-    public event HlgQ1WkFrtxNfCfMopFv.MailMergeDataSourceLoadDelegate 
+    public event MailMergeDataSourceLoadDelegate 
       MailMergeDataSourceLoad 
     {
       add 
@@ -653,7 +657,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same pattern, storing the handler in MailMergeBeforeRecordMergeHandler.
     /// </summary>
-    public event ibRHUfkF2q6aWcNiSWg0.MailMergeBeforeRecordMergeDelegate 
+    public event MailMergeBeforeRecordMergeDelegate 
       MailMergeBeforeRecordMerge 
     {
       add 
@@ -710,7 +714,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same pattern, storing the handler in MailMergeBeforeMergeHandler.
     /// </summary>
-    public event HVnFLZkFGenvUYjokAc9.MailMergeBeforeMergeDelegate 
+    public event MailMergeBeforeMergeDelegate 
       MailMergeBeforeMerge 
     {
       add 
@@ -766,7 +770,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same pattern, storing the handler in MailMergeAfterRecordMergeHandler.
     /// </summary>
-    public event RtBsXokFk5MkdAQlXlpC.MailMergeAfterRecordMergeDelegate 
+    public event MailMergeAfterRecordMergeDelegate 
       MailMergeAfterRecordMerge 
     {
       add 
@@ -822,7 +826,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same pattern, storing the handler in MailMergeAfterMergeHandler.
     /// </summary>
-    public event r5m997ksztLJSXg9mhvE.MailMergeAfterMergeDelegate MailMergeAfterMerge 
+    public event MailMergeAfterMergeDelegate MailMergeAfterMerge 
     {
       add 
       {
@@ -878,7 +882,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same pattern, storing the handler in EPostageInsertHandler.
     /// </summary>
-    public event HMlhrCkshd7amAEuLD2t.EPostageInsertDelegate 
+    public event EPostageInsertDelegate 
       EPostageInsert 
     {
       add 
@@ -934,7 +938,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same pattern, storing the handler in EPostagePropertyDialogHandler.
     /// </summary>
-    public event Q3eWswksXJ8kavkqYIii.EPostagePropertyDialogDelegate 
+    public event EPostagePropertyDialogDelegate 
       EPostagePropertyDialog 
     {
       add 
@@ -990,7 +994,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same pattern, storing the handler in WindowBeforeDoubleClickHandler.
     /// </summary>
-    public event WG3YSFksaUy8ofydsD9W.WindowBeforeDoubleClickDelegate 
+    public event WindowBeforeDoubleClickDelegate 
       WindowBeforeDoubleClick 
     {
       add 
@@ -1047,7 +1051,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same pattern, storing the handler in WindowBeforeRightClickHandler.
     /// </summary>
-    public event IlJ06iksNfxgPgqRUQWO.WindowBeforeRightClickDelegate 
+    public event WindowBeforeRightClickDelegate 
       WindowBeforeRightClick 
     {
       add 
@@ -1104,7 +1108,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same pattern, storing the handler in WindowSelectionChangeHandler.
     /// </summary>
-    public event UelIV0kssI7NRIb6e5jw.WindowSelectionChangeDelegate 
+    public event WindowSelectionChangeDelegate 
       WindowSelectionChange 
     {
       add 
@@ -1161,7 +1165,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same pattern, storing the handler in WindowDeactivateHandler.
     /// </summary>
-    public event cPEeaaksiuyBt2UvrNX9.WindowDeactivateDelegate 
+    public event WindowDeactivateDelegate 
       WindowDeactivate 
     {
       add 
@@ -1274,7 +1278,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same pattern, storing the handler in NewDocumentHandler.
     /// </summary>
-    public event RgS6F7ksYasQQfYTu6FH.NewDocumentDelegate NewDocument 
+    public event NewDocumentDelegate NewDocument 
     {
       add 
       {
@@ -1331,7 +1335,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same pattern, storing the handler in DocumentBeforeSaveHandler.
     /// </summary>
-    public event tDOIKsksokLqpqEe7TdK.DocumentBeforeSaveDelegate 
+    public event DocumentBeforeSaveDelegate 
       DocumentBeforeSave 
     {
       add 
@@ -1388,7 +1392,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same pattern, storing the handler in DocumentBeforePrintHandler.
     /// </summary>
-    public event inC1gkksbKUCdJfsIEpA.DocumentBeforePrintDelegate 
+    public event DocumentBeforePrintDelegate 
       DocumentBeforePrint 
     {
       add 
@@ -1445,7 +1449,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same pattern, storing the handler in DocumentBeforeCloseHandler.
     /// </summary>
-    public event DUcXdAksMQc8TBtIUSTy.DocumentBeforeCloseDelegate 
+    public event DocumentBeforeCloseDelegate 
       DocumentBeforeClose 
     {
       add 
@@ -1502,7 +1506,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same pattern, storing the handler in DocumentOpenHandler.
     /// </summary>
-    public event XPnoiHkslalXIlZZrdlm.DocumentOpenDelegate 
+    public event DocumentOpenDelegate 
       DocumentOpen 
     {
       add 
@@ -1558,7 +1562,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same pattern, storing the handler in DocumentChangeHandler.
     /// </summary>
-    public event an3NesksP8FiMXDjvVKA.DocumentChangeDelegate DocumentChange 
+    public event DocumentChangeDelegate DocumentChange 
     {
       add 
       {
@@ -1614,7 +1618,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same pattern, storing the handler in QuitHandler.
     /// </summary>
-    public event J2vHJvks46hAmPO8fEI5.QuitDelegate Quit 
+    public event QuitDelegate Quit 
     {
       add 
       {
@@ -1669,7 +1673,7 @@ namespace ComEventSinks
     /// <summary>
     /// Same pattern, storing the handler in StartupHandler.
     /// </summary>
-    public event zRuoX5ksTg58kKXgPcjr.StartupDelegate 
+    public event StartupDelegate 
       Startup 
     {
       add 
@@ -1734,7 +1738,7 @@ namespace ComEventSinks
 
     public void Dispose()
     {
-      this.Finalize();
+      this.ReleaseSink();
       GC.SuppressFinalize(this);
     }
 

@@ -3,6 +3,10 @@ using System.Windows.Forms;
 using WindowActivateEvents;
 namespace ConnectionEntries
 {
+	using xf9pwPkNrKMxHgBClQm2;
+	using DocumentEvents2;
+	using DocumentEvents4;
+	using Interop.DocumentEvents2;
 	/// <summary>
 	/// COM-visible with no generated class interface, so the word processor reaches these methods
 	/// only through IDocumentEvents; the method names and signatures must match that interface

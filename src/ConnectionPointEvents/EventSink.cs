@@ -3,6 +3,7 @@ using System.Collections;
 using System.Threading;
 using System.Runtime.InteropServices;
 using eq271xk1YJlCkamDQfnT;
+using ChartEvents;
 using Resources2;
 namespace ConnectionPointEvents;
 internal sealed partial class EventSink
@@ -71,7 +72,7 @@ internal sealed partial class EventSink
     /// Each subscriber gets its own Advise call and cookie, so n handlers mean n live connections
     /// on the same point.
     /// </summary>
-    public event DKbDyVkEmpbfyZIyCoNb.CalculateHandler Calculate
+    public event CalculateHandler Calculate
     {
         add
         {
@@ -86,12 +87,12 @@ internal sealed partial class EventSink
                 }
                 // The record is what gets advised. It holds the cookie and the handler for later
                 // lookup on remove.
-                var nvobj = new s8mPaykuH9rtPRK3iop6.AdviseRecord();
+                var nvobj = new AdviseRecord();
                 // Advise comes before the cookie and handler are stored. If Advise throws, nothing
                 // is added to sinks.
                 connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.nDjMear8U0S = dwCookie;
-                nvobj.IdKMeTykjPl = value;
+                nvobj.AdviseCookie = dwCookie;
+                nvobj.CalculateHandler = value;
                 // The record is appended only after Advise has succeeded, so every entry in sinks
                 // has a live cookie.
                 sinks.Add(nvobj);
@@ -117,17 +118,17 @@ internal sealed partial class EventSink
                     if (i < count)
                         do
                         {
-                            var obj = (s8mPaykuH9rtPRK3iop6.AdviseRecord)sinks[i];
+                            var obj = (AdviseRecord)sinks[i];
                             // Delegate Equals matches on the same target and method. Records for
                             // other events leave this field null and are skipped.
-                            if (obj.IdKMeTykjPl != null && obj.IdKMeTykjPl.Equals(value))
+                            if (obj.CalculateHandler != null && obj.CalculateHandler.Equals(value))
                             {
                                 // Only the first matching record is removed. If the same handler
                                 // was added twice, a second remove is needed for the second one.
                                 sinks.RemoveAt(i);
                                 // The cookie stored at Advise time is what identifies this
                                 // connection to Unadvise.
-                                connectionPoint.Unadvise(obj.nDjMear8U0S);
+                                connectionPoint.Unadvise(obj.AdviseCookie);
                                 // Other records are still advised on the shared point, so it must
                                 // stay alive. For example, with count 3, two records remain after
                                 // this one goes.
@@ -161,7 +162,7 @@ internal sealed partial class EventSink
     /// <summary>
     /// Same pattern as Calculate; the handler is kept in its own field of AdviseRecord.
     /// </summary>
-    public event RogZkWkEraMU7RYiA91E.SeriesChangeHandler SeriesChange
+    public event SeriesChangeHandler SeriesChange
     {
         add
         {
@@ -172,10 +173,10 @@ internal sealed partial class EventSink
                 {
                     FindChartEventsConnectionPoint();
                 }
-                var nvobj = new s8mPaykuH9rtPRK3iop6.AdviseRecord();
+                var nvobj = new AdviseRecord();
                 connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.nDjMear8U0S = dwCookie;
-                nvobj.jC7MeI9cVMe = value;
+                nvobj.AdviseCookie = dwCookie;
+                nvobj.SeriesChangeHandler = value;
                 sinks.Add(nvobj);
             }
             finally
@@ -197,12 +198,12 @@ internal sealed partial class EventSink
                     if (i < count)
                         do
                         {
-                            var obj = (s8mPaykuH9rtPRK3iop6.AdviseRecord)sinks[i];
-                            if (obj.jC7MeI9cVMe != null &&
-                                obj.jC7MeI9cVMe.Equals(value))
+                            var obj = (AdviseRecord)sinks[i];
+                            if (obj.SeriesChangeHandler != null &&
+                                obj.SeriesChangeHandler.Equals(value))
                             {
                                 sinks.RemoveAt(i);
-                                connectionPoint.Unadvise(obj.nDjMear8U0S);
+                                connectionPoint.Unadvise(obj.AdviseCookie);
                                 if (count > 1)
                                 {
                                     break;
@@ -230,7 +231,7 @@ internal sealed partial class EventSink
     /// <summary>
     /// Same add and remove pattern as Calculate, for the Select handler.
     /// </summary>
-    public event fZRnBukE2vtXMSOqWwgO.SelectHandler Select
+    public event SelectHandler Select
     {
         add
         {
@@ -241,10 +242,10 @@ internal sealed partial class EventSink
                 {
                     FindChartEventsConnectionPoint();
                 }
-                var nvobj = new s8mPaykuH9rtPRK3iop6.AdviseRecord();
+                var nvobj = new AdviseRecord();
                 connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.nDjMear8U0S = dwCookie;
-                nvobj.pwUMe9nd3W0 = value;
+                nvobj.AdviseCookie = dwCookie;
+                nvobj.SelectHandler = value;
                 sinks.Add(nvobj);
             }
             finally
@@ -265,12 +266,12 @@ internal sealed partial class EventSink
                     if (i < count)
                         do
                         {
-                            var obj = (s8mPaykuH9rtPRK3iop6.AdviseRecord)sinks[i];
-                            if (obj.pwUMe9nd3W0 != null &&
-                                obj.pwUMe9nd3W0.Equals(value))
+                            var obj = (AdviseRecord)sinks[i];
+                            if (obj.SelectHandler != null &&
+                                obj.SelectHandler.Equals(value))
                             {
                                 sinks.RemoveAt(i);
-                                connectionPoint.Unadvise(obj.nDjMear8U0S);
+                                connectionPoint.Unadvise(obj.AdviseCookie);
                                 if (count > 1)
                                 {
                                     break;
@@ -296,7 +297,7 @@ internal sealed partial class EventSink
     /// <summary>
     /// Same pattern as Calculate, for BeforeDoubleClick.
     /// </summary>
-    public event XwhKe4kEGAdGckR6GRiG.QchVFekE8bQNDRribykS BeforeDoubleClick
+    public event BeforeDoubleClickHandler BeforeDoubleClick
     {
         add
         {
@@ -307,10 +308,10 @@ internal sealed partial class EventSink
                 {
                     FindChartEventsConnectionPoint();
                 }
-                var nvobj = new s8mPaykuH9rtPRK3iop6.AdviseRecord();
+                var nvobj = new AdviseRecord();
                 connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.nDjMear8U0S = dwCookie;
-                nvobj.yPcMeHgoTtF = value;
+                nvobj.AdviseCookie = dwCookie;
+                nvobj.BeforeDoubleClickHandler = value;
                 sinks.Add(nvobj);
             }
             finally
@@ -331,12 +332,12 @@ internal sealed partial class EventSink
                     if (i < count)
                         do
                         {
-                            var obj = (s8mPaykuH9rtPRK3iop6.AdviseRecord)sinks[i];
-                            if (obj.yPcMeHgoTtF != null &&
-                                obj.yPcMeHgoTtF.Equals(value))
+                            var obj = (AdviseRecord)sinks[i];
+                            if (obj.BeforeDoubleClickHandler != null &&
+                                obj.BeforeDoubleClickHandler.Equals(value))
                             {
                                 sinks.RemoveAt(i);
-                                connectionPoint.Unadvise(obj.nDjMear8U0S);
+                                connectionPoint.Unadvise(obj.AdviseCookie);
                                 if (count > 1)
                                 {
                                     break;
@@ -362,7 +363,7 @@ internal sealed partial class EventSink
     /// <summary>
     /// Same pattern as Calculate, for DragOver.
     /// </summary>
-    public event c6oaU5kEk8hp5JlDAQlM.DragOverHandler DragOver
+    public event DragOverHandler DragOver
     {
         add
         {
@@ -374,10 +375,10 @@ internal sealed partial class EventSink
                     FindChartEventsConnectionPoint();
                 }
 
-                var nvobj = new s8mPaykuH9rtPRK3iop6.AdviseRecord();
+                var nvobj = new AdviseRecord();
                 connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.nDjMear8U0S = dwCookie;
-                nvobj.h4TMenhfc47 = value;
+                nvobj.AdviseCookie = dwCookie;
+                nvobj.DragOverHandler = value;
                 sinks.Add(nvobj);
             }
             finally
@@ -398,11 +399,11 @@ internal sealed partial class EventSink
                 if (i < count)
                     do
                     {
-                        var obj = (s8mPaykuH9rtPRK3iop6.AdviseRecord)sinks[i];
-                        if (obj.h4TMenhfc47 != null && obj.h4TMenhfc47.Equals(value))
+                        var obj = (AdviseRecord)sinks[i];
+                        if (obj.DragOverHandler != null && obj.DragOverHandler.Equals(value))
                         {
                             sinks.RemoveAt(i);
-                            connectionPoint.Unadvise(obj.nDjMear8U0S);
+                            connectionPoint.Unadvise(obj.AdviseCookie);
                             if (count > 1)
                             {
                                 break;
@@ -427,7 +428,7 @@ internal sealed partial class EventSink
     /// <summary>
     /// Same pattern as Calculate, for DragPlot.
     /// </summary>
-    public event gtkQYUk1zkfubMbV0ov4.DragPlotHandler DragPlot
+    public event DragPlotHandler DragPlot
     {
         add
         {
@@ -439,10 +440,10 @@ internal sealed partial class EventSink
                     FindChartEventsConnectionPoint();
                 }
 
-                var nvobj = new s8mPaykuH9rtPRK3iop6.AdviseRecord();
+                var nvobj = new AdviseRecord();
                 connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.nDjMear8U0S = dwCookie;
-                nvobj.waVMeUZV6UF = value;
+                nvobj.AdviseCookie = dwCookie;
+                nvobj.DragPlotHandler = value;
                 sinks.Add(nvobj);
             }
             finally
@@ -463,12 +464,12 @@ internal sealed partial class EventSink
                     if (i < count)
                         do
                         {
-                            var obj = (s8mPaykuH9rtPRK3iop6.AdviseRecord)sinks[i];
-                            if (obj.waVMeUZV6UF != null &&
-                                obj.waVMeUZV6UF.Equals(value))
+                            var obj = (AdviseRecord)sinks[i];
+                            if (obj.DragPlotHandler != null &&
+                                obj.DragPlotHandler.Equals(value))
                             {
                                 sinks.RemoveAt(i);
-                                connectionPoint.Unadvise(obj.nDjMear8U0S);
+                                connectionPoint.Unadvise(obj.AdviseCookie);
                                 if (count > 1)
                                 {
                                     break;
@@ -494,7 +495,7 @@ internal sealed partial class EventSink
     /// <summary>
     /// Same pattern as Calculate, for BeforeRightClick.
     /// </summary>
-    public event MklGf4k1hI6XS9TkfFvO.BeforeRightClickHandler BeforeRightClick
+    public event BeforeRightClickHandler BeforeRightClick
     {
         add
         {
@@ -506,10 +507,10 @@ internal sealed partial class EventSink
                     FindChartEventsConnectionPoint();
                 }
 
-                var nvobj = new s8mPaykuH9rtPRK3iop6.AdviseRecord();
+                var nvobj = new AdviseRecord();
                 connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.nDjMear8U0S = dwCookie;
-                nvobj.yevMetUb2oe = value;
+                nvobj.AdviseCookie = dwCookie;
+                nvobj.BeforeRightClickHandler = value;
                 sinks.Add(nvobj);
             }
             finally
@@ -530,12 +531,12 @@ internal sealed partial class EventSink
                 if (i < count)
                     do
                     {
-                        var obj = (s8mPaykuH9rtPRK3iop6.AdviseRecord)sinks[i];
-                        if (obj.yevMetUb2oe != null &&
-                            obj.yevMetUb2oe.Equals(value))
+                        var obj = (AdviseRecord)sinks[i];
+                        if (obj.BeforeRightClickHandler != null &&
+                            obj.BeforeRightClickHandler.Equals(value))
                         {
                             sinks.RemoveAt(i);
-                            connectionPoint.Unadvise(obj.nDjMear8U0S);
+                            connectionPoint.Unadvise(obj.AdviseCookie);
                             if (count > 1)
                             {
                                 break;
@@ -560,7 +561,7 @@ internal sealed partial class EventSink
     /// <summary>
     /// Same pattern as Calculate, for MouseMove.
     /// </summary>
-    public event ArKoPlk1XSfBrmj5Cfc3.MouseMoveHandler MouseMove
+    public event MouseMoveHandler MouseMove
     {
         add
         {
@@ -572,10 +573,10 @@ internal sealed partial class EventSink
                     FindChartEventsConnectionPoint();
                 }
 
-                var nvobj = new s8mPaykuH9rtPRK3iop6.AdviseRecord();
+                var nvobj = new AdviseRecord();
                 connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.nDjMear8U0S = dwCookie;
-                nvobj.mL0MeikBhfj = value;
+                nvobj.AdviseCookie = dwCookie;
+                nvobj.MouseMoveHandler = value;
                 sinks.Add(nvobj);
             }
             finally
@@ -596,12 +597,12 @@ internal sealed partial class EventSink
                     if (i < count)
                         do
                         {
-                            var obj = (s8mPaykuH9rtPRK3iop6.AdviseRecord)sinks[i];
-                            if (obj.mL0MeikBhfj != null &&
-                                obj.mL0MeikBhfj.Equals(value))
+                            var obj = (AdviseRecord)sinks[i];
+                            if (obj.MouseMoveHandler != null &&
+                                obj.MouseMoveHandler.Equals(value))
                             {
                                 sinks.RemoveAt(i);
-                                connectionPoint.Unadvise(obj.nDjMear8U0S);
+                                connectionPoint.Unadvise(obj.AdviseCookie);
                                 if (count > 1)
                                 {
                                     break;
@@ -627,7 +628,7 @@ internal sealed partial class EventSink
     /// <summary>
     /// Same pattern as Calculate, for MouseUp.
     /// </summary>
-    public event zp8L7Mk1aH8QytPhfXGg.MouseUpHandler MouseUp
+    public event MouseUpHandler MouseUp
     {
         add
         {
@@ -639,10 +640,10 @@ internal sealed partial class EventSink
                     FindChartEventsConnectionPoint();
                 }
 
-                var nvobj = new s8mPaykuH9rtPRK3iop6.AdviseRecord();
+                var nvobj = new AdviseRecord();
                 connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.nDjMear8U0S = dwCookie;
-                nvobj.YRNMeg78Yyy = value;
+                nvobj.AdviseCookie = dwCookie;
+                nvobj.MouseUpHandler = value;
                 sinks.Add(nvobj);
             }
             finally
@@ -663,12 +664,12 @@ internal sealed partial class EventSink
                     if (i < count)
                         do
                         {
-                            var obj = (s8mPaykuH9rtPRK3iop6.AdviseRecord)sinks[i];
-                            if (obj.YRNMeg78Yyy != null &&
-                                obj.YRNMeg78Yyy.Equals(value))
+                            var obj = (AdviseRecord)sinks[i];
+                            if (obj.MouseUpHandler != null &&
+                                obj.MouseUpHandler.Equals(value))
                             {
                                 sinks.RemoveAt(i);
-                                connectionPoint.Unadvise(obj.nDjMear8U0S);
+                                connectionPoint.Unadvise(obj.AdviseCookie);
                                 if (count > 1)
                                 {
                                     break;
@@ -694,7 +695,7 @@ internal sealed partial class EventSink
     /// <summary>
     /// Same pattern as Calculate, for MouseDown.
     /// </summary>
-    public event SkrcZSk1N90ptqCsvjMn.MouseDownHandler MouseDown
+    public event MouseDownHandler MouseDown
     {
         add
         {
@@ -706,10 +707,10 @@ internal sealed partial class EventSink
                     FindChartEventsConnectionPoint();
                 }
 
-                var nvobj = new s8mPaykuH9rtPRK3iop6.AdviseRecord();
+                var nvobj = new AdviseRecord();
                 connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.nDjMear8U0S = dwCookie;
-                nvobj.mNSMeqEPBxO = value;
+                nvobj.AdviseCookie = dwCookie;
+                nvobj.MouseDownHandler = value;
                 sinks.Add(nvobj);
             }
             finally
@@ -730,12 +731,12 @@ internal sealed partial class EventSink
                     if (i < count)
                         do
                         {
-                            var obj = (s8mPaykuH9rtPRK3iop6.AdviseRecord)sinks[i];
-                            if (obj.mNSMeqEPBxO != null &&
-                                obj.mNSMeqEPBxO.Equals(value))
+                            var obj = (AdviseRecord)sinks[i];
+                            if (obj.MouseDownHandler != null &&
+                                obj.MouseDownHandler.Equals(value))
                             {
                                 sinks.RemoveAt(i);
-                                connectionPoint.Unadvise(obj.nDjMear8U0S);
+                                connectionPoint.Unadvise(obj.AdviseCookie);
                                 if (count > 1)
                                 {
                                     break;
@@ -761,7 +762,7 @@ internal sealed partial class EventSink
     /// <summary>
     /// Same pattern as Calculate, for Resize.
     /// </summary>
-    public event jocLQik1sBYxG55HRrOM.ResizeHandler Resize
+    public event ResizeHandler Resize
     {
         add
         {
@@ -773,10 +774,10 @@ internal sealed partial class EventSink
                     FindChartEventsConnectionPoint();
                 }
 
-                var nvobj = new s8mPaykuH9rtPRK3iop6.AdviseRecord();
+                var nvobj = new AdviseRecord();
                 connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.nDjMear8U0S = dwCookie;
-                nvobj.U6sMej8rNmN = value;
+                nvobj.AdviseCookie = dwCookie;
+                nvobj.ResizeHandler = value;
                 sinks.Add(nvobj);
             }
             finally
@@ -797,12 +798,12 @@ internal sealed partial class EventSink
                 if (i < count)
                     do
                     {
-                        var obj = (s8mPaykuH9rtPRK3iop6.AdviseRecord)sinks[i];
-                        if (obj.U6sMej8rNmN != null &&
-                            obj.U6sMej8rNmN.Equals(value))
+                        var obj = (AdviseRecord)sinks[i];
+                        if (obj.ResizeHandler != null &&
+                            obj.ResizeHandler.Equals(value))
                         {
                             sinks.RemoveAt(i);
-                            connectionPoint.Unadvise(obj.nDjMear8U0S);
+                            connectionPoint.Unadvise(obj.AdviseCookie);
                             if (count > 1)
                             {
                                 break;
@@ -827,7 +828,7 @@ internal sealed partial class EventSink
     /// <summary>
     /// Same pattern as Calculate, for Deactivate.
     /// </summary>
-    public event DaK5jek1i2FI7tYuCJaq.DeactivateHandler Deactivate
+    public event DeactivateHandler Deactivate
     {
         add
         {
@@ -839,10 +840,10 @@ internal sealed partial class EventSink
                     FindChartEventsConnectionPoint();
                 }
 
-                var nvobj = new s8mPaykuH9rtPRK3iop6.AdviseRecord();
+                var nvobj = new AdviseRecord();
                 connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.nDjMear8U0S = dwCookie;
-                nvobj.kfZMerfIH2R = value;
+                nvobj.AdviseCookie = dwCookie;
+                nvobj.DeactivateHandler = value;
                 sinks.Add(nvobj);
             }
             finally
@@ -863,12 +864,12 @@ internal sealed partial class EventSink
                     if (i < count)
                         do
                         {
-                            var obj = (s8mPaykuH9rtPRK3iop6.AdviseRecord)sinks[i];
-                            if (obj.kfZMerfIH2R != null &&
-                                obj.kfZMerfIH2R.Equals(value))
+                            var obj = (AdviseRecord)sinks[i];
+                            if (obj.DeactivateHandler != null &&
+                                obj.DeactivateHandler.Equals(value))
                             {
                                 sinks.RemoveAt(i);
-                                connectionPoint.Unadvise(obj.nDjMear8U0S);
+                                connectionPoint.Unadvise(obj.AdviseCookie);
                                 if (count > 1)
                                 {
                                     break;
@@ -894,7 +895,7 @@ internal sealed partial class EventSink
     /// <summary>
     /// Same pattern as Calculate, for Activate.
     /// </summary>
-    public event pxH0t6k1CAnXEIwZrV9d.ActivateHandler Activate
+    public event ActivateHandler Activate
     {
         add
         {
@@ -906,10 +907,10 @@ internal sealed partial class EventSink
                     FindChartEventsConnectionPoint();
                 }
 
-                var nvobj = new s8mPaykuH9rtPRK3iop6.AdviseRecord();
+                var nvobj = new AdviseRecord();
                 connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.nDjMear8U0S = dwCookie;
-                nvobj.zdvMe7ZOmDL = value;
+                nvobj.AdviseCookie = dwCookie;
+                nvobj.ActivateHandler = value;
                 sinks.Add(nvobj);
             }
             finally
@@ -930,11 +931,11 @@ internal sealed partial class EventSink
                     if (i < count)
                         do
                         {
-                            var obj = (s8mPaykuH9rtPRK3iop6.AdviseRecord)sinks[i];
-                            if (obj.zdvMe7ZOmDL != null && obj.zdvMe7ZOmDL.Equals(value))
+                            var obj = (AdviseRecord)sinks[i];
+                            if (obj.ActivateHandler != null && obj.ActivateHandler.Equals(value))
                             {
                                 sinks.RemoveAt(i);
-                                connectionPoint.Unadvise(obj.nDjMear8U0S);
+                                connectionPoint.Unadvise(obj.AdviseCookie);
                                 if (count > 1)
                                 {
                                     break;
@@ -970,7 +971,7 @@ internal sealed partial class EventSink
     {
         // GC.SuppressFinalize runs after the cleanup, so the object is not finalized a second time
         // by the collector.
-        Finalize();
+        ReleaseSink();
         GC.SuppressFinalize(this);
     }
 }

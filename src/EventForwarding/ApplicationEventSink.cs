@@ -1,5 +1,8 @@
 namespace EventForwarding
 {
+    using xf9pwPkNrKMxHgBClQm2;
+    using Interop.Documents;
+
     /// <summary>
     /// COM-visible with no generated class interface, so the host reaches these methods only
     /// through IApplicationEvents; the interface's member set and signatures must stay as the host
