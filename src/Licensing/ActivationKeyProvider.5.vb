@@ -166,8 +166,8 @@ Namespace Licensing
         End Class
 
         <LicenseProvider(GetType(ActivationKeyProvider))> _
-        Private Class LicenseValidator
-            Private Sub ValidateLicense()
+        Friend Class LicenseValidator
+            Friend Sub ValidateLicense()
                 LicenseManager.Validate(Type.GetTypeFromHandle(Helpers.ResourceLookup.GetTypeHandle(33559018)))
             End Sub
 
