@@ -72,11 +72,20 @@ Public Class LicenceTests
         Return record
     End Function
 
+    ' Runs body in a child behind the licence, as the start does: a first start's trial.
+    Friend Shared Function BehindTheLicence(ByVal body As Action, <CallerMemberName> Optional ByVal test As String = Nothing) As Integer
+        Return InChild(Sub()
+                           Call New ActivationKeyProvider.LicenseValidator().ValidateLicense()
+                           body()
+                       End Sub, test)
+    End Function
+
     Private Shared Function InChild(ByVal body As Action, <CallerMemberName> Optional ByVal test As String = Nothing) As Integer
         If Environment.GetEnvironmentVariable("LICENCE_TEST_CHILD") IsNot Nothing Then
             Try
                 body()
-            Catch
+            Catch failure As Exception
+                Console.Error.WriteLine(failure)
                 Environment.Exit(3)
             End Try
             Environment.Exit(0)
@@ -86,7 +95,7 @@ Public Class LicenceTests
         For Each file As String In Directory.GetFiles(Path.GetDirectoryName(New Uri(GetType(LicenceTests).Assembly.CodeBase).LocalPath))
             IO.File.Copy(file, Path.Combine(folder, Path.GetFileName(file)))
         Next
-        Dim start As New ProcessStartInfo("mono", String.Format("""{0}"" ""{1}"" -noshadow -method LicenceTests.{2}",
+        Dim start As New ProcessStartInfo("mono", String.Format("""{0}"" ""{1}"" -noshadow -method *.{2}",
                                           Environment.GetCommandLineArgs()(0), Path.Combine(folder, "App.Tests.dll"), test)) With {.UseShellExecute = False}
         start.EnvironmentVariables("HOME") = folder
         start.EnvironmentVariables("LICENCE_TEST_CHILD") = "1"

@@ -3,23 +3,26 @@ Imports System.Reflection
 Public Class MainFormTests
     <Fact>
     Public Sub DroppedFilesShowInTheListAndRemoveAndClearTakeThemOut()
-        Using form As New PrintSettings.MainForm()
-            form.Show()
-            Dim files As String() = {"a.doc", "b.xls", "c.pdf"}
-            Dim drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, files), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
-            GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.lsvMain, {drop})
-            Assert.Equal(files, form.lsvMain.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
-            Assert.False(form.btnUp.Enabled)
+        Assert.Equal(0, LicenceTests.BehindTheLicence(
+            Sub()
+                Using form As New PrintSettings.MainForm()
+                    form.Show()
+                    Dim files As String() = {"a.doc", "b.xls", "c.pdf"}
+                    Dim drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, files), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
+                    GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.lsvMain, {drop})
+                    Assert.Equal(files, form.lsvMain.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
+                    Assert.False(form.btnUp.Enabled)
 
-            form.lsvMain.Items(1).Selected = True
-            Assert.True(form.btnUp.Enabled)
-            form.btnUp.PerformClick()
-            Assert.Equal({"b.xls", "a.doc", "c.pdf"}, form.lsvMain.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
-            form.btnRemove.PerformClick()
-            Assert.Equal({"a.doc", "c.pdf"}, form.lsvMain.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
+                    form.lsvMain.Items(1).Selected = True
+                    Assert.True(form.btnUp.Enabled)
+                    form.btnUp.PerformClick()
+                    Assert.Equal({"b.xls", "a.doc", "c.pdf"}, form.lsvMain.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
+                    form.btnRemove.PerformClick()
+                    Assert.Equal({"a.doc", "c.pdf"}, form.lsvMain.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
 
-            form.btnClear.PerformClick()
-            Assert.Empty(form.lsvMain.Items)
-        End Using
+                    form.btnClear.PerformClick()
+                    Assert.Empty(form.lsvMain.Items)
+                End Using
+            End Sub))
     End Sub
 End Class
