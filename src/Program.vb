@@ -3,6 +3,8 @@ Module Program
     <STAThread>
     Sub Main()
         Application.EnableVisualStyles()
+        ' The licence's checks run on timers: their window work and the end of the run come to this thread.
+        ServiceModule.ServiceHost.WindowThread = New WindowsFormsSynchronizationContext()
         ' A refused licence shows its message and ends the run with exit code 1.
         Try
             Call New Licensing.ActivationKeyProvider.LicenseValidator().ValidateLicense()

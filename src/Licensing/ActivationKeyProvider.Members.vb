@@ -79,13 +79,19 @@ Namespace Licensing
             TrialExpiryChecker.Instance = expiry
             DailyUsageChecker.Instance = days
             UsageCountChecker.Instance = uses
-            ' Each timer starts once it is held, since a check disposes its own timer.
+            ' Each timer starts once it is held, since a check disposes its own timer. The first round runs
+            ' the three checks one after the other on one thread, so that none waits for another's message;
+            ' then the end-date and day checks tick each minute.
             expiry.CheckTimer = New Timer(AddressOf expiry.CheckExpiry, Nothing, Timeout.Infinite, Timeout.Infinite)
             days.CheckTimer = New Timer(AddressOf days.OnDailyTick, Nothing, Timeout.Infinite, Timeout.Infinite)
             uses.CheckTimer = New Timer(AddressOf uses.OnUsageTick, Nothing, Timeout.Infinite, Timeout.Infinite)
-            expiry.CheckTimer.Change(0, 60000)
-            days.CheckTimer.Change(0, 60000)
-            uses.CheckTimer.Change(0, Timeout.Infinite)
+            ThreadPool.QueueUserWorkItem(Sub(state)
+                                             expiry.CheckExpiry(Nothing)
+                                             days.OnDailyTick(Nothing)
+                                             uses.OnUsageTick(Nothing)
+                                             expiry.CheckTimer.Change(60000, 60000)
+                                             days.CheckTimer.Change(60000, 60000)
+                                         End Sub)
         End Sub
 
         ''' <summary>
@@ -176,10 +182,23 @@ Namespace Licensing
 
         ''' <summary>
         ''' Ends this process (the only one the checks name) with the exit code, by managed means, so
-        ''' that it ends under Mono too.
+        ''' that it ends under Mono too. Where the start runs a main window, its thread ends the run: the
+        ''' windows close and the start returns with the exit code (under Mono, Environment.Exit can hang
+        ''' while a thread waits for SyncRoot), and the calling check holds on until the process ends, as
+        ''' it would have ended here. A message still up is closed first: the check that shows it ends
+        ''' the run once it returns.
         ''' </summary>
         Private Shared Sub TerminateProcessHandle(ByVal handle As IntPtr, ByVal exitCode As Integer)
-            Environment.Exit(exitCode)
+            If ServiceModule.ServiceHost.WindowThread Is Nothing Then Environment.Exit(exitCode)
+            ServiceModule.ServiceHost.OnWindowThread(Sub()
+                                                         Environment.ExitCode = exitCode
+                                                         Dim messages As Form() = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToArray()
+                                                         If messages.Length = 0 Then Application.Exit()
+                                                         For Each message As Form In messages
+                                                             message.Close()
+                                                         Next
+                                                     End Sub)
+            Thread.Sleep(Timeout.Infinite)
         End Sub
 
         Private Shared Sub TerminateProcess(ByVal handle As IntPtr, ByVal exitCode As Integer)
@@ -187,7 +206,7 @@ Namespace Licensing
         End Sub
 
         Private Shared Sub ShowMessage(ByVal text As String)
-            MessageBox.Show(text)
+            ServiceModule.ServiceHost.OnWindowThread(Sub() MessageBox.Show(text))
         End Sub
 
         Partial Friend Class LicenseSettings

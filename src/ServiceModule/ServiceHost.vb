@@ -24,13 +24,32 @@ Namespace ServiceModule
         End Sub
 
         ''' <summary>
+        ''' The main window's thread, as the start names it: the licence's timers hand their window work and
+        ''' the end of the run to it. Work sent before its message loop runs waits there for the main window.
+        ''' </summary>
+        Friend Shared WindowThread As Threading.SynchronizationContext
+
+        ''' <summary>
+        ''' Runs work on the main window's thread and waits for it; on this thread where the start named none.
+        ''' </summary>
+        Friend Shared Sub OnWindowThread(ByVal work As Action)
+            If WindowThread Is Nothing Then
+                work()
+            Else
+                WindowThread.Send(Sub(state) work(), Nothing)
+            End If
+        End Sub
+
+        ''' <summary>
         ''' Enables or disables the window the handle names, else the first open form (Mono gives no main
-        ''' window handle). Never throws.
+        ''' window handle), on the main window's thread. Never throws.
         ''' </summary>
         Friend Shared Sub EnableMainWindow(ByVal handle As IntPtr, ByVal enabled As Boolean)
-            Dim window As Control = Control.FromHandle(handle)
-            If window Is Nothing AndAlso Application.OpenForms.Count > 0 Then window = Application.OpenForms(0)
-            If window IsNot Nothing AndAlso window.IsHandleCreated Then window.BeginInvoke(New MethodInvoker(Sub() window.Enabled = enabled))
+            OnWindowThread(Sub()
+                               Dim window As Control = Control.FromHandle(handle)
+                               If window Is Nothing AndAlso Application.OpenForms.Count > 0 Then window = Application.OpenForms(0)
+                               If window IsNot Nothing AndAlso window.IsHandleCreated Then window.BeginInvoke(New MethodInvoker(Sub() window.Enabled = enabled))
+                           End Sub)
         End Sub
 
         Friend Function GetState() As ServiceState.StateKind

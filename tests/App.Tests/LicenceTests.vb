@@ -5,7 +5,8 @@ Imports Licensing
 
 ' Each test runs again in a child process, from a copy of this folder in a fresh temp folder that is also its
 ' HOME (where Mono keeps the registry), so that no real registry or folder is touched. The child's exit code
-' tells: 0 the body ran through, 1 the licence ended the run, 3 the body failed.
+' tells: 0 the body ran through, 1 the licence ended the run (or the start returned with its exit code 1), 3 the
+' body failed.
 Public Class LicenceTests
     <Fact>
     Public Sub FirstStartOpensATrialAndWritesTheRecordTheSecondReadsItBack()
@@ -28,6 +29,16 @@ Public Class LicenceTests
     End Sub
 
     <Fact>
+    Public Sub ADayCheckThatTripsWhileTheProgramRunsShowsItsMessageOverTheDisabledWindowAndEndsTheRunWithExitCode1()
+        Assert.Equal(1, InChild(Sub()
+                                    Save(New ActivationKeyProvider.LicenseData With {.Activated = False, .StartDate = Today, .Revision = 31, .ExpiryDate = Today.AddDays(-2)})
+                                    ' Only the check may end the run, once its message is closed.
+                                    ActivationKeyProvider.RestartEnabled = False
+                                    Start(closeMainWindow:=False)
+                                End Sub))
+    End Sub
+
+    <Fact>
     Public Sub ARecordActivatedWithAWrongCodeIsRefused()
         Assert.Equal(1, InChild(Sub()
                                     Save(New ActivationKeyProvider.LicenseData With {.OwnerName = "ABCD-EFGH-IJKL-MNOP-QRST-UVWX"})
@@ -46,14 +57,19 @@ Public Class LicenceTests
                                 End Sub))
     End Sub
 
-    ' Runs the start as the program does, closing each window it opens (the main window, a message); gives
-    ' whether the main window opened.
-    Private Shared Function Start() As Boolean
+    ' Runs the start as the program does, closing each window it opens (the main window unless told not to, a
+    ' message, which must stand on the start's thread over a disabled main window: else the child ends with 3);
+    ' gives whether the main window opened.
+    Private Shared Function Start(Optional ByVal closeMainWindow As Boolean = True) As Boolean
         Dim opened As Boolean
+        Dim starter As Thread = Thread.CurrentThread
         Dim close As EventHandler = Sub(s, e)
-                                        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                            opened = opened OrElse TypeOf form Is PrintSettings.MainForm
-                                            form.Close()
+                                        Dim forms As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
+                                        Dim main As Form = forms.OfType(Of PrintSettings.MainForm)().FirstOrDefault()
+                                        opened = opened OrElse main IsNot Nothing
+                                        For Each form As Form In forms
+                                            If form IsNot main AndAlso (Thread.CurrentThread IsNot starter OrElse main IsNot Nothing AndAlso main.Enabled) Then Environment.Exit(3)
+                                            If form IsNot main OrElse closeMainWindow Then form.Close()
                                         Next
                                     End Sub
         AddHandler Application.Idle, close
@@ -88,7 +104,7 @@ Public Class LicenceTests
                 Console.Error.WriteLine(failure)
                 Environment.Exit(3)
             End Try
-            Environment.Exit(0)
+            Environment.Exit(Environment.ExitCode)
         End If
         Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(folder)
@@ -101,6 +117,7 @@ Public Class LicenceTests
         start.EnvironmentVariables("LICENCE_TEST_CHILD") = "1"
         Try
             Using child As Process = Process.Start(start)
+                If Not child.WaitForExit(60000) Then child.Kill()
                 child.WaitForExit()
                 Return child.ExitCode
             End Using
