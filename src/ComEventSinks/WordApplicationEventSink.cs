@@ -95,7 +95,7 @@ namespace ComEventSinks
         {
           // The count is taken before anything is removed. It tells whether this was the last
           // sink: a count of 1 means the list is empty after the RemoveAt.
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -165,7 +165,7 @@ namespace ComEventSinks
         try
         {
           // Taken before removal. A count of 1 means this remove empties the list.
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -226,7 +226,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -287,7 +287,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -345,7 +345,7 @@ namespace ComEventSinks
         try
         {
           // The count before RemoveAt decides whether the connection point is released.
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -401,7 +401,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -459,7 +459,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -516,7 +516,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -572,7 +572,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) 
@@ -629,7 +629,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -685,7 +685,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -742,7 +742,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -798,7 +798,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -853,7 +853,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -910,7 +910,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -966,7 +966,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -1022,7 +1022,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -1079,7 +1079,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -1136,7 +1136,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -1193,7 +1193,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -1249,7 +1249,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -1305,7 +1305,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -1363,7 +1363,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -1420,7 +1420,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -1477,7 +1477,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -1534,7 +1534,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -1589,7 +1589,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -1645,7 +1645,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
@@ -1701,7 +1701,7 @@ namespace ComEventSinks
         Monitor.Enter(this);
         try
         {
-          int count = this.eventSinks.Count;
+          int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
             ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
