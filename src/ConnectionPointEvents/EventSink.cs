@@ -112,7 +112,7 @@ internal sealed partial class EventSink
                 {
                     // The count is taken before any removal. Later, count > 1 means other records
                     // still remain after this one is removed.
-                    var count = sinks.Count;
+                    var count = sinks?.Count ?? 0;
                     var i = 0;
                     // With an empty list the loop body never runs and remove does nothing.
                     if (i < count)
@@ -193,7 +193,7 @@ internal sealed partial class EventSink
                 try
                 {
                     // Count before removal; it decides whether the shared point is released below.
-                    var count = sinks.Count;
+                    var count = sinks?.Count ?? 0;
                     var i = 0;
                     if (i < count)
                         do
@@ -261,7 +261,7 @@ internal sealed partial class EventSink
                 Monitor.Enter(this);
                 try
                 {
-                    var count = sinks.Count;
+                    var count = sinks?.Count ?? 0;
                     var i = 0;
                     if (i < count)
                         do
@@ -327,7 +327,7 @@ internal sealed partial class EventSink
                 Monitor.Enter(this);
                 try
                 {
-                    var count = sinks.Count;
+                    var count = sinks?.Count ?? 0;
                     var i = 0;
                     if (i < count)
                         do
@@ -394,7 +394,7 @@ internal sealed partial class EventSink
             Monitor.Enter(this);
             try
             {
-                var count = sinks.Count;
+                var count = sinks?.Count ?? 0;
                 var i = 0;
                 if (i < count)
                     do
@@ -459,7 +459,7 @@ internal sealed partial class EventSink
                 Monitor.Enter(this);
                 try
                 {
-                    var count = sinks.Count;
+                    var count = sinks?.Count ?? 0;
                     var i = 0;
                     if (i < count)
                         do
@@ -526,7 +526,7 @@ internal sealed partial class EventSink
             Monitor.Enter(this);
             try
             {
-                var count = sinks.Count;
+                var count = sinks?.Count ?? 0;
                 var i = 0;
                 if (i < count)
                     do
@@ -592,7 +592,7 @@ internal sealed partial class EventSink
                 Monitor.Enter(this);
                 try
                 {
-                    var count = sinks.Count;
+                    var count = sinks?.Count ?? 0;
                     var i = 0;
                     if (i < count)
                         do
@@ -659,7 +659,7 @@ internal sealed partial class EventSink
                 Monitor.Enter(this);
                 try
                 {
-                    var count = sinks.Count;
+                    var count = sinks?.Count ?? 0;
                     var i = 0;
                     if (i < count)
                         do
@@ -726,7 +726,7 @@ internal sealed partial class EventSink
                 Monitor.Enter(this);
                 try
                 {
-                    var count = sinks.Count;
+                    var count = sinks?.Count ?? 0;
                     var i = 0;
                     if (i < count)
                         do
@@ -793,7 +793,7 @@ internal sealed partial class EventSink
             Monitor.Enter(this);
             try
             {
-                var count = sinks.Count;
+                var count = sinks?.Count ?? 0;
                 var i = 0;
                 if (i < count)
                     do
@@ -859,7 +859,7 @@ internal sealed partial class EventSink
                 Monitor.Enter(this);
                 try
                 {
-                    var count = sinks.Count;
+                    var count = sinks?.Count ?? 0;
                     var i = 0;
                     if (i < count)
                         do
@@ -926,7 +926,7 @@ internal sealed partial class EventSink
                 Monitor.Enter(this);
                 try
                 {
-                    var count = sinks.Count;
+                    var count = sinks?.Count ?? 0;
                     var i = 0;
                     if (i < count)
                         do
