@@ -106,7 +106,7 @@ namespace ExcelEventSinks {
                 try {
                     // The count is read once before the loop. After RemoveAt the loop breaks at
                     // once, so the stale count and index are never used again.
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     // With an empty list the loop body never runs, and the call does nothing.
                     if (0 < count) {
@@ -182,7 +182,7 @@ namespace ExcelEventSinks {
             else {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -242,7 +242,7 @@ namespace ExcelEventSinks {
             else {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -296,7 +296,7 @@ namespace ExcelEventSinks {
             if (Resources2.StringTable.GetFlag(32144)) {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -354,7 +354,7 @@ namespace ExcelEventSinks {
             else {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -407,7 +407,7 @@ namespace ExcelEventSinks {
             if (Resources2.StringTable.GetFlag(32152)) {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -461,7 +461,7 @@ namespace ExcelEventSinks {
             if (Resources2.StringTable.GetFlag(32156)) {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -517,7 +517,7 @@ namespace ExcelEventSinks {
             else {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -570,7 +570,7 @@ namespace ExcelEventSinks {
             if (Resources2.StringTable.GetFlag(32164)) {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -622,7 +622,7 @@ namespace ExcelEventSinks {
             if (Resources2.StringTable.GetFlag(32168)) {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -674,7 +674,7 @@ namespace ExcelEventSinks {
             if (Resources2.StringTable.GetFlag(32172)) {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -730,7 +730,7 @@ namespace ExcelEventSinks {
             else {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -782,7 +782,7 @@ namespace ExcelEventSinks {
             if (Resources2.StringTable.GetFlag(32180)) {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -837,7 +837,7 @@ namespace ExcelEventSinks {
             else {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -889,7 +889,7 @@ namespace ExcelEventSinks {
             if (Resources2.StringTable.GetFlag(32188)) {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -944,7 +944,7 @@ namespace ExcelEventSinks {
             else {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -996,7 +996,7 @@ namespace ExcelEventSinks {
             if (Resources2.StringTable.GetFlag(32196)) {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -1049,7 +1049,7 @@ namespace ExcelEventSinks {
             if (Resources2.StringTable.GetFlag(32200)) {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -1101,7 +1101,7 @@ namespace ExcelEventSinks {
             if (Resources2.StringTable.GetFlag(32204)) {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -1156,7 +1156,7 @@ namespace ExcelEventSinks {
             else {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -1211,7 +1211,7 @@ namespace ExcelEventSinks {
             else {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -1263,7 +1263,7 @@ namespace ExcelEventSinks {
             if (Resources2.StringTable.GetFlag(32216)) {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -1319,7 +1319,7 @@ namespace ExcelEventSinks {
             else {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -1374,7 +1374,7 @@ namespace ExcelEventSinks {
             else {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -1426,7 +1426,7 @@ namespace ExcelEventSinks {
             if (Resources2.StringTable.GetFlag(32228)) {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -1481,7 +1481,7 @@ namespace ExcelEventSinks {
             else {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -1536,7 +1536,7 @@ namespace ExcelEventSinks {
             else {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -1591,7 +1591,7 @@ namespace ExcelEventSinks {
             else {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -1646,7 +1646,7 @@ namespace ExcelEventSinks {
             else {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -1701,7 +1701,7 @@ namespace ExcelEventSinks {
             else {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
@@ -1753,7 +1753,7 @@ namespace ExcelEventSinks {
             if (Resources2.StringTable.GetFlag(32252)) {
                 System.Threading.Monitor.Enter(this);
                 try {
-                    int count = entries.Count;
+                    int count = entries == null ? 0 : entries.Count;
                     int index = 0;
                     if (0 < count) {
                         do {
