@@ -520,12 +520,12 @@ namespace FormsUi
             100002,
             23,
             76,
-            246});
+            0});
                 numericUpDown2.Minimum = new decimal(new int[] {
             175,
             1,
             131,
-            50});
+            0});
                 numericUpDown2.Name = StringTable.Get(22060);
                 numericUpDown2.Size = new System.Drawing.Size(107, 161);
                 numericUpDown2.TabIndex = 173;
@@ -533,7 +533,7 @@ namespace FormsUi
             249,
             250,
             186,
-            179});
+            0});
                 // 
                 // label4
                 // 
@@ -1010,6 +1010,7 @@ namespace FormsUi
                 // 
                 // dropHintLabel
                 // 
+                dropHintLabel.AllowDrop = true;
                 dropHintLabel.AutoSize = true;
                 // A white background lets the hint label cover the list area it is drawn over.
                 dropHintLabel.BackColor = System.Drawing.Color.White;
