@@ -521,12 +521,12 @@ namespace FormsUi
             100003,
             192,
             136,
-            23});
+            0});
                 this.numValue.Minimum = new decimal(new int[] {
             172,
             86,
             45,
-            191});
+            0});
                 this.numValue.Name = Resources2.StringTable.GetString(22060);
                 this.numValue.Size = new System.Drawing.Size(68, 179);
                 this.numValue.TabIndex = 248;
@@ -534,7 +534,7 @@ namespace FormsUi
             76,
             209,
             24,
-            144});
+            0});
                 // 
                 // lblPort
                 // 
