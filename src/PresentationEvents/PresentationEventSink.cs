@@ -93,7 +93,7 @@ namespace PresentationEvents
         /// Unsubscribes eh from SlideShowOnPrevious. Only the first matching record is removed and
         /// unadvised. A handler that matches nothing leaves the list and the connection point
         /// unchanged. connectionList is non-null only between the first add and the removal of the
-        /// last record, so this expects a prior add.
+        /// last record; while it is null this does nothing.
         /// </summary>
         public void remove_SlideShowOnPrevious( SlideShowOnPreviousHandler eh )
         {
@@ -101,7 +101,7 @@ namespace PresentationEvents
             {
                 // Count of records of all event kinds, taken before removal. The check below uses
                 // it to decide whether this was the last record.
-                int size = this.connectionList.Count;
+                int size = this.connectionList == null ? 0 : this.connectionList.Count;
                 
                 // Scans in insertion order, so with duplicates the oldest matching record goes
                 // first.
@@ -176,7 +176,7 @@ namespace PresentationEvents
         {
             lock( this )
             {
-                int size = this.connectionList.Count;
+                int size = this.connectionList == null ? 0 : this.connectionList.Count;
                 
                 for( int i=0; i<size; ++i )
                 {
@@ -233,7 +233,7 @@ namespace PresentationEvents
         {
             lock( this )
             {
-                int size = this.connectionList.Count;
+                int size = this.connectionList == null ? 0 : this.connectionList.Count;
                 
                 for( int i=0; i<size; ++i )
                 {
@@ -290,7 +290,7 @@ namespace PresentationEvents
         {
             lock( this )
             {
-                int size = this.connectionList.Count;
+                int size = this.connectionList == null ? 0 : this.connectionList.Count;
                 
                 for( int i=0; i<size; ++i )
                 {
@@ -347,7 +347,7 @@ namespace PresentationEvents
         {
             lock( this )
             {
-                int size = this.connectionList.Count;
+                int size = this.connectionList == null ? 0 : this.connectionList.Count;
                 
                 for( int i=0; i<size; ++i )
                 {
@@ -404,7 +404,7 @@ namespace PresentationEvents
         {
             lock( this )
             {
-                int size = this.connectionList.Count;
+                int size = this.connectionList == null ? 0 : this.connectionList.Count;
                 
                 for( int i=0; i<size; ++i )
                 {
@@ -463,7 +463,7 @@ namespace PresentationEvents
         {
             lock( this )
             {
-                int size = this.connectionList.Count;
+                int size = this.connectionList == null ? 0 : this.connectionList.Count;
                 
                 for( int i=0; i<size; ++i )
                 {
@@ -520,7 +520,7 @@ namespace PresentationEvents
         {
             lock( this )
             {
-                int size = this.connectionList.Count;
+                int size = this.connectionList == null ? 0 : this.connectionList.Count;
                 
                 for( int i=0; i<size; ++i )
                 {
@@ -577,7 +577,7 @@ namespace PresentationEvents
         {
             lock( this )
             {
-                int size = this.connectionList.Count;
+                int size = this.connectionList == null ? 0 : this.connectionList.Count;
                 
                 for( int i=0; i<size; ++i )
                 {
@@ -634,7 +634,7 @@ namespace PresentationEvents
         {
             lock( this )
             {
-                int size = this.connectionList.Count;
+                int size = this.connectionList == null ? 0 : this.connectionList.Count;
                 
                 for( int i=0; i<size; ++i )
                 {
@@ -692,7 +692,7 @@ namespace PresentationEvents
         {
             lock( this )
             {
-                int size = this.connectionList.Count;
+                int size = this.connectionList == null ? 0 : this.connectionList.Count;
                 
                 for( int i=0; i<size; ++i )
                 {
@@ -749,7 +749,7 @@ namespace PresentationEvents
         {
             lock( this )
             {
-                int size = this.connectionList.Count;
+                int size = this.connectionList == null ? 0 : this.connectionList.Count;
                 
                 for( int i=0; i<size; ++i )
                 {
@@ -806,7 +806,7 @@ namespace PresentationEvents
         {
             lock( this )
             {
-                int size = this.connectionList.Count;
+                int size = this.connectionList == null ? 0 : this.connectionList.Count;
                 
                 for( int i=0; i<size; ++i )
                 {
@@ -863,7 +863,7 @@ namespace PresentationEvents
         {
             lock( this )
             {
-                int size = this.connectionList.Count;
+                int size = this.connectionList == null ? 0 : this.connectionList.Count;
                 
                 for( int i=0; i<size; ++i )
                 {
@@ -920,7 +920,7 @@ namespace PresentationEvents
         {
             lock( this )
             {
-                int size = this.connectionList.Count;
+                int size = this.connectionList == null ? 0 : this.connectionList.Count;
                 
                 for( int i=0; i<size; ++i )
                 {
@@ -977,7 +977,7 @@ namespace PresentationEvents
         {
             lock( this )
             {
-                int size = this.connectionList.Count;
+                int size = this.connectionList == null ? 0 : this.connectionList.Count;
                 
                 for( int i=0; i<size; ++i )
                 {
@@ -1034,7 +1034,7 @@ namespace PresentationEvents
         {
             lock( this )
             {
-                int size = this.connectionList.Count;
+                int size = this.connectionList == null ? 0 : this.connectionList.Count;
                 
                 for( int i=0; i<size; ++i )
                 {
@@ -1091,7 +1091,7 @@ namespace PresentationEvents
         {
             lock( this )
             {
-                int size = this.connectionList.Count;
+                int size = this.connectionList == null ? 0 : this.connectionList.Count;
                 
                 for( int i=0; i<size; ++i )
                 {
@@ -1148,7 +1148,7 @@ namespace PresentationEvents
         {
             lock( this )
             {
-                int size = this.connectionList.Count;
+                int size = this.connectionList == null ? 0 : this.connectionList.Count;
                 
                 for( int i=0; i<size; ++i )
                 {
@@ -1205,7 +1205,7 @@ namespace PresentationEvents
         {
             lock( this )
             {
-                int size = this.connectionList.Count;
+                int size = this.connectionList == null ? 0 : this.connectionList.Count;
                 
                 for( int i=0; i<size; ++i )
                 {
@@ -1262,7 +1262,7 @@ namespace PresentationEvents
         {
             lock( this )
             {
-                int size = this.connectionList.Count;
+                int size = this.connectionList == null ? 0 : this.connectionList.Count;
                 
                 for( int i=0; i<size; ++i )
                 {
@@ -1321,7 +1321,7 @@ namespace PresentationEvents
         {
             lock( this )
             {
-                int size = this.connectionList.Count;
+                int size = this.connectionList == null ? 0 : this.connectionList.Count;
                 
                 for( int i=0; i<size; ++i )
                 {
@@ -1379,7 +1379,7 @@ namespace PresentationEvents
         {
             lock( this )
             {
-                int size = this.connectionList.Count;
+                int size = this.connectionList == null ? 0 : this.connectionList.Count;
                 
                 for( int i=0; i<size; ++i )
                 {
@@ -1438,7 +1438,7 @@ namespace PresentationEvents
         {
             lock( this )
             {
-                int size = this.connectionList.Count;
+                int size = this.connectionList == null ? 0 : this.connectionList.Count;
                 
                 for( int i=0; i<size; ++i )
                 {
