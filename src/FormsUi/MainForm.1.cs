@@ -567,12 +567,12 @@ namespace FormsUi
                     100004,
                     128,
                     128,
-                    22});
+                    0});
                 this.page1UpDown2.Minimum = new decimal(new int[] {
                     34,
                     51,
                     248,
-                    8});
+                    0});
                 this.page1UpDown2.Name = Resources2.StringTable.
                                         Get(22060);
                 this.page1UpDown2.Size = new System.Drawing.Size(217, 75);
@@ -583,7 +583,7 @@ namespace FormsUi
                     60,
                     214,
                     100,
-                    242});
+                    0});
                 this.page1Label4.AutoSize = true;
                 this.page1Label4.FlatStyle
                     = System.Windows.Forms.FlatStyle.Flat;
@@ -1096,6 +1096,7 @@ namespace FormsUi
                 this.fourthMenuItem3.Text = this.FourthMenuItem3Text();
                 this.fourthMenuItem3.Click += new System.EventHandler(
                     this.FourthMenuItem3_Click);
+                this.dropHintLabel.AllowDrop = true;
                 this.dropHintLabel.AutoSize    = true;
                 this.dropHintLabel.BackColor   = System.Drawing.Color.White;
                 // The last argument is the GDI character set passed straight to the font. The size
