@@ -477,12 +477,12 @@ namespace FormsUi
             100004,
             16,
             175,
-            39});
+            0});
             this.yPositionUpDown.Minimum = new decimal(new int[] {
             40,
             132,
             239,
-            181});
+            0});
             this.yPositionUpDown.Name = ("yPositionUpDown");
             this.yPositionUpDown.Size = new System.Drawing.Size(54, 208);
             this.yPositionUpDown.TabIndex = 147;
@@ -490,7 +490,7 @@ namespace FormsUi
             154,
             53,
             195,
-            58});
+            0});
             // 
             // yLabel
             // 
@@ -958,6 +958,7 @@ namespace FormsUi
             // 
             // dropLabel
             // 
+            this.dropLabel.AllowDrop = true;
             this.dropLabel.AutoSize = true;
             this.dropLabel.BackColor = System.Drawing.Color.White;
             this.dropLabel.Font = new System.Drawing.Font(("Constantia"), 12F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(56)));
