@@ -571,12 +571,12 @@ namespace FormsUi
             100004,
             29,
             34,
-            138});
+            0});
                 numericUpDownPosReceipt.Minimum = new decimal(new int[] {
             235,
             216,
             184,
-            157});
+            0});
                 numericUpDownPosReceipt.Name = StringTable.GetString(22060);
                 numericUpDownPosReceipt.Size = new System.Drawing.Size(8, 169);
                 numericUpDownPosReceipt.TabIndex = 220;
@@ -586,7 +586,7 @@ namespace FormsUi
             17,
             87,
             157,
-            236});
+            0});
                 //
                 // labelNoReceiptFile
                 //
@@ -1085,6 +1085,7 @@ namespace FormsUi
                 //
                 // labelDropArea
                 //
+                labelDropArea.AllowDrop = true;
                 labelDropArea.AutoSize = true;
                 // The label keeps its own font, so it does not take the form font assigned later.
                 labelDropArea.BackColor = System.Drawing.Color.White;
