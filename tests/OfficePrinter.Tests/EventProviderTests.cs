@@ -2,8 +2,8 @@ using System.Collections.Generic;
 using Xunit;
 
 // Each provider over the Office stand-in: two handlers added on one event are both called with the
-// arguments the host raises; a removed one is no longer called, and once both are removed the host
-// holds no sink.
+// arguments the host raises; a removed one is no longer called, once both are removed the host
+// holds no sink, and removing one again then does nothing.
 public class EventProviderTests
 {
     [Fact]
@@ -19,6 +19,7 @@ public class EventProviderTests
         provider.remove_SheetActivate(a);
         host.Raise(typeof(ExcelEventSinks.AppEvents), "SheetActivate", "Sheet2");
         Assert.Equal(new[] { "aSheet1", "bSheet1", "bSheet2" }, calls);
+        provider.remove_SheetActivate(b);
         provider.remove_SheetActivate(b);
         Assert.Equal(0, host.SinkCount(typeof(ExcelEventSinks.AppEvents)));
     }
@@ -40,6 +41,7 @@ public class EventProviderTests
         Assert.Equal(new[] { "a15", "b15", "b69" }, calls);
         Assert.True((bool)args[3]);
         provider.MailMergeBeforeMerge -= b;
+        provider.MailMergeBeforeMerge -= b;
         Assert.Equal(0, host.SinkCount(typeof(ConnectionEntries.IDocumentEvents)));
     }
 
@@ -57,6 +59,7 @@ public class EventProviderTests
         host.Raise(typeof(PresentationEvents.EApplication), "PresentationSync", null, (DocumentSyncState)4);
         Assert.Equal(new[] { "a3", "b3", "b4" }, calls);
         provider.remove_PresentationSync(b);
+        provider.remove_PresentationSync(b);
         Assert.Equal(0, host.SinkCount(typeof(PresentationEvents.EApplication)));
     }
 
@@ -73,6 +76,7 @@ public class EventProviderTests
         provider.SeriesChange -= a;
         host.Raise(typeof(ChartEvents.ChartEventsBase), "SeriesChange", 3, 1);
         Assert.Equal(new[] { "a27", "b27", "b31" }, calls);
+        provider.SeriesChange -= b;
         provider.SeriesChange -= b;
         Assert.Equal(0, host.SinkCount(typeof(ChartEvents.ChartEventsBase)));
     }
