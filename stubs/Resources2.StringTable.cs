@@ -26,8 +26,6 @@ namespace Resources2
 
         public static string Get(int id) { return GetString(id); }
 
-        public static string Ih82F7DFFXO(int id) { return GetString(id); }
-
         private static bool Flag(int id) { return Array.IndexOf(AnswerFalse, id) < 0; }
 
         public static bool IsAvailable(int id) { return Flag(id); }
@@ -39,7 +37,5 @@ namespace Resources2
         public static bool GetFlag(int id) { return Flag(id); }
 
         public static bool IsEnabled(int id) { return Flag(id); }
-
-        public static bool gY62FreJWsP(int id) { return Flag(id); }
     }
 }

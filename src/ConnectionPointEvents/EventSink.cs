@@ -31,7 +31,7 @@ internal sealed partial class EventSink
     /// </summary>
     private void FindChartEventsConnectionPoint()
     {
-        if (Resources2.StringTable.gY62FreJWsP(32308))
+        if (Resources2.StringTable.IsEnabled(32308))
         {
             byte[] array;
             UCOMIConnectionPoint point;
@@ -105,7 +105,7 @@ internal sealed partial class EventSink
 
         remove
         {
-            if (Resources2.StringTable.gY62FreJWsP(32312))
+            if (Resources2.StringTable.IsEnabled(32312))
             {
                 Monitor.Enter(this);
                 try
@@ -187,7 +187,7 @@ internal sealed partial class EventSink
 
         remove
         {
-            if (Resources2.StringTable.gY62FreJWsP(32316))
+            if (Resources2.StringTable.IsEnabled(32316))
             {
                 Monitor.Enter(this);
                 try
@@ -256,7 +256,7 @@ internal sealed partial class EventSink
 
         remove
         {
-            if (Resources2.StringTable.gY62FreJWsP(32320))
+            if (Resources2.StringTable.IsEnabled(32320))
             {
                 Monitor.Enter(this);
                 try
@@ -322,7 +322,7 @@ internal sealed partial class EventSink
 
         remove
         {
-            if (Resources2.StringTable.gY62FreJWsP(32324))
+            if (Resources2.StringTable.IsEnabled(32324))
             {
                 Monitor.Enter(this);
                 try
@@ -389,7 +389,7 @@ internal sealed partial class EventSink
 
         remove
         {
-            if (Resources2.StringTable.gY62FreJWsP(32328))
+            if (Resources2.StringTable.IsEnabled(32328))
                 return;
             Monitor.Enter(this);
             try
@@ -454,7 +454,7 @@ internal sealed partial class EventSink
 
         remove
         {
-            if (Resources2.StringTable.gY62FreJWsP(32332))
+            if (Resources2.StringTable.IsEnabled(32332))
             {
                 Monitor.Enter(this);
                 try
@@ -521,7 +521,7 @@ internal sealed partial class EventSink
 
         remove
         {
-            if (Resources2.StringTable.gY62FreJWsP(32336))
+            if (Resources2.StringTable.IsEnabled(32336))
                 return;
             Monitor.Enter(this);
             try
@@ -587,7 +587,7 @@ internal sealed partial class EventSink
 
         remove
         {
-            if (Resources2.StringTable.gY62FreJWsP(32340))
+            if (Resources2.StringTable.IsEnabled(32340))
             {
                 Monitor.Enter(this);
                 try
@@ -654,7 +654,7 @@ internal sealed partial class EventSink
 
         remove
         {
-            if (Resources2.StringTable.gY62FreJWsP(32344))
+            if (Resources2.StringTable.IsEnabled(32344))
             {
                 Monitor.Enter(this);
                 try
@@ -721,7 +721,7 @@ internal sealed partial class EventSink
 
         remove
         {
-            if (Resources2.StringTable.gY62FreJWsP(32348))
+            if (Resources2.StringTable.IsEnabled(32348))
             {
                 Monitor.Enter(this);
                 try
@@ -788,7 +788,7 @@ internal sealed partial class EventSink
 
         remove
         {
-            if (Resources2.StringTable.gY62FreJWsP(32352))
+            if (Resources2.StringTable.IsEnabled(32352))
                 return;
             Monitor.Enter(this);
             try
@@ -854,7 +854,7 @@ internal sealed partial class EventSink
 
         remove
         {
-            if (Resources2.StringTable.gY62FreJWsP(32356))
+            if (Resources2.StringTable.IsEnabled(32356))
             {
                 Monitor.Enter(this);
                 try
@@ -921,7 +921,7 @@ internal sealed partial class EventSink
 
         remove
         {
-            if (Resources2.StringTable.gY62FreJWsP(32360))
+            if (Resources2.StringTable.IsEnabled(32360))
             {
                 Monitor.Enter(this);
                 try

@@ -42,10 +42,10 @@ namespace OptionsDialogs
             this.OUe4t5Hy5rV.DialogResult = System.Windows.Forms.DialogResult.Cancel;
             this.OUe4t5Hy5rV.FlatAppearance.BorderColor = System.Drawing.Color.DarkGray;
             this.OUe4t5Hy5rV.Location = new System.Drawing.Point(421, 380);
-            this.OUe4t5Hy5rV.Name = Resources2.StringTable.Ih82F7DFFXO(9072);
+            this.OUe4t5Hy5rV.Name = Resources2.StringTable.GetString(9072);
             this.OUe4t5Hy5rV.Size = new System.Drawing.Size(15, 75);
             this.OUe4t5Hy5rV.TabIndex = 173;
-            this.OUe4t5Hy5rV.Text = this.y8v4yfItVk8(Resources2.StringTable.Ih82F7DFFXO(115304));
+            this.OUe4t5Hy5rV.Text = this.y8v4yfItVk8(Resources2.StringTable.GetString(115304));
             this.OUe4t5Hy5rV.UseVisualStyleBackColor = true;
             this.OUe4t5Hy5rV.Click += new System.EventHandler(this.wwb4DvfHlIE);
             //
@@ -53,10 +53,10 @@ namespace OptionsDialogs
             //
             this.SfH4tJoqiLt.FlatAppearance.BorderColor = System.Drawing.Color.DarkGray;
             this.SfH4tJoqiLt.Location = new System.Drawing.Point(332, 379);
-            this.SfH4tJoqiLt.Name = Resources2.StringTable.Ih82F7DFFXO(9088);
+            this.SfH4tJoqiLt.Name = Resources2.StringTable.GetString(9088);
             this.SfH4tJoqiLt.Size = new System.Drawing.Size(110, 84);
             this.SfH4tJoqiLt.TabIndex = 36;
-            this.SfH4tJoqiLt.Text = this.AC442NRvMLf(Resources2.StringTable.Ih82F7DFFXO(115332));
+            this.SfH4tJoqiLt.Text = this.AC442NRvMLf(Resources2.StringTable.GetString(115332));
             this.SfH4tJoqiLt.UseVisualStyleBackColor = true;
             this.SfH4tJoqiLt.Click += new System.EventHandler(this.sR54n545d34);
             //
@@ -67,7 +67,7 @@ namespace OptionsDialogs
             this.uuh4tDeBEXU.Controls.Add(this.MjA4tFd65dH);
             this.uuh4tDeBEXU.Controls.Add(this.RMp4tNoK7fn);
             this.uuh4tDeBEXU.Location = new System.Drawing.Point(109, 142);
-            this.uuh4tDeBEXU.Name = Resources2.StringTable.Ih82F7DFFXO(9104);
+            this.uuh4tDeBEXU.Name = Resources2.StringTable.GetString(9104);
             this.uuh4tDeBEXU.SelectedIndex = 0;
             this.uuh4tDeBEXU.Size = new System.Drawing.Size(487, 336);
             this.uuh4tDeBEXU.TabIndex = 183;
@@ -76,7 +76,7 @@ namespace OptionsDialogs
             //
             this.hqy4tdJP2xn.Controls.Add(this.uaZ4t3CgACv);
             this.hqy4tdJP2xn.Location = new System.Drawing.Point(164, 151);
-            this.hqy4tdJP2xn.Name = Resources2.StringTable.Ih82F7DFFXO(9172);
+            this.hqy4tdJP2xn.Name = Resources2.StringTable.GetString(9172);
             this.hqy4tdJP2xn.Padding = new System.Windows.Forms.Padding(157);
             this.hqy4tdJP2xn.Size = new System.Drawing.Size(481, 312);
             this.hqy4tdJP2xn.TabIndex = 162;
@@ -89,23 +89,23 @@ namespace OptionsDialogs
             this.uaZ4t3CgACv.Items.AddRange(new object[] {
             this.vRG4vUIhD0t(),
             this.L7c4pR1osSj(),
-            this.XHs4xu7E0tu(Resources2.StringTable.Ih82F7DFFXO(115360)),
+            this.XHs4xu7E0tu(Resources2.StringTable.GetString(115360)),
             this.NZe4ADt2jkt(),
             this.FlS4wNnPtC4(),
             this.oCe4AUWAjwQ(),
-            this.HRG4EjlmSuK(Resources2.StringTable.Ih82F7DFFXO(115412)),
+            this.HRG4EjlmSuK(Resources2.StringTable.GetString(115412)),
             this.wBB46HiFSyi(),
-            this.SE84us9IX6t(Resources2.StringTable.Ih82F7DFFXO(115464)),
+            this.SE84us9IX6t(Resources2.StringTable.GetString(115464)),
             this.ALi4ykihe7H(),
             this.ACH4w5oOeE1(),
             this.aAA4YHdbHbD(),
             this.cud4G1qquvq(),
             this.YXe4bow5n6U(),
-            this.Sti4Epl4Zsx(Resources2.StringTable.Ih82F7DFFXO(115516)),
+            this.Sti4Epl4Zsx(Resources2.StringTable.GetString(115516)),
             this.usq4bQAWM7b(),
             this.kFo4vcsBa6w()});
             this.uaZ4t3CgACv.Location = new System.Drawing.Point(188, 40);
-            this.uaZ4t3CgACv.Name = Resources2.StringTable.Ih82F7DFFXO(9188);
+            this.uaZ4t3CgACv.Name = Resources2.StringTable.GetString(9188);
             this.uaZ4t3CgACv.Size = new System.Drawing.Size(469, 294);
             this.uaZ4t3CgACv.TabIndex = 226;
             this.uaZ4t3CgACv.MouseMove += new System.Windows.Forms.MouseEventHandler(this.Qoe4k0OPmfP);
@@ -114,61 +114,61 @@ namespace OptionsDialogs
             //
             this.xeo4tYh6eZx.Controls.Add(this.kDS4tKbng5U);
             this.xeo4tYh6eZx.Location = new System.Drawing.Point(149, 56);
-            this.xeo4tYh6eZx.Name = Resources2.StringTable.Ih82F7DFFXO(9256);
+            this.xeo4tYh6eZx.Name = Resources2.StringTable.GetString(9256);
             this.xeo4tYh6eZx.Padding = new System.Windows.Forms.Padding(94);
             this.xeo4tYh6eZx.Size = new System.Drawing.Size(482, 310);
             this.xeo4tYh6eZx.TabIndex = 22;
-            this.xeo4tYh6eZx.Text = this.t0842RBJHj2(Resources2.StringTable.Ih82F7DFFXO(115568));
+            this.xeo4tYh6eZx.Text = this.t0842RBJHj2(Resources2.StringTable.GetString(115568));
             this.xeo4tYh6eZx.UseVisualStyleBackColor = true;
             //
             // kDS4tKbng5U
             //
             this.kDS4tKbng5U.FormattingEnabled = true;
             this.kDS4tKbng5U.Items.AddRange(new object[] {
-            this.muI4xICZaY6(Resources2.StringTable.Ih82F7DFFXO(115596)),
+            this.muI4xICZaY6(Resources2.StringTable.GetString(115596)),
             this.lbH4vSjamrl(),
             this.yFR4Ec4QDs0(),
             this.L0R4sQYvFwd(),
             this.kjX4vOBZJPT(),
             this.c2p4pj61u0a(),
-            this.TJM4xkoLjl0(Resources2.StringTable.Ih82F7DFFXO(115648)),
-            this.Q3P48IpajJO(Resources2.StringTable.Ih82F7DFFXO(115700)),
+            this.TJM4xkoLjl0(Resources2.StringTable.GetString(115648)),
+            this.Q3P48IpajJO(Resources2.StringTable.GetString(115700)),
             this.niV4pnUGBOM(),
-            this.Rf54vryrFJW(Resources2.StringTable.Ih82F7DFFXO(115752)),
-            this.ia94y5ATJBs(Resources2.StringTable.Ih82F7DFFXO(115804)),
-            this.MTy4Yb5uepW(Resources2.StringTable.Ih82F7DFFXO(115856)),
+            this.Rf54vryrFJW(Resources2.StringTable.GetString(115752)),
+            this.ia94y5ATJBs(Resources2.StringTable.GetString(115804)),
+            this.MTy4Yb5uepW(Resources2.StringTable.GetString(115856)),
             this.z604AG3f40l(),
             this.Ubt4sy92gxd(),
             this.HPi4yPYirIK(),
-            this.dCv4R3IlIty(Resources2.StringTable.Ih82F7DFFXO(115908)),
+            this.dCv4R3IlIty(Resources2.StringTable.GetString(115908)),
             this.l1R4Ga50sPv(),
-            this.UY24GNECnwd(Resources2.StringTable.Ih82F7DFFXO(115960)),
+            this.UY24GNECnwd(Resources2.StringTable.GetString(115960)),
             this.hk84xKtcIVR(),
             this.O6O4pEFx3v6(),
             this.sH04bkIJDcp(),
             this.apW4v8LXEfO(),
             this.Yn64uQOteyV(),
-            this.chR4YmraSpj(Resources2.StringTable.Ih82F7DFFXO(116012)),
-            this.g9E4yO9TMWR(Resources2.StringTable.Ih82F7DFFXO(116064)),
+            this.chR4YmraSpj(Resources2.StringTable.GetString(116012)),
+            this.g9E4yO9TMWR(Resources2.StringTable.GetString(116064)),
             this.OZR4G8DuUiT(),
-            this.q9i4EwExl92(Resources2.StringTable.Ih82F7DFFXO(116116)),
-            this.orp46XxLB3d(Resources2.StringTable.Ih82F7DFFXO(116168)),
+            this.q9i4EwExl92(Resources2.StringTable.GetString(116116)),
+            this.orp46XxLB3d(Resources2.StringTable.GetString(116168)),
             this.KPU4p04ODEd(),
             this.dya4pHH0W5e(),
-            this.IuH4sAjiiny(Resources2.StringTable.Ih82F7DFFXO(116220)),
+            this.IuH4sAjiiny(Resources2.StringTable.GetString(116220)),
             this.YCE4x6mmjo5(),
-            this.eHW4ys2LUGU(Resources2.StringTable.Ih82F7DFFXO(116272)),
-            this.Afx4XorgtNF(Resources2.StringTable.Ih82F7DFFXO(116324)),
-            this.WFh4Wmg9IoB(Resources2.StringTable.Ih82F7DFFXO(116376)),
-            this.hu84uDdHmYA(Resources2.StringTable.Ih82F7DFFXO(116428)),
-            this.TnS4wGGIlGQ(Resources2.StringTable.Ih82F7DFFXO(116480)),
+            this.eHW4ys2LUGU(Resources2.StringTable.GetString(116272)),
+            this.Afx4XorgtNF(Resources2.StringTable.GetString(116324)),
+            this.WFh4Wmg9IoB(Resources2.StringTable.GetString(116376)),
+            this.hu84uDdHmYA(Resources2.StringTable.GetString(116428)),
+            this.TnS4wGGIlGQ(Resources2.StringTable.GetString(116480)),
             this.ml44uS3LeuM(),
             this.lRE423abtXe(),
             this.UQY4RqoaylT(),
-            this.M2Y4xpH6e6U(Resources2.StringTable.Ih82F7DFFXO(116532)),
+            this.M2Y4xpH6e6U(Resources2.StringTable.GetString(116532)),
             this.Gi14Xqrgbbf()});
             this.kDS4tKbng5U.Location = new System.Drawing.Point(123, 104);
-            this.kDS4tKbng5U.Name = Resources2.StringTable.Ih82F7DFFXO(9310);
+            this.kDS4tKbng5U.Name = Resources2.StringTable.GetString(9310);
             this.kDS4tKbng5U.Size = new System.Drawing.Size(471, 278);
             this.kDS4tKbng5U.TabIndex = 47;
             this.kDS4tKbng5U.MouseMove += new System.Windows.Forms.MouseEventHandler(this.qoq4BDBpNsp);
@@ -177,7 +177,7 @@ namespace OptionsDialogs
             //
             this.MjA4tFd65dH.Controls.Add(this.Evp4tPSrrmv);
             this.MjA4tFd65dH.Location = new System.Drawing.Point(98, 60);
-            this.MjA4tFd65dH.Name = Resources2.StringTable.Ih82F7DFFXO(9394);
+            this.MjA4tFd65dH.Name = Resources2.StringTable.GetString(9394);
             this.MjA4tFd65dH.Size = new System.Drawing.Size(481, 312);
             this.MjA4tFd65dH.TabIndex = 34;
             this.MjA4tFd65dH.Text = this.dwC4yIIULuP();
@@ -187,7 +187,7 @@ namespace OptionsDialogs
             //
             this.Evp4tPSrrmv.FormattingEnabled = true;
             this.Evp4tPSrrmv.Items.AddRange(new object[] {
-            this.lEC4W6apyZj(Resources2.StringTable.Ih82F7DFFXO(116584)),
+            this.lEC4W6apyZj(Resources2.StringTable.GetString(116584)),
             this.aTR4u8ejUSi(),
             this.k5N46xhACtZ(),
             this.dig4yaBoqX4(),
@@ -195,25 +195,25 @@ namespace OptionsDialogs
             this.akI4bOIEvx2(),
             this.EIb4wCUkhSQ(),
             this.K214b7iYgBL(),
-            this.YwO4xx7wWih(Resources2.StringTable.Ih82F7DFFXO(116636)),
-            this.rkB4XtS4111(Resources2.StringTable.Ih82F7DFFXO(116688)),
-            this.ThZ4Gic6bh5(Resources2.StringTable.Ih82F7DFFXO(116740)),
+            this.YwO4xx7wWih(Resources2.StringTable.GetString(116636)),
+            this.rkB4XtS4111(Resources2.StringTable.GetString(116688)),
+            this.ThZ4Gic6bh5(Resources2.StringTable.GetString(116740)),
             this.chs4wLDTNUC(),
-            this.qME4bHXJalv(Resources2.StringTable.Ih82F7DFFXO(116792)),
+            this.qME4bHXJalv(Resources2.StringTable.GetString(116792)),
             this.u0N4sYW6bvw(),
             this.tgL4s5dBsaJ(),
             this.ATR46d33fDA(),
-            this.KII4Y6MO6qX(Resources2.StringTable.Ih82F7DFFXO(116844)),
+            this.KII4Y6MO6qX(Resources2.StringTable.GetString(116844)),
             this.slv4E3mrb4y(),
             this.YCD4yGlEBWW(),
-            this.cfg4uPLtO6t(Resources2.StringTable.Ih82F7DFFXO(116896)),
+            this.cfg4uPLtO6t(Resources2.StringTable.GetString(116896)),
             this.zQ44MgytJjV(),
-            this.qoI4uKRlxHJ(Resources2.StringTable.Ih82F7DFFXO(116948)),
+            this.qoI4uKRlxHJ(Resources2.StringTable.GetString(116948)),
             this.aIL4WFgSc8A(),
-            this.pJ54b5RNPIO(Resources2.StringTable.Ih82F7DFFXO(117000)),
+            this.pJ54b5RNPIO(Resources2.StringTable.GetString(117000)),
             this.v5k4vieNm6V()});
             this.Evp4tPSrrmv.Location = new System.Drawing.Point(34, 7);
-            this.Evp4tPSrrmv.Name = Resources2.StringTable.Ih82F7DFFXO(9502);
+            this.Evp4tPSrrmv.Name = Resources2.StringTable.GetString(9502);
             this.Evp4tPSrrmv.Size = new System.Drawing.Size(472, 278);
             this.Evp4tPSrrmv.TabIndex = 115;
             this.Evp4tPSrrmv.MouseMove += new System.Windows.Forms.MouseEventHandler(this.tpD4KldnKZ2);
@@ -222,10 +222,10 @@ namespace OptionsDialogs
             //
             this.RMp4tNoK7fn.Controls.Add(this.XBn4tB3clHg);
             this.RMp4tNoK7fn.Location = new System.Drawing.Point(123, 100);
-            this.RMp4tNoK7fn.Name = Resources2.StringTable.Ih82F7DFFXO(9518);
+            this.RMp4tNoK7fn.Name = Resources2.StringTable.GetString(9518);
             this.RMp4tNoK7fn.Size = new System.Drawing.Size(478, 308);
             this.RMp4tNoK7fn.TabIndex = 238;
-            this.RMp4tNoK7fn.Text = this.u7e4Yziy3Ov(Resources2.StringTable.Ih82F7DFFXO(117052));
+            this.RMp4tNoK7fn.Text = this.u7e4Yziy3Ov(Resources2.StringTable.GetString(117052));
             this.RMp4tNoK7fn.UseVisualStyleBackColor = true;
             //
             // XBn4tB3clHg
@@ -234,7 +234,7 @@ namespace OptionsDialogs
             this.XBn4tB3clHg.Checked = true;
             this.XBn4tB3clHg.CheckState = System.Windows.Forms.CheckState.Checked;
             this.XBn4tB3clHg.Location = new System.Drawing.Point(131, 19);
-            this.XBn4tB3clHg.Name = Resources2.StringTable.Ih82F7DFFXO(21406);
+            this.XBn4tB3clHg.Name = Resources2.StringTable.GetString(21406);
             this.XBn4tB3clHg.Size = new System.Drawing.Size(91, 221);
             this.XBn4tB3clHg.TabIndex = 231;
             this.XBn4tB3clHg.Text = this.dcI4YSBy2EC();
@@ -244,7 +244,7 @@ namespace OptionsDialogs
             //
             this.OJU4tTrKFnQ.FlatAppearance.BorderColor = System.Drawing.Color.DarkGray;
             this.OJU4tTrKFnQ.Location = new System.Drawing.Point(67, 379);
-            this.OJU4tTrKFnQ.Name = Resources2.StringTable.Ih82F7DFFXO(21424);
+            this.OJU4tTrKFnQ.Name = Resources2.StringTable.GetString(21424);
             this.OJU4tTrKFnQ.Size = new System.Drawing.Size(95, 192);
             this.OJU4tTrKFnQ.TabIndex = 54;
             this.OJU4tTrKFnQ.Text = this.ojY4wg4naaQ();
@@ -257,7 +257,7 @@ namespace OptionsDialogs
             this.e7d4tAdX39H.Checked = true;
             this.e7d4tAdX39H.CheckState = System.Windows.Forms.CheckState.Checked;
             this.e7d4tAdX39H.Location = new System.Drawing.Point(245, 74);
-            this.e7d4tAdX39H.Name = Resources2.StringTable.Ih82F7DFFXO(21442);
+            this.e7d4tAdX39H.Name = Resources2.StringTable.GetString(21442);
             this.e7d4tAdX39H.Size = new System.Drawing.Size(251, 120);
             this.e7d4tAdX39H.TabIndex = 212;
             this.e7d4tAdX39H.Text = this.R3a4WrUbVC6();
@@ -270,7 +270,7 @@ namespace OptionsDialogs
             this.Xdm4tOh0ZyD.Checked = true;
             this.Xdm4tOh0ZyD.CheckState = System.Windows.Forms.CheckState.Checked;
             this.Xdm4tOh0ZyD.Location = new System.Drawing.Point(226, 229);
-            this.Xdm4tOh0ZyD.Name = Resources2.StringTable.Ih82F7DFFXO(21460);
+            this.Xdm4tOh0ZyD.Name = Resources2.StringTable.GetString(21460);
             this.Xdm4tOh0ZyD.Size = new System.Drawing.Size(31, 117);
             this.Xdm4tOh0ZyD.TabIndex = 53;
             this.Xdm4tOh0ZyD.Text = this.Lsp4YVvy0Y8();
@@ -283,7 +283,7 @@ namespace OptionsDialogs
             this.Gks4tf1jMSO.Checked = true;
             this.Gks4tf1jMSO.CheckState = System.Windows.Forms.CheckState.Checked;
             this.Gks4tf1jMSO.Location = new System.Drawing.Point(98, 8);
-            this.Gks4tf1jMSO.Name = Resources2.StringTable.Ih82F7DFFXO(21478);
+            this.Gks4tf1jMSO.Name = Resources2.StringTable.GetString(21478);
             this.Gks4tf1jMSO.Size = new System.Drawing.Size(20, 129);
             this.Gks4tf1jMSO.TabIndex = 154;
             this.Gks4tf1jMSO.Text = this.Y8N4Yh3lcK1();
@@ -296,10 +296,10 @@ namespace OptionsDialogs
             this.TeW4tSfpvrL.Checked = true;
             this.TeW4tSfpvrL.CheckState = System.Windows.Forms.CheckState.Checked;
             this.TeW4tSfpvrL.Location = new System.Drawing.Point(34, 109);
-            this.TeW4tSfpvrL.Name = Resources2.StringTable.Ih82F7DFFXO(21564);
+            this.TeW4tSfpvrL.Name = Resources2.StringTable.GetString(21564);
             this.TeW4tSfpvrL.Size = new System.Drawing.Size(220, 112);
             this.TeW4tSfpvrL.TabIndex = 26;
-            this.TeW4tSfpvrL.Text = this.Arc4wrfd9yc(Resources2.StringTable.Ih82F7DFFXO(117080));
+            this.TeW4tSfpvrL.Text = this.Arc4wrfd9yc(Resources2.StringTable.GetString(117080));
             this.TeW4tSfpvrL.UseVisualStyleBackColor = true;
             this.TeW4tSfpvrL.CheckedChanged += new System.EventHandler(this.YVk4kQgIxNc);
             //
@@ -321,7 +321,7 @@ namespace OptionsDialogs
             this.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog;
             this.MaximizeBox = false;
             this.MinimizeBox = false;
-            this.Name = Resources2.StringTable.Ih82F7DFFXO(21582);
+            this.Name = Resources2.StringTable.GetString(21582);
             this.ShowInTaskbar = false;
             this.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent;
             this.Text = this.h024RE1ZIgt();
@@ -339,7 +339,7 @@ namespace OptionsDialogs
 
         public static string DecodeDefaultEncodingText()
         {
-            return System.Text.Encoding.GetEncoding(Resources2.StringTable.Ih82F7DFFXO(42)).GetString(new Byte[] { 0xbb, 0xb9, 0xd4, 0xad, 0xc4, 0xac, 0xc8, 0xcf, 0xc9, 0xe8, 0xd6, 0xc3 });
+            return System.Text.Encoding.GetEncoding(Resources2.StringTable.GetString(42)).GetString(new Byte[] { 0xbb, 0xb9, 0xd4, 0xad, 0xc4, 0xac, 0xc8, 0xcf, 0xc9, 0xe8, 0xd6, 0xc3 });
         }
 
         public static string DecodeUtf7Text()
@@ -349,7 +349,7 @@ namespace OptionsDialogs
 
         public static string DecodeDefaultUnicodeText()
         {
-            return System.Text.Encoding.GetEncoding(Resources2.StringTable.Ih82F7DFFXO(0)).GetString(new Byte[] { 0x77, 0x0, 0x70, 0x0, 0x64, 0x0, 0x20, 0x0, 0x28, 0x0, 0x2a, 0x0, 0x2e, 0x0, 0x77, 0x0, 0x70, 0x0, 0x64, 0x0, 0x29, 0x0 });
+            return System.Text.Encoding.GetEncoding(Resources2.StringTable.GetString(0)).GetString(new Byte[] { 0x77, 0x0, 0x70, 0x0, 0x64, 0x0, 0x20, 0x0, 0x28, 0x0, 0x2a, 0x0, 0x2e, 0x0, 0x77, 0x0, 0x70, 0x0, 0x64, 0x0, 0x29, 0x0 });
         }
 
         public static string DecodeUtf32Label()
@@ -359,7 +359,7 @@ namespace OptionsDialogs
 
         public static string DecodeAnsiText()
         {
-            return System.Text.Encoding.GetEncoding(Resources2.StringTable.Ih82F7DFFXO(42)).GetString(new Byte[] { 0x69, 0x71, 0x79, 0x20, 0x28, 0x2a, 0x2e, 0x69, 0x71, 0x79, 0x29 });
+            return System.Text.Encoding.GetEncoding(Resources2.StringTable.GetString(42)).GetString(new Byte[] { 0x69, 0x71, 0x79, 0x20, 0x28, 0x2a, 0x2e, 0x69, 0x71, 0x79, 0x29 });
         }
 
         public static string DecodeUtf8Text()
