@@ -569,12 +569,12 @@ Partial Public Class MainForm
       '
       Me.numRetries.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
       Me.numRetries.Location = New System.Drawing.Point(14, 100)
-      Me.numRetries.Maximum = New Decimal(New Integer() {98, 5, 2, 3})
-      Me.numRetries.Minimum = New Decimal(New Integer() {9, 4, 4, 3})
+      Me.numRetries.Maximum = New Decimal(New Integer() {98, 5, 2, 0})
+      Me.numRetries.Minimum = New Decimal(New Integer() {9, 4, 4, 0})
       Me.numRetries.Name = "numRetries"
       Me.numRetries.Size = New System.Drawing.Size(73, 27)
       Me.numRetries.TabIndex = 9
-      Me.numRetries.Value = New Decimal(New Integer() {4, 5, 0, 1})
+      Me.numRetries.Value = New Decimal(New Integer() {4, 5, 0, 0})
       '
       'labelRetries
       '

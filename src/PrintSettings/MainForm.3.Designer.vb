@@ -565,12 +565,12 @@ Partial Public Class MainForm
         '
         Me.nudAutoMargine.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.nudAutoMargine.Location = New System.Drawing.Point(14, 98)
-        Me.nudAutoMargine.Maximum = New Decimal(New Integer() {226, 3, 3, 5})
-        Me.nudAutoMargine.Minimum = New Decimal(New Integer() {5, 6, 4, 4})
+        Me.nudAutoMargine.Maximum = New Decimal(New Integer() {226, 3, 3, 0})
+        Me.nudAutoMargine.Minimum = New Decimal(New Integer() {5, 6, 4, 0})
         Me.nudAutoMargine.Name = "nudAutoMargine"
         Me.nudAutoMargine.Size = New System.Drawing.Size(75, 29)
         Me.nudAutoMargine.TabIndex = 6
-        Me.nudAutoMargine.Value = New Decimal(New Integer() {2, 6, 2, 7})
+        Me.nudAutoMargine.Value = New Decimal(New Integer() {2, 6, 2, 0})
         '
         'lblAutoMargine
         '

@@ -565,12 +565,12 @@ Partial Public Class MainForm
         '
         Me.ctrlInterval.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ctrlInterval.Location = New System.Drawing.Point(12, 97)
-        Me.ctrlInterval.Maximum = New Decimal(New Integer() {224, 2, 0, 3})
-        Me.ctrlInterval.Minimum = New Decimal(New Integer() {2, 4, 4, 1})
+        Me.ctrlInterval.Maximum = New Decimal(New Integer() {224, 2, 0, 0})
+        Me.ctrlInterval.Minimum = New Decimal(New Integer() {2, 4, 4, 0})
         Me.ctrlInterval.Name = "ctrlInterval"
         Me.ctrlInterval.Size = New System.Drawing.Size(73, 26)
         Me.ctrlInterval.TabIndex = 4
-        Me.ctrlInterval.Value = New Decimal(New Integer() {1, 3, 0, 4})
+        Me.ctrlInterval.Value = New Decimal(New Integer() {1, 3, 0, 0})
         '
         'CaptionLabel8
         '

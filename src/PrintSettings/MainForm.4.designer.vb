@@ -565,12 +565,12 @@ Partial Public Class MainForm
         '
         Me.nudImageResolution.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.nudImageResolution.Location = New System.Drawing.Point(10, 98)
-        Me.nudImageResolution.Maximum = New Decimal(New Integer() {110, 3, 3, 1})
-        Me.nudImageResolution.Minimum = New Decimal(New Integer() {4, 2, 4, 1})
+        Me.nudImageResolution.Maximum = New Decimal(New Integer() {110, 3, 3, 0})
+        Me.nudImageResolution.Minimum = New Decimal(New Integer() {4, 2, 4, 0})
         Me.nudImageResolution.Name = "nudImageResolution"
         Me.nudImageResolution.Size = New System.Drawing.Size(70, 26)
         Me.nudImageResolution.TabIndex = 8
-        Me.nudImageResolution.Value = New Decimal(New Integer() {5, 4, 4, 1})
+        Me.nudImageResolution.Value = New Decimal(New Integer() {5, 4, 4, 0})
         '
         'lblResolution
         '

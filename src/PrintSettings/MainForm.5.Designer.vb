@@ -568,12 +568,12 @@ Partial Class MainForm
         '
         Me.SettingsUpDown.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.SettingsUpDown.Location = New System.Drawing.Point(16, 99)
-        Me.SettingsUpDown.Maximum = New Decimal(New Integer() {8, 6, 2, 4})
-        Me.SettingsUpDown.Minimum = New Decimal(New Integer() {5, 2, 3, 7})
+        Me.SettingsUpDown.Maximum = New Decimal(New Integer() {8, 6, 2, 0})
+        Me.SettingsUpDown.Minimum = New Decimal(New Integer() {5, 2, 3, 0})
         Me.SettingsUpDown.Name = "SettingsUpDown"
         Me.SettingsUpDown.Size = New System.Drawing.Size(73, 26)
         Me.SettingsUpDown.TabIndex = 8
-        Me.SettingsUpDown.Value = New Decimal(New Integer() {4, 6, 4, 4})
+        Me.SettingsUpDown.Value = New Decimal(New Integer() {4, 6, 4, 0})
         '
         'SettingsUpDownLabel
         '

@@ -566,8 +566,8 @@ Namespace PrintSettings
                 '
                 Me.ScaneTrackBar.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
                 Me.ScaneTrackBar.Location = New System.Drawing.Point(12, 98)
-                Me.ScaneTrackBar.Maximum = New Decimal(New Integer() {118, 5, 6, 4})
-                Me.ScaneTrackBar.Minimum = New Decimal(New Integer() {6, 7, 0, 5})
+                Me.ScaneTrackBar.Maximum = New Decimal(New Integer() {118, 5, 6, 0})
+                Me.ScaneTrackBar.Minimum = New Decimal(New Integer() {6, 7, 0, 0})
                 Me.ScaneTrackBar.Name = LicenseCryptoHelpers.StringTable.GetString(43020)
                 Me.ScaneTrackBar.Size = New System.Drawing.Size(71, 29)
                 Me.ScaneTrackBar.TabIndex = 6

@@ -566,7 +566,7 @@ Partial Public Class MainForm
         Me.nudRotateEvery.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.nudRotateEvery.Location = New System.Drawing.Point(12, 95)
         Me.nudRotateEvery.Maximum = New Decimal(New Integer() {114, 2, 3, 0})
-        Me.nudRotateEvery.Minimum = New Decimal(New Integer() {2, 3, 0, 2})
+        Me.nudRotateEvery.Minimum = New Decimal(New Integer() {2, 3, 0, 0})
         Me.nudRotateEvery.Name = "nudRotateEvery"
         Me.nudRotateEvery.Size = New System.Drawing.Size(71, 25)
         Me.nudRotateEvery.TabIndex = 4
