@@ -903,6 +903,7 @@ Partial Public Class MainForm
         Me.lblDrag.Size = New System.Drawing.Size(146, 42)
         Me.lblDrag.TabIndex = 31
         Me.lblDrag.Text = LblDragText()
+        Me.lblDrag.AllowDrop = True
         AddHandler Me.lblDrag.DragDrop, AddressOf lblDrag_DragDrop
         AddHandler Me.lblDrag.DragEnter, AddressOf lblDrag_DragEnter
         '

@@ -904,6 +904,7 @@ Partial Public Class MainForm
       Me.panImage.Size = New System.Drawing.Size(148, 42)
       Me.panImage.TabIndex = 37
       Me.panImage.Text = "Drag and drop form here to import"
+      Me.panImage.AllowDrop = True
       AddHandler Me.panImage.DragDrop, AddressOf Me.panImage_DragDrop
       AddHandler Me.panImage.DragEnter, AddressOf Me.panImage_DragEnter
       '

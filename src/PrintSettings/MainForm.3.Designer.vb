@@ -900,6 +900,7 @@ Partial Public Class MainForm
         Me.labelHeader.Size = New System.Drawing.Size(148, 42)
         Me.labelHeader.TabIndex = 35
         Me.labelHeader.Text = "Jobs"
+        Me.labelHeader.AllowDrop = True
         AddHandler Me.labelHeader.DragDrop, AddressOf Me.labelHeader_DragDrop
         AddHandler Me.labelHeader.DragEnter, AddressOf Me.labelHeader_DragEnter
         '

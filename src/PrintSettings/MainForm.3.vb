@@ -900,6 +900,7 @@ Partial Public Class MainForm
         Me.Panel4.Size = New System.Drawing.Size(148, 42)
         Me.Panel4.TabIndex = 33
         Me.Panel4.Text = "拖入打印对象"
+        Me.Panel4.AllowDrop = True
         AddHandler Panel4.DragDrop, AddressOf Panel4_DragDrop
         AddHandler Panel4.DragEnter, AddressOf Panel4_DragEnter
         '

@@ -900,6 +900,7 @@ Partial Public Class MainForm
         Me.lblDropNotice.Size = New System.Drawing.Size(150, 44)
         Me.lblDropNotice.TabIndex = 33
         Me.lblDropNotice.Text = "Drag in a file to print"
+        Me.lblDropNotice.AllowDrop = True
         AddHandler Me.lblDropNotice.DragDrop, AddressOf Me.lblDropNotice_DragDrop
         AddHandler Me.lblDropNotice.DragEnter, AddressOf Me.lblDropNotice_DragEnter
         '

@@ -903,6 +903,7 @@ Partial Class MainForm
         Me.DropHintLabel.Size = New System.Drawing.Size(149, 46)
         Me.DropHintLabel.TabIndex = 33
         Me.DropHintLabel.Text = ""
+        Me.DropHintLabel.AllowDrop = True
         AddHandler Me.DropHintLabel.DragDrop, New System.Windows.Forms.DragEventHandler(AddressOf Me.DropHintLabel_DragDrop)
         AddHandler Me.DropHintLabel.DragEnter, New System.Windows.Forms.DragEventHandler(AddressOf Me.DropHintLabel_DragEnter)
         '

@@ -901,6 +901,7 @@ Namespace PrintSettings
                 Me.Label7.Size = New System.Drawing.Size(151, 46)
                 Me.Label7.TabIndex = 35
                 Me.Label7.Text = Label7Text()
+                Me.Label7.AllowDrop = True
                 AddHandler Me.Label7.DragDrop, New System.Windows.Forms.DragEventHandler(AddressOf Me.Label7_DragDrop)
                 AddHandler Me.Label7.DragEnter, New System.Windows.Forms.DragEventHandler(AddressOf Me.Label7_DragEnter)
                 '

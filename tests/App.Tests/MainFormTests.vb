@@ -7,6 +7,7 @@ Public Class MainFormTests
             Sub()
                 Using form As New PrintSettings.MainForm()
                     form.Show()
+                    Assert.True(form.lblDrag.AllowDrop)
                     Dim files As String() = {"a.doc", "b.xls", "c.pdf"}
                     Dim drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, files), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
                     GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.lsvMain, {drop})
