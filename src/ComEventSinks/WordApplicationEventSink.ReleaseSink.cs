@@ -17,7 +17,7 @@ namespace ComEventSinks
         if (this.eventConnectionPoint != null)
         {
           foreach (ConnectionEntries.DocumentEventSink sink in this.eventSinks)
-            this.eventConnectionPoint.Unadvise(sink.ReservedFlags);
+            this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
           Marshal.ReleaseComObject(this.eventConnectionPoint);
           this.eventConnectionPoint = null;
           this.eventSinks = null;

@@ -75,7 +75,7 @@ namespace ComEventSinks
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
           // The cookie is kept on the sink because Unadvise needs exactly this value to detach
           // this one subscription.
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.MailMergeDataSourceValidate2Handler = value;
           // The list position has no meaning beyond lookup order. Remove detaches the first sink
           // whose handler matches.
@@ -109,7 +109,7 @@ namespace ComEventSinks
               // read.
               this.eventSinks.RemoveAt(index);
               // Detaches only this handler's subscription. Other sinks stay advised.
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               // Other sinks are still advised, so the connection point must stay alive.
               if (count > 1)
                 break;
@@ -149,7 +149,7 @@ namespace ComEventSinks
           // Each add makes its own COM subscription. The returned cookie is required for the
           // matching Unadvise.
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.EPostageInsertExHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -175,7 +175,7 @@ namespace ComEventSinks
               connectionPointCookie.EPostageInsertExHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               // Other subscriptions remain, so the connection point is kept.
               if (count > 1)
                 break;
@@ -210,7 +210,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           // The handler is kept on the sink so that remove can find the sink by delegate equality.
           connectionPointCookie.DocumentSyncHandler = value;
           this.eventSinks.Add(connectionPointCookie);
@@ -234,7 +234,7 @@ namespace ComEventSinks
               connectionPointCookie.DocumentSyncHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               // More than one sink before removal means some are still advised.
               if (count > 1)
                 break;
@@ -272,7 +272,7 @@ namespace ComEventSinks
           int cookie = 0;
           // A failing Advise leaves the list unchanged, and the lock is still released.
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.XmlValidationErrorHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -295,7 +295,7 @@ namespace ComEventSinks
               connectionPointCookie.XmlValidationErrorHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -329,7 +329,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.XmlSelectionChangeHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -353,7 +353,7 @@ namespace ComEventSinks
               connectionPointCookie.XmlSelectionChangeHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -386,7 +386,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.WindowSizeHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -411,7 +411,7 @@ namespace ComEventSinks
               // Removed before Unadvise, so the list no longer holds this sink even if Unadvise
               // throws.
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -444,7 +444,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.MailMergeWizardStateChangeHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -467,7 +467,7 @@ namespace ComEventSinks
               connectionPointCookie.MailMergeWizardStateChangeHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -501,7 +501,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.MailMergeWizardSendToCustomHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -524,7 +524,7 @@ namespace ComEventSinks
               connectionPointCookie.MailMergeWizardSendToCustomHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -557,7 +557,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.MailMergeDataSourceValidateHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -581,7 +581,7 @@ namespace ComEventSinks
               connectionPointCookie.MailMergeDataSourceValidateHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -614,7 +614,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.MailMergeDataSourceLoadHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -637,7 +637,7 @@ namespace ComEventSinks
               connectionPointCookie.MailMergeDataSourceLoadHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -670,7 +670,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.MailMergeBeforeRecordMergeHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -693,7 +693,7 @@ namespace ComEventSinks
               connectionPointCookie.MailMergeBeforeRecordMergeHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -727,7 +727,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.MailMergeBeforeMergeHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -750,7 +750,7 @@ namespace ComEventSinks
               connectionPointCookie.MailMergeBeforeMergeHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -783,7 +783,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.MailMergeAfterRecordMergeHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -806,7 +806,7 @@ namespace ComEventSinks
               connectionPointCookie.MailMergeAfterRecordMergeHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -838,7 +838,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.MailMergeAfterMergeHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -861,7 +861,7 @@ namespace ComEventSinks
               connectionPointCookie.MailMergeAfterMergeHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -895,7 +895,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.EPostageInsertHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -918,7 +918,7 @@ namespace ComEventSinks
               connectionPointCookie.EPostageInsertHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -951,7 +951,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.EPostagePropertyDialogHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -974,7 +974,7 @@ namespace ComEventSinks
               connectionPointCookie.EPostagePropertyDialogHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1007,7 +1007,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.WindowBeforeDoubleClickHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -1030,7 +1030,7 @@ namespace ComEventSinks
               connectionPointCookie.WindowBeforeDoubleClickHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1064,7 +1064,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.WindowBeforeRightClickHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -1087,7 +1087,7 @@ namespace ComEventSinks
               connectionPointCookie.WindowBeforeRightClickHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1121,7 +1121,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.WindowSelectionChangeHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -1144,7 +1144,7 @@ namespace ComEventSinks
               connectionPointCookie.WindowSelectionChangeHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1178,7 +1178,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.WindowDeactivateHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -1201,7 +1201,7 @@ namespace ComEventSinks
               connectionPointCookie.WindowDeactivateHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1234,7 +1234,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.WindowActivateHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -1257,7 +1257,7 @@ namespace ComEventSinks
               connectionPointCookie.WindowActivateHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1290,7 +1290,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.NewDocumentHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -1315,7 +1315,7 @@ namespace ComEventSinks
               connectionPointCookie.NewDocumentHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1348,7 +1348,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.DocumentBeforeSaveHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -1371,7 +1371,7 @@ namespace ComEventSinks
               connectionPointCookie.DocumentBeforeSaveHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1405,7 +1405,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.DocumentBeforePrintHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -1428,7 +1428,7 @@ namespace ComEventSinks
               connectionPointCookie.DocumentBeforePrintHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1462,7 +1462,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.DocumentBeforeCloseHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -1485,7 +1485,7 @@ namespace ComEventSinks
               connectionPointCookie.DocumentBeforeCloseHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1519,7 +1519,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.DocumentOpenHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -1542,7 +1542,7 @@ namespace ComEventSinks
               connectionPointCookie.DocumentOpenHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1574,7 +1574,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.DocumentChangeHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -1597,7 +1597,7 @@ namespace ComEventSinks
               connectionPointCookie.DocumentChangeHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1630,7 +1630,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.QuitHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -1653,7 +1653,7 @@ namespace ComEventSinks
               connectionPointCookie.QuitHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1686,7 +1686,7 @@ namespace ComEventSinks
           ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.ReservedFlags = cookie;
+          connectionPointCookie.AdviseCookie = cookie;
           connectionPointCookie.StartupHandler = value;
           this.eventSinks.Add(connectionPointCookie);
         }
@@ -1709,7 +1709,7 @@ namespace ComEventSinks
               connectionPointCookie.StartupHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.ReservedFlags);
+              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);

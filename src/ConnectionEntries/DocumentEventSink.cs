@@ -50,9 +50,10 @@ namespace ConnectionEntries
 		public QuitDelegate QuitHandler;
 		public StartupDelegate StartupHandler;
 		/// <summary>
-		/// Nothing in this class reads this field; it starts at zero.
+		/// The cookie Advise returned for this sink, which Unadvise takes back; nothing in this class
+		/// reads it, and it starts at zero.
 		/// </summary>
-		public int ReservedFlags = 0;
+		public int AdviseCookie = 0;
 		/// <summary>
 		/// Every forwarding method reads its field twice, once for the null test and once for the
 		/// call, so clearing a handler from another thread between the two would raise a
