@@ -68,18 +68,18 @@ namespace ComEventSinks
             InitializeConnectionPoint();
           // A fresh sink for each handler: two adds of the same delegate produce two separate COM
           // subscriptions, and each one needs its own remove.
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           // Advise must come before the sink is stored. If it throws, nothing is added to the
           // list, and the lock is still released by the finally block.
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
           // The cookie is kept on the sink because Unadvise needs exactly this value to detach
           // this one subscription.
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.MailMergeDataSourceValidate2Handler = value;
+          sink.AdviseCookie = cookie;
+          sink.MailMergeDataSourceValidate2Handler = value;
           // The list position has no meaning beyond lookup order. Remove detaches the first sink
           // whose handler matches.
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -98,18 +98,18 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
             // Only sinks that carry this event's handler can match. Sinks created for other events
             // have this handler field null and are skipped. A null value never matches, so nothing
             // is removed.
-            if (connectionPointCookie.MailMergeDataSourceValidate2Handler != null && 
-              connectionPointCookie.MailMergeDataSourceValidate2Handler.Equals(value))
+            if (sink.MailMergeDataSourceValidate2Handler != null && 
+              sink.MailMergeDataSourceValidate2Handler.Equals(value))
             {
               // The loop always leaves right after this change, so the shifted indexes are never
               // read.
               this.eventSinks.RemoveAt(index);
               // Detaches only this handler's subscription. Other sinks stay advised.
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               // Other sinks are still advised, so the connection point must stay alive.
               if (count > 1)
                 break;
@@ -144,14 +144,14 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           // Each add makes its own COM subscription. The returned cookie is required for the
           // matching Unadvise.
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.EPostageInsertExHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.EPostageInsertExHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -168,14 +168,14 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
             // Matches only sinks made for this event. A null or unknown handler leaves every sink
             // untouched.
-            if (connectionPointCookie.EPostageInsertExHandler != null && 
-              connectionPointCookie.EPostageInsertExHandler.Equals(value))
+            if (sink.EPostageInsertExHandler != null && 
+              sink.EPostageInsertExHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               // Other subscriptions remain, so the connection point is kept.
               if (count > 1)
                 break;
@@ -207,13 +207,13 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
           // The handler is kept on the sink so that remove can find the sink by delegate equality.
-          connectionPointCookie.DocumentSyncHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          sink.DocumentSyncHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -229,12 +229,12 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
-            if (connectionPointCookie.DocumentSyncHandler != null && 
-              connectionPointCookie.DocumentSyncHandler.Equals(value))
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            if (sink.DocumentSyncHandler != null && 
+              sink.DocumentSyncHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               // More than one sink before removal means some are still advised.
               if (count > 1)
                 break;
@@ -268,13 +268,13 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
           // A failing Advise leaves the list unchanged, and the lock is still released.
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.XmlValidationErrorHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.XmlValidationErrorHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -290,12 +290,12 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
-            if (connectionPointCookie.XmlValidationErrorHandler != null && 
-              connectionPointCookie.XmlValidationErrorHandler.Equals(value))
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            if (sink.XmlValidationErrorHandler != null && 
+              sink.XmlValidationErrorHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -326,12 +326,12 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.XmlSelectionChangeHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.XmlSelectionChangeHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -348,12 +348,12 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
-            if (connectionPointCookie.XmlSelectionChangeHandler != null && 
-              connectionPointCookie.XmlSelectionChangeHandler.Equals(value))
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            if (sink.XmlSelectionChangeHandler != null && 
+              sink.XmlSelectionChangeHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -383,12 +383,12 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.WindowSizeHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.WindowSizeHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -404,14 +404,14 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
-            if (connectionPointCookie.WindowSizeHandler != null && 
-              connectionPointCookie.WindowSizeHandler.Equals(value))
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            if (sink.WindowSizeHandler != null && 
+              sink.WindowSizeHandler.Equals(value))
             {
               // Removed before Unadvise, so the list no longer holds this sink even if Unadvise
               // throws.
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -441,12 +441,12 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.MailMergeWizardStateChangeHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.MailMergeWizardStateChangeHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -462,12 +462,12 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
-            if (connectionPointCookie.MailMergeWizardStateChangeHandler != null && 
-              connectionPointCookie.MailMergeWizardStateChangeHandler.Equals(value))
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            if (sink.MailMergeWizardStateChangeHandler != null && 
+              sink.MailMergeWizardStateChangeHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -498,12 +498,12 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.MailMergeWizardSendToCustomHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.MailMergeWizardSendToCustomHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -519,12 +519,12 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
-            if (connectionPointCookie.MailMergeWizardSendToCustomHandler != null && 
-              connectionPointCookie.MailMergeWizardSendToCustomHandler.Equals(value))
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            if (sink.MailMergeWizardSendToCustomHandler != null && 
+              sink.MailMergeWizardSendToCustomHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -554,12 +554,12 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.MailMergeDataSourceValidateHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.MailMergeDataSourceValidateHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -575,13 +575,13 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) 
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) 
               this.eventSinks[index];
-            if (connectionPointCookie.MailMergeDataSourceValidateHandler != null && 
-              connectionPointCookie.MailMergeDataSourceValidateHandler.Equals(value))
+            if (sink.MailMergeDataSourceValidateHandler != null && 
+              sink.MailMergeDataSourceValidateHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -611,12 +611,12 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.MailMergeDataSourceLoadHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.MailMergeDataSourceLoadHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -632,12 +632,12 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
-            if (connectionPointCookie.MailMergeDataSourceLoadHandler != null && 
-              connectionPointCookie.MailMergeDataSourceLoadHandler.Equals(value))
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            if (sink.MailMergeDataSourceLoadHandler != null && 
+              sink.MailMergeDataSourceLoadHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -667,12 +667,12 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.MailMergeBeforeRecordMergeHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.MailMergeBeforeRecordMergeHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -688,12 +688,12 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
-            if (connectionPointCookie.MailMergeBeforeRecordMergeHandler != null && 
-              connectionPointCookie.MailMergeBeforeRecordMergeHandler.Equals(value))
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            if (sink.MailMergeBeforeRecordMergeHandler != null && 
+              sink.MailMergeBeforeRecordMergeHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -724,12 +724,12 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
            InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.MailMergeBeforeMergeHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.MailMergeBeforeMergeHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -745,12 +745,12 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
-            if (connectionPointCookie.MailMergeBeforeMergeHandler != null && 
-              connectionPointCookie.MailMergeBeforeMergeHandler.Equals(value))
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            if (sink.MailMergeBeforeMergeHandler != null && 
+              sink.MailMergeBeforeMergeHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -780,12 +780,12 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.MailMergeAfterRecordMergeHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.MailMergeAfterRecordMergeHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -801,12 +801,12 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
-            if (connectionPointCookie.MailMergeAfterRecordMergeHandler != null && 
-              connectionPointCookie.MailMergeAfterRecordMergeHandler.Equals(value))
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            if (sink.MailMergeAfterRecordMergeHandler != null && 
+              sink.MailMergeAfterRecordMergeHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -835,12 +835,12 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.MailMergeAfterMergeHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.MailMergeAfterMergeHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -856,12 +856,12 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
-            if (connectionPointCookie.MailMergeAfterMergeHandler != null && 
-              connectionPointCookie.MailMergeAfterMergeHandler.Equals(value))
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            if (sink.MailMergeAfterMergeHandler != null && 
+              sink.MailMergeAfterMergeHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -892,12 +892,12 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.EPostageInsertHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.EPostageInsertHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -913,12 +913,12 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
-            if (connectionPointCookie.EPostageInsertHandler != null && 
-              connectionPointCookie.EPostageInsertHandler.Equals(value))
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            if (sink.EPostageInsertHandler != null && 
+              sink.EPostageInsertHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -948,12 +948,12 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.EPostagePropertyDialogHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.EPostagePropertyDialogHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -969,12 +969,12 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
-            if (connectionPointCookie.EPostagePropertyDialogHandler != null && 
-              connectionPointCookie.EPostagePropertyDialogHandler.Equals(value))
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            if (sink.EPostagePropertyDialogHandler != null && 
+              sink.EPostagePropertyDialogHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1004,12 +1004,12 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.WindowBeforeDoubleClickHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.WindowBeforeDoubleClickHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -1025,12 +1025,12 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
-            if (connectionPointCookie.WindowBeforeDoubleClickHandler != null && 
-              connectionPointCookie.WindowBeforeDoubleClickHandler.Equals(value))
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            if (sink.WindowBeforeDoubleClickHandler != null && 
+              sink.WindowBeforeDoubleClickHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1061,12 +1061,12 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.WindowBeforeRightClickHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.WindowBeforeRightClickHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -1082,12 +1082,12 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
-            if (connectionPointCookie.WindowBeforeRightClickHandler != null && 
-              connectionPointCookie.WindowBeforeRightClickHandler.Equals(value))
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            if (sink.WindowBeforeRightClickHandler != null && 
+              sink.WindowBeforeRightClickHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1118,12 +1118,12 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.WindowSelectionChangeHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.WindowSelectionChangeHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -1139,12 +1139,12 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
-            if (connectionPointCookie.WindowSelectionChangeHandler != null && 
-              connectionPointCookie.WindowSelectionChangeHandler.Equals(value))
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            if (sink.WindowSelectionChangeHandler != null && 
+              sink.WindowSelectionChangeHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1175,12 +1175,12 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.WindowDeactivateHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.WindowDeactivateHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -1196,12 +1196,12 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
-            if (connectionPointCookie.WindowDeactivateHandler != null && 
-              connectionPointCookie.WindowDeactivateHandler.Equals(value))
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            if (sink.WindowDeactivateHandler != null && 
+              sink.WindowDeactivateHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1231,12 +1231,12 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.WindowActivateHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.WindowActivateHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -1252,12 +1252,12 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
-            if (connectionPointCookie.WindowActivateHandler != null && 
-              connectionPointCookie.WindowActivateHandler.Equals(value))
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            if (sink.WindowActivateHandler != null && 
+              sink.WindowActivateHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1287,12 +1287,12 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.NewDocumentHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.NewDocumentHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -1308,14 +1308,14 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
             // If the same delegate was added twice, one remove detaches only the first matching
             // sink. The second subscription stays until removed again.
-            if (connectionPointCookie.NewDocumentHandler != null && 
-              connectionPointCookie.NewDocumentHandler.Equals(value))
+            if (sink.NewDocumentHandler != null && 
+              sink.NewDocumentHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1345,12 +1345,12 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.DocumentBeforeSaveHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.DocumentBeforeSaveHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -1366,12 +1366,12 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
-            if (connectionPointCookie.DocumentBeforeSaveHandler != null && 
-              connectionPointCookie.DocumentBeforeSaveHandler.Equals(value))
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            if (sink.DocumentBeforeSaveHandler != null && 
+              sink.DocumentBeforeSaveHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1402,12 +1402,12 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.DocumentBeforePrintHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.DocumentBeforePrintHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -1423,12 +1423,12 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
-            if (connectionPointCookie.DocumentBeforePrintHandler != null && 
-              connectionPointCookie.DocumentBeforePrintHandler.Equals(value))
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            if (sink.DocumentBeforePrintHandler != null && 
+              sink.DocumentBeforePrintHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1459,12 +1459,12 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.DocumentBeforeCloseHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.DocumentBeforeCloseHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -1480,12 +1480,12 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
-            if (connectionPointCookie.DocumentBeforeCloseHandler != null && 
-              connectionPointCookie.DocumentBeforeCloseHandler.Equals(value))
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            if (sink.DocumentBeforeCloseHandler != null && 
+              sink.DocumentBeforeCloseHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1516,12 +1516,12 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.DocumentOpenHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.DocumentOpenHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -1537,12 +1537,12 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
-            if (connectionPointCookie.DocumentOpenHandler != null && 
-              connectionPointCookie.DocumentOpenHandler.Equals(value))
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            if (sink.DocumentOpenHandler != null && 
+              sink.DocumentOpenHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1571,12 +1571,12 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.DocumentChangeHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.DocumentChangeHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -1592,12 +1592,12 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
-            if (connectionPointCookie.DocumentChangeHandler != null && 
-              connectionPointCookie.DocumentChangeHandler.Equals(value))
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            if (sink.DocumentChangeHandler != null && 
+              sink.DocumentChangeHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1627,12 +1627,12 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.QuitHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.QuitHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -1648,12 +1648,12 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
-            if (connectionPointCookie.QuitHandler != null && 
-              connectionPointCookie.QuitHandler.Equals(value))
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            if (sink.QuitHandler != null && 
+              sink.QuitHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
@@ -1683,12 +1683,12 @@ namespace ComEventSinks
         {
           if (this.eventConnectionPoint == null)
             InitializeConnectionPoint();
-          ConnectionEntries.DocumentEventSink connectionPointCookie = new ConnectionEntries.DocumentEventSink();
+          ConnectionEntries.DocumentEventSink sink = new ConnectionEntries.DocumentEventSink();
           int cookie = 0;
-          this.eventConnectionPoint.Advise(connectionPointCookie, out cookie);
-          connectionPointCookie.AdviseCookie = cookie;
-          connectionPointCookie.StartupHandler = value;
-          this.eventSinks.Add(connectionPointCookie);
+          this.eventConnectionPoint.Advise(sink, out cookie);
+          sink.AdviseCookie = cookie;
+          sink.StartupHandler = value;
+          this.eventSinks.Add(sink);
         }
         finally
         {
@@ -1704,12 +1704,12 @@ namespace ComEventSinks
           int count = this.eventSinks == null ? 0 : this.eventSinks.Count;
           for (int index = 0; index < count; ++index)
           {
-            ConnectionEntries.DocumentEventSink connectionPointCookie = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
-            if (connectionPointCookie.StartupHandler != null && 
-              connectionPointCookie.StartupHandler.Equals(value))
+            ConnectionEntries.DocumentEventSink sink = (ConnectionEntries.DocumentEventSink) this.eventSinks[index];
+            if (sink.StartupHandler != null && 
+              sink.StartupHandler.Equals(value))
             {
               this.eventSinks.RemoveAt(index);
-              this.eventConnectionPoint.Unadvise(connectionPointCookie.AdviseCookie);
+              this.eventConnectionPoint.Unadvise(sink.AdviseCookie);
               if (count > 1)
                 break;
               Marshal.ReleaseComObject(this.eventConnectionPoint);
