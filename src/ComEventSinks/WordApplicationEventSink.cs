@@ -42,7 +42,7 @@ namespace ComEventSinks
       // Interface ID of the event source interface that the connection point is found by.
       Guid connectionPointGuid = new Guid (new byte[] {1,10,2,0,0,0,0,0,192,0,0,0,0,0,0,70});
       this.connectionPointContainer.FindConnectionPoint(ref connectionPointGuid, out connectionPoint);
-      this.eventConnectionPoint = (UCOMIConnectionPoint) connectionPoint;
+      this.eventConnectionPoint = connectionPoint;
       // A new list is only created together with a new connection point, so the list and the
       // connection point always start out empty and matched.
       this.eventSinks = new System.Collections.ArrayList();

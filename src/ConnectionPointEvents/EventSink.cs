@@ -61,7 +61,7 @@ internal sealed partial class EventSink
                 ref riid,
                 out point
             );
-            connectionPoint = (UCOMIConnectionPoint)point;
+            connectionPoint = point;
             // A fresh list replaces any earlier one. This only happens when connectionPoint was
             // null, and in that state no live records remain.
             sinks = new ArrayList();

@@ -116,7 +116,7 @@ namespace ExcelEventSinks {
                             // delegate built over the same method and target still matches. A null
                             // handler never equals a stored delegate, so nothing is removed for
                             // null.
-                            if (entry.AfterCalculate != null && ((System.Delegate)entry.AfterCalculate).Equals(handler)) {
+                            if (entry.AfterCalculate != null && entry.AfterCalculate.Equals(handler)) {
                                 // The entry leaves the list before Unadvise is called. If Unadvise
                                 // throws, the entry is still gone from the list, even though the
                                 // source may keep its registration.
@@ -187,7 +187,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.WorkbookRowsetComplete != null && ((System.Delegate)entry.WorkbookRowsetComplete).Equals(handler)) {
+                            if (entry.WorkbookRowsetComplete != null && entry.WorkbookRowsetComplete.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 // The count was taken before RemoveAt. A value above 1 means at
@@ -247,7 +247,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.WorkbookAfterXmlExport != null && ((System.Delegate)entry.WorkbookAfterXmlExport).Equals(handler)) {
+                            if (entry.WorkbookAfterXmlExport != null && entry.WorkbookAfterXmlExport.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -301,7 +301,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.WorkbookBeforeXmlExport != null && ((System.Delegate)entry.WorkbookBeforeXmlExport).Equals(handler)) {
+                            if (entry.WorkbookBeforeXmlExport != null && entry.WorkbookBeforeXmlExport.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -359,7 +359,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.WorkbookAfterXmlImport != null && ((System.Delegate)entry.WorkbookAfterXmlImport).Equals(handler)) {
+                            if (entry.WorkbookAfterXmlImport != null && entry.WorkbookAfterXmlImport.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -412,7 +412,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.WorkbookBeforeXmlImport != null && ((System.Delegate)entry.WorkbookBeforeXmlImport).Equals(handler)) {
+                            if (entry.WorkbookBeforeXmlImport != null && entry.WorkbookBeforeXmlImport.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -466,7 +466,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.WorkbookSync != null && ((System.Delegate)entry.WorkbookSync).Equals(handler)) {
+                            if (entry.WorkbookSync != null && entry.WorkbookSync.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -522,7 +522,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.WorkbookPivotTableOpenConnection != null && ((System.Delegate)entry.WorkbookPivotTableOpenConnection).Equals(handler)) {
+                            if (entry.WorkbookPivotTableOpenConnection != null && entry.WorkbookPivotTableOpenConnection.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -575,7 +575,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.WorkbookPivotTableCloseConnection != null && ((System.Delegate)entry.WorkbookPivotTableCloseConnection).Equals(handler)) {
+                            if (entry.WorkbookPivotTableCloseConnection != null && entry.WorkbookPivotTableCloseConnection.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -627,7 +627,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.SheetPivotTableUpdate != null && ((System.Delegate)entry.SheetPivotTableUpdate).Equals(handler)) {
+                            if (entry.SheetPivotTableUpdate != null && entry.SheetPivotTableUpdate.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -679,7 +679,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.SheetFollowHyperlink != null && ((System.Delegate)entry.SheetFollowHyperlink).Equals(handler)) {
+                            if (entry.SheetFollowHyperlink != null && entry.SheetFollowHyperlink.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -735,7 +735,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.WindowDeactivate != null && ((System.Delegate)entry.WindowDeactivate).Equals(handler)) {
+                            if (entry.WindowDeactivate != null && entry.WindowDeactivate.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -787,7 +787,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.WindowActivate != null && ((System.Delegate)entry.WindowActivate).Equals(handler)) {
+                            if (entry.WindowActivate != null && entry.WindowActivate.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -842,7 +842,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.WindowResize != null && ((System.Delegate)entry.WindowResize).Equals(handler)) {
+                            if (entry.WindowResize != null && entry.WindowResize.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -894,7 +894,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.WorkbookAddinUninstall != null && ((System.Delegate)entry.WorkbookAddinUninstall).Equals(handler)) {
+                            if (entry.WorkbookAddinUninstall != null && entry.WorkbookAddinUninstall.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -949,7 +949,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.WorkbookAddinInstall != null && ((System.Delegate)entry.WorkbookAddinInstall).Equals(handler)) {
+                            if (entry.WorkbookAddinInstall != null && entry.WorkbookAddinInstall.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -1001,7 +1001,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.WorkbookNewSheet != null && ((System.Delegate)entry.WorkbookNewSheet).Equals(handler)) {
+                            if (entry.WorkbookNewSheet != null && entry.WorkbookNewSheet.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -1054,7 +1054,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.WorkbookBeforePrint != null && ((System.Delegate)entry.WorkbookBeforePrint).Equals(handler)) {
+                            if (entry.WorkbookBeforePrint != null && entry.WorkbookBeforePrint.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -1106,7 +1106,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.WorkbookBeforeSave != null && ((System.Delegate)entry.WorkbookBeforeSave).Equals(handler)) {
+                            if (entry.WorkbookBeforeSave != null && entry.WorkbookBeforeSave.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -1161,7 +1161,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.WorkbookBeforeClose != null && ((System.Delegate)entry.WorkbookBeforeClose).Equals(handler)) {
+                            if (entry.WorkbookBeforeClose != null && entry.WorkbookBeforeClose.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -1216,7 +1216,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.WorkbookDeactivate != null && ((System.Delegate)entry.WorkbookDeactivate).Equals(handler)) {
+                            if (entry.WorkbookDeactivate != null && entry.WorkbookDeactivate.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -1268,7 +1268,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.WorkbookActivate != null && ((System.Delegate)entry.WorkbookActivate).Equals(handler)) {
+                            if (entry.WorkbookActivate != null && entry.WorkbookActivate.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -1324,7 +1324,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.WorkbookOpen != null && ((System.Delegate)entry.WorkbookOpen).Equals(handler)) {
+                            if (entry.WorkbookOpen != null && entry.WorkbookOpen.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -1379,7 +1379,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.SheetChange != null && ((System.Delegate)entry.SheetChange).Equals(handler)) {
+                            if (entry.SheetChange != null && entry.SheetChange.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -1431,7 +1431,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.SheetCalculate != null && ((System.Delegate)entry.SheetCalculate).Equals(handler)) {
+                            if (entry.SheetCalculate != null && entry.SheetCalculate.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -1486,7 +1486,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.SheetDeactivate != null && ((System.Delegate)entry.SheetDeactivate).Equals(handler)) {
+                            if (entry.SheetDeactivate != null && entry.SheetDeactivate.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -1541,7 +1541,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.SheetActivate != null && ((System.Delegate)entry.SheetActivate).Equals(handler)) {
+                            if (entry.SheetActivate != null && entry.SheetActivate.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -1596,7 +1596,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.SheetBeforeRightClick != null && ((System.Delegate)entry.SheetBeforeRightClick).Equals(handler)) {
+                            if (entry.SheetBeforeRightClick != null && entry.SheetBeforeRightClick.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -1651,7 +1651,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.SheetBeforeDoubleClick != null && ((System.Delegate)entry.SheetBeforeDoubleClick).Equals(handler)) {
+                            if (entry.SheetBeforeDoubleClick != null && entry.SheetBeforeDoubleClick.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -1706,7 +1706,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.SheetSelectionChange != null && ((System.Delegate)entry.SheetSelectionChange).Equals(handler)) {
+                            if (entry.SheetSelectionChange != null && entry.SheetSelectionChange.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
@@ -1758,7 +1758,7 @@ namespace ExcelEventSinks {
                     if (0 < count) {
                         do {
                             AdviseEntry entry = (AdviseEntry)entries[index];
-                            if (entry.NewWorkbook != null && ((System.Delegate)entry.NewWorkbook).Equals(handler)) {
+                            if (entry.NewWorkbook != null && entry.NewWorkbook.Equals(handler)) {
                                 entries.RemoveAt(index);
                                 connectionPoint.Unadvise(entry.Cookie);
                                 if (count > 1) {
