@@ -26,7 +26,7 @@ namespace PresentationEvents
         ArrayList connectionList;
         /// <summary>
         /// Null until the first add, and null again after the last record is removed. The add
-        /// methods test it to decide whether to call addHandler.
+        /// methods test it to decide whether to call findConnectionPoint.
         /// </summary>
         UCOMIConnectionPoint icp;
         #endregion private members
@@ -36,7 +36,7 @@ namespace PresentationEvents
         /// the lock and only while icp is null, so a list whose records are still advised is never
         /// replaced.
         /// </summary>
-        private void addHandler()
+        private void findConnectionPoint()
         {
             UCOMIConnectionPoint tmp;
             // The interface ID the connection point is looked up by. The Guid constructor rejects
@@ -68,7 +68,7 @@ namespace PresentationEvents
                 // the connection point and a new list.
                 if (this.icp == null)
                 {
-                    this.addHandler();
+                    this.findConnectionPoint();
                 }
 
                 // add this connection to list
@@ -130,7 +130,7 @@ namespace PresentationEvents
                             // it. icpSource is kept so a later add can obtain the connection point
                             // again.
                             Marshal.ReleaseComObject( this.icp );
-                            // Clearing icp makes the next add go through addHandler.
+                            // Clearing icp makes the next add go through findConnectionPoint.
                             this.icp = null;
                             // The list is dropped together with icp so the two stay null together.
                             this.connectionList = null;
@@ -153,7 +153,7 @@ namespace PresentationEvents
             {
                 if (this.icp == null)
                 {
-                    this.addHandler();
+                    this.findConnectionPoint();
                 }
 
                 // add this connection to list
@@ -211,7 +211,7 @@ namespace PresentationEvents
             {
                 if (this.icp == null)
                 {
-                    this.addHandler();
+                    this.findConnectionPoint();
                 }
 
                 // add this connection to list
@@ -268,7 +268,7 @@ namespace PresentationEvents
             {
                 if (this.icp == null)
                 {
-                    this.addHandler();
+                    this.findConnectionPoint();
                 }
 
                 // add this connection to list
@@ -325,7 +325,7 @@ namespace PresentationEvents
             {
                 if (this.icp == null)
                 {
-                    this.addHandler();
+                    this.findConnectionPoint();
                 }
 
                 // add this connection to list
@@ -382,7 +382,7 @@ namespace PresentationEvents
             {
                 if (this.icp == null)
                 {
-                    this.addHandler();
+                    this.findConnectionPoint();
                 }
 
                 // add this connection to list
@@ -440,7 +440,7 @@ namespace PresentationEvents
             {
                 if (this.icp == null)
                 {
-                    this.addHandler();
+                    this.findConnectionPoint();
                 }
 
                 // add this connection to list
@@ -498,7 +498,7 @@ namespace PresentationEvents
             {
                 if (this.icp == null)
                 {
-                    this.addHandler();
+                    this.findConnectionPoint();
                 }
 
                 // add this connection to list
@@ -555,7 +555,7 @@ namespace PresentationEvents
             {
                 if (this.icp == null)
                 {
-                    this.addHandler();
+                    this.findConnectionPoint();
                 }
 
                 // add this connection to list
@@ -612,7 +612,7 @@ namespace PresentationEvents
             {
                 if (this.icp == null)
                 {
-                    this.addHandler();
+                    this.findConnectionPoint();
                 }
 
                 // add this connection to list
@@ -669,7 +669,7 @@ namespace PresentationEvents
             {
                 if (this.icp == null)
                 {
-                    this.addHandler();
+                    this.findConnectionPoint();
                 }
 
                 // add this connection to list
@@ -727,7 +727,7 @@ namespace PresentationEvents
             {
                 if (this.icp == null)
                 {
-                    this.addHandler();
+                    this.findConnectionPoint();
                 }
 
                 // add this connection to list
@@ -784,7 +784,7 @@ namespace PresentationEvents
             {
                 if (this.icp == null)
                 {
-                    this.addHandler();
+                    this.findConnectionPoint();
                 }
 
                 // add this connection to list
@@ -841,7 +841,7 @@ namespace PresentationEvents
             {
                 if (this.icp == null)
                 {
-                    this.addHandler();
+                    this.findConnectionPoint();
                 }
 
                 // add this connection to list
@@ -898,7 +898,7 @@ namespace PresentationEvents
             {
                 if (this.icp == null)
                 {
-                    this.addHandler();
+                    this.findConnectionPoint();
                 }
 
                 // add this connection to list
@@ -955,7 +955,7 @@ namespace PresentationEvents
             {
                 if (this.icp == null)
                 {
-                    this.addHandler();
+                    this.findConnectionPoint();
                 }
 
                 // add this connection to list
@@ -1012,7 +1012,7 @@ namespace PresentationEvents
             {
                 if (this.icp == null)
                 {
-                    this.addHandler();
+                    this.findConnectionPoint();
                 }
 
                 // add this connection to list
@@ -1069,7 +1069,7 @@ namespace PresentationEvents
             {
                 if (this.icp == null)
                 {
-                    this.addHandler();
+                    this.findConnectionPoint();
                 }
 
                 // add this connection to list
@@ -1126,7 +1126,7 @@ namespace PresentationEvents
             {
                 if (this.icp == null)
                 {
-                    this.addHandler();
+                    this.findConnectionPoint();
                 }
 
                 // add this connection to list
@@ -1183,7 +1183,7 @@ namespace PresentationEvents
             {
                 if (this.icp == null)
                 {
-                    this.addHandler();
+                    this.findConnectionPoint();
                 }
 
                 // add this connection to list
@@ -1240,7 +1240,7 @@ namespace PresentationEvents
             {
                 if (this.icp == null)
                 {
-                    this.addHandler();
+                    this.findConnectionPoint();
                 }
 
                 // add this connection to list
@@ -1298,7 +1298,7 @@ namespace PresentationEvents
             {
                 if (this.icp == null)
                 {
-                    this.addHandler();
+                    this.findConnectionPoint();
                 }
 
                 // add this connection to list
@@ -1356,7 +1356,7 @@ namespace PresentationEvents
             {
                 if (this.icp == null)
                 {
-                    this.addHandler();
+                    this.findConnectionPoint();
                 }
 
                 // add this connection to list
@@ -1415,7 +1415,7 @@ namespace PresentationEvents
             {
                 if (this.icp == null)
                 {
-                    this.addHandler();
+                    this.findConnectionPoint();
                 }
 
                 // add this connection to list
