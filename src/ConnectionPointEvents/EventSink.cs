@@ -87,15 +87,15 @@ internal sealed partial class EventSink
                 }
                 // The record is what gets advised. It holds the cookie and the handler for later
                 // lookup on remove.
-                var nvobj = new AdviseRecord();
+                var record = new AdviseRecord();
                 // Advise comes before the cookie and handler are stored. If Advise throws, nothing
                 // is added to sinks.
-                connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.AdviseCookie = dwCookie;
-                nvobj.CalculateHandler = value;
+                connectionPoint.Advise(record, out var dwCookie);
+                record.AdviseCookie = dwCookie;
+                record.CalculateHandler = value;
                 // The record is appended only after Advise has succeeded, so every entry in sinks
                 // has a live cookie.
-                sinks.Add(nvobj);
+                sinks.Add(record);
             }
             finally
             {
@@ -118,17 +118,17 @@ internal sealed partial class EventSink
                     if (i < count)
                         do
                         {
-                            var obj = (AdviseRecord)sinks[i];
+                            var record = (AdviseRecord)sinks[i];
                             // Delegate Equals matches on the same target and method. Records for
                             // other events leave this field null and are skipped.
-                            if (obj.CalculateHandler != null && obj.CalculateHandler.Equals(value))
+                            if (record.CalculateHandler != null && record.CalculateHandler.Equals(value))
                             {
                                 // Only the first matching record is removed. If the same handler
                                 // was added twice, a second remove is needed for the second one.
                                 sinks.RemoveAt(i);
                                 // The cookie stored at Advise time is what identifies this
                                 // connection to Unadvise.
-                                connectionPoint.Unadvise(obj.AdviseCookie);
+                                connectionPoint.Unadvise(record.AdviseCookie);
                                 // Other records are still advised on the shared point, so it must
                                 // stay alive. For example, with count 3, two records remain after
                                 // this one goes.
@@ -173,11 +173,11 @@ internal sealed partial class EventSink
                 {
                     FindChartEventsConnectionPoint();
                 }
-                var nvobj = new AdviseRecord();
-                connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.AdviseCookie = dwCookie;
-                nvobj.SeriesChangeHandler = value;
-                sinks.Add(nvobj);
+                var record = new AdviseRecord();
+                connectionPoint.Advise(record, out var dwCookie);
+                record.AdviseCookie = dwCookie;
+                record.SeriesChangeHandler = value;
+                sinks.Add(record);
             }
             finally
             {
@@ -198,12 +198,12 @@ internal sealed partial class EventSink
                     if (i < count)
                         do
                         {
-                            var obj = (AdviseRecord)sinks[i];
-                            if (obj.SeriesChangeHandler != null &&
-                                obj.SeriesChangeHandler.Equals(value))
+                            var record = (AdviseRecord)sinks[i];
+                            if (record.SeriesChangeHandler != null &&
+                                record.SeriesChangeHandler.Equals(value))
                             {
                                 sinks.RemoveAt(i);
-                                connectionPoint.Unadvise(obj.AdviseCookie);
+                                connectionPoint.Unadvise(record.AdviseCookie);
                                 if (count > 1)
                                 {
                                     break;
@@ -242,11 +242,11 @@ internal sealed partial class EventSink
                 {
                     FindChartEventsConnectionPoint();
                 }
-                var nvobj = new AdviseRecord();
-                connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.AdviseCookie = dwCookie;
-                nvobj.SelectHandler = value;
-                sinks.Add(nvobj);
+                var record = new AdviseRecord();
+                connectionPoint.Advise(record, out var dwCookie);
+                record.AdviseCookie = dwCookie;
+                record.SelectHandler = value;
+                sinks.Add(record);
             }
             finally
             {
@@ -266,12 +266,12 @@ internal sealed partial class EventSink
                     if (i < count)
                         do
                         {
-                            var obj = (AdviseRecord)sinks[i];
-                            if (obj.SelectHandler != null &&
-                                obj.SelectHandler.Equals(value))
+                            var record = (AdviseRecord)sinks[i];
+                            if (record.SelectHandler != null &&
+                                record.SelectHandler.Equals(value))
                             {
                                 sinks.RemoveAt(i);
-                                connectionPoint.Unadvise(obj.AdviseCookie);
+                                connectionPoint.Unadvise(record.AdviseCookie);
                                 if (count > 1)
                                 {
                                     break;
@@ -308,11 +308,11 @@ internal sealed partial class EventSink
                 {
                     FindChartEventsConnectionPoint();
                 }
-                var nvobj = new AdviseRecord();
-                connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.AdviseCookie = dwCookie;
-                nvobj.BeforeDoubleClickHandler = value;
-                sinks.Add(nvobj);
+                var record = new AdviseRecord();
+                connectionPoint.Advise(record, out var dwCookie);
+                record.AdviseCookie = dwCookie;
+                record.BeforeDoubleClickHandler = value;
+                sinks.Add(record);
             }
             finally
             {
@@ -332,12 +332,12 @@ internal sealed partial class EventSink
                     if (i < count)
                         do
                         {
-                            var obj = (AdviseRecord)sinks[i];
-                            if (obj.BeforeDoubleClickHandler != null &&
-                                obj.BeforeDoubleClickHandler.Equals(value))
+                            var record = (AdviseRecord)sinks[i];
+                            if (record.BeforeDoubleClickHandler != null &&
+                                record.BeforeDoubleClickHandler.Equals(value))
                             {
                                 sinks.RemoveAt(i);
-                                connectionPoint.Unadvise(obj.AdviseCookie);
+                                connectionPoint.Unadvise(record.AdviseCookie);
                                 if (count > 1)
                                 {
                                     break;
@@ -375,11 +375,11 @@ internal sealed partial class EventSink
                     FindChartEventsConnectionPoint();
                 }
 
-                var nvobj = new AdviseRecord();
-                connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.AdviseCookie = dwCookie;
-                nvobj.DragOverHandler = value;
-                sinks.Add(nvobj);
+                var record = new AdviseRecord();
+                connectionPoint.Advise(record, out var dwCookie);
+                record.AdviseCookie = dwCookie;
+                record.DragOverHandler = value;
+                sinks.Add(record);
             }
             finally
             {
@@ -399,11 +399,11 @@ internal sealed partial class EventSink
                 if (i < count)
                     do
                     {
-                        var obj = (AdviseRecord)sinks[i];
-                        if (obj.DragOverHandler != null && obj.DragOverHandler.Equals(value))
+                        var record = (AdviseRecord)sinks[i];
+                        if (record.DragOverHandler != null && record.DragOverHandler.Equals(value))
                         {
                             sinks.RemoveAt(i);
-                            connectionPoint.Unadvise(obj.AdviseCookie);
+                            connectionPoint.Unadvise(record.AdviseCookie);
                             if (count > 1)
                             {
                                 break;
@@ -440,11 +440,11 @@ internal sealed partial class EventSink
                     FindChartEventsConnectionPoint();
                 }
 
-                var nvobj = new AdviseRecord();
-                connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.AdviseCookie = dwCookie;
-                nvobj.DragPlotHandler = value;
-                sinks.Add(nvobj);
+                var record = new AdviseRecord();
+                connectionPoint.Advise(record, out var dwCookie);
+                record.AdviseCookie = dwCookie;
+                record.DragPlotHandler = value;
+                sinks.Add(record);
             }
             finally
             {
@@ -464,12 +464,12 @@ internal sealed partial class EventSink
                     if (i < count)
                         do
                         {
-                            var obj = (AdviseRecord)sinks[i];
-                            if (obj.DragPlotHandler != null &&
-                                obj.DragPlotHandler.Equals(value))
+                            var record = (AdviseRecord)sinks[i];
+                            if (record.DragPlotHandler != null &&
+                                record.DragPlotHandler.Equals(value))
                             {
                                 sinks.RemoveAt(i);
-                                connectionPoint.Unadvise(obj.AdviseCookie);
+                                connectionPoint.Unadvise(record.AdviseCookie);
                                 if (count > 1)
                                 {
                                     break;
@@ -507,11 +507,11 @@ internal sealed partial class EventSink
                     FindChartEventsConnectionPoint();
                 }
 
-                var nvobj = new AdviseRecord();
-                connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.AdviseCookie = dwCookie;
-                nvobj.BeforeRightClickHandler = value;
-                sinks.Add(nvobj);
+                var record = new AdviseRecord();
+                connectionPoint.Advise(record, out var dwCookie);
+                record.AdviseCookie = dwCookie;
+                record.BeforeRightClickHandler = value;
+                sinks.Add(record);
             }
             finally
             {
@@ -531,12 +531,12 @@ internal sealed partial class EventSink
                 if (i < count)
                     do
                     {
-                        var obj = (AdviseRecord)sinks[i];
-                        if (obj.BeforeRightClickHandler != null &&
-                            obj.BeforeRightClickHandler.Equals(value))
+                        var record = (AdviseRecord)sinks[i];
+                        if (record.BeforeRightClickHandler != null &&
+                            record.BeforeRightClickHandler.Equals(value))
                         {
                             sinks.RemoveAt(i);
-                            connectionPoint.Unadvise(obj.AdviseCookie);
+                            connectionPoint.Unadvise(record.AdviseCookie);
                             if (count > 1)
                             {
                                 break;
@@ -573,11 +573,11 @@ internal sealed partial class EventSink
                     FindChartEventsConnectionPoint();
                 }
 
-                var nvobj = new AdviseRecord();
-                connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.AdviseCookie = dwCookie;
-                nvobj.MouseMoveHandler = value;
-                sinks.Add(nvobj);
+                var record = new AdviseRecord();
+                connectionPoint.Advise(record, out var dwCookie);
+                record.AdviseCookie = dwCookie;
+                record.MouseMoveHandler = value;
+                sinks.Add(record);
             }
             finally
             {
@@ -597,12 +597,12 @@ internal sealed partial class EventSink
                     if (i < count)
                         do
                         {
-                            var obj = (AdviseRecord)sinks[i];
-                            if (obj.MouseMoveHandler != null &&
-                                obj.MouseMoveHandler.Equals(value))
+                            var record = (AdviseRecord)sinks[i];
+                            if (record.MouseMoveHandler != null &&
+                                record.MouseMoveHandler.Equals(value))
                             {
                                 sinks.RemoveAt(i);
-                                connectionPoint.Unadvise(obj.AdviseCookie);
+                                connectionPoint.Unadvise(record.AdviseCookie);
                                 if (count > 1)
                                 {
                                     break;
@@ -640,11 +640,11 @@ internal sealed partial class EventSink
                     FindChartEventsConnectionPoint();
                 }
 
-                var nvobj = new AdviseRecord();
-                connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.AdviseCookie = dwCookie;
-                nvobj.MouseUpHandler = value;
-                sinks.Add(nvobj);
+                var record = new AdviseRecord();
+                connectionPoint.Advise(record, out var dwCookie);
+                record.AdviseCookie = dwCookie;
+                record.MouseUpHandler = value;
+                sinks.Add(record);
             }
             finally
             {
@@ -664,12 +664,12 @@ internal sealed partial class EventSink
                     if (i < count)
                         do
                         {
-                            var obj = (AdviseRecord)sinks[i];
-                            if (obj.MouseUpHandler != null &&
-                                obj.MouseUpHandler.Equals(value))
+                            var record = (AdviseRecord)sinks[i];
+                            if (record.MouseUpHandler != null &&
+                                record.MouseUpHandler.Equals(value))
                             {
                                 sinks.RemoveAt(i);
-                                connectionPoint.Unadvise(obj.AdviseCookie);
+                                connectionPoint.Unadvise(record.AdviseCookie);
                                 if (count > 1)
                                 {
                                     break;
@@ -707,11 +707,11 @@ internal sealed partial class EventSink
                     FindChartEventsConnectionPoint();
                 }
 
-                var nvobj = new AdviseRecord();
-                connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.AdviseCookie = dwCookie;
-                nvobj.MouseDownHandler = value;
-                sinks.Add(nvobj);
+                var record = new AdviseRecord();
+                connectionPoint.Advise(record, out var dwCookie);
+                record.AdviseCookie = dwCookie;
+                record.MouseDownHandler = value;
+                sinks.Add(record);
             }
             finally
             {
@@ -731,12 +731,12 @@ internal sealed partial class EventSink
                     if (i < count)
                         do
                         {
-                            var obj = (AdviseRecord)sinks[i];
-                            if (obj.MouseDownHandler != null &&
-                                obj.MouseDownHandler.Equals(value))
+                            var record = (AdviseRecord)sinks[i];
+                            if (record.MouseDownHandler != null &&
+                                record.MouseDownHandler.Equals(value))
                             {
                                 sinks.RemoveAt(i);
-                                connectionPoint.Unadvise(obj.AdviseCookie);
+                                connectionPoint.Unadvise(record.AdviseCookie);
                                 if (count > 1)
                                 {
                                     break;
@@ -774,11 +774,11 @@ internal sealed partial class EventSink
                     FindChartEventsConnectionPoint();
                 }
 
-                var nvobj = new AdviseRecord();
-                connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.AdviseCookie = dwCookie;
-                nvobj.ResizeHandler = value;
-                sinks.Add(nvobj);
+                var record = new AdviseRecord();
+                connectionPoint.Advise(record, out var dwCookie);
+                record.AdviseCookie = dwCookie;
+                record.ResizeHandler = value;
+                sinks.Add(record);
             }
             finally
             {
@@ -798,12 +798,12 @@ internal sealed partial class EventSink
                 if (i < count)
                     do
                     {
-                        var obj = (AdviseRecord)sinks[i];
-                        if (obj.ResizeHandler != null &&
-                            obj.ResizeHandler.Equals(value))
+                        var record = (AdviseRecord)sinks[i];
+                        if (record.ResizeHandler != null &&
+                            record.ResizeHandler.Equals(value))
                         {
                             sinks.RemoveAt(i);
-                            connectionPoint.Unadvise(obj.AdviseCookie);
+                            connectionPoint.Unadvise(record.AdviseCookie);
                             if (count > 1)
                             {
                                 break;
@@ -840,11 +840,11 @@ internal sealed partial class EventSink
                     FindChartEventsConnectionPoint();
                 }
 
-                var nvobj = new AdviseRecord();
-                connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.AdviseCookie = dwCookie;
-                nvobj.DeactivateHandler = value;
-                sinks.Add(nvobj);
+                var record = new AdviseRecord();
+                connectionPoint.Advise(record, out var dwCookie);
+                record.AdviseCookie = dwCookie;
+                record.DeactivateHandler = value;
+                sinks.Add(record);
             }
             finally
             {
@@ -864,12 +864,12 @@ internal sealed partial class EventSink
                     if (i < count)
                         do
                         {
-                            var obj = (AdviseRecord)sinks[i];
-                            if (obj.DeactivateHandler != null &&
-                                obj.DeactivateHandler.Equals(value))
+                            var record = (AdviseRecord)sinks[i];
+                            if (record.DeactivateHandler != null &&
+                                record.DeactivateHandler.Equals(value))
                             {
                                 sinks.RemoveAt(i);
-                                connectionPoint.Unadvise(obj.AdviseCookie);
+                                connectionPoint.Unadvise(record.AdviseCookie);
                                 if (count > 1)
                                 {
                                     break;
@@ -907,11 +907,11 @@ internal sealed partial class EventSink
                     FindChartEventsConnectionPoint();
                 }
 
-                var nvobj = new AdviseRecord();
-                connectionPoint.Advise(nvobj, out var dwCookie);
-                nvobj.AdviseCookie = dwCookie;
-                nvobj.ActivateHandler = value;
-                sinks.Add(nvobj);
+                var record = new AdviseRecord();
+                connectionPoint.Advise(record, out var dwCookie);
+                record.AdviseCookie = dwCookie;
+                record.ActivateHandler = value;
+                sinks.Add(record);
             }
             finally
             {
@@ -931,11 +931,11 @@ internal sealed partial class EventSink
                     if (i < count)
                         do
                         {
-                            var obj = (AdviseRecord)sinks[i];
-                            if (obj.ActivateHandler != null && obj.ActivateHandler.Equals(value))
+                            var record = (AdviseRecord)sinks[i];
+                            if (record.ActivateHandler != null && record.ActivateHandler.Equals(value))
                             {
                                 sinks.RemoveAt(i);
-                                connectionPoint.Unadvise(obj.AdviseCookie);
+                                connectionPoint.Unadvise(record.AdviseCookie);
                                 if (count > 1)
                                 {
                                     break;
