@@ -1731,9 +1731,9 @@ namespace ComEventSinks
     /// The argument must implement the connection point container interface, or the cast throws
     /// InvalidCastException. No connection is made here; that waits for the first handler.
     /// </summary>
-    public WordApplicationEventSink(object o)
+    public WordApplicationEventSink(object container)
     {
-      this.connectionPointContainer = (UCOMIConnectionPointContainer) o;
+      this.connectionPointContainer = (UCOMIConnectionPointContainer) container;
     }
 
     public void Dispose()
