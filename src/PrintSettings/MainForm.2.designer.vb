@@ -74,10 +74,10 @@ Partial Public Class MainForm
         Me.dlgScan = New System.Windows.Forms.FolderBrowserDialog
         Me.dlgToSave = New System.Windows.Forms.SaveFileDialog
         Me.panTool = New System.Windows.Forms.Panel
-        Me.btnColorType = New Divider(Me.components)
-        Me.btnSend2 = New Divider(Me.components)
-        Me.btnRotate = New Divider(Me.components)
-        Me.btnColorStyle = New Divider(Me.components)
+        Me.divider1 = New Divider(Me.components)
+        Me.divider2 = New Divider(Me.components)
+        Me.divider3 = New Divider(Me.components)
+        Me.divider4 = New Divider(Me.components)
         Me.btnAdd = New ImageButton
         Me.btnRemove = New ImageButton
         Me.btnClear = New ImageButton
@@ -754,33 +754,33 @@ Partial Public Class MainForm
         Me.panTool.Size = New System.Drawing.Size(896, 76)
         Me.panTool.TabIndex = 30
         '
-        'btnColorType
+        'divider1
         '
-        Me.btnColorType.Location = New System.Drawing.Point(795, 32)
-        Me.btnColorType.Name = "btnColorType"
-        Me.btnColorType.Size = New System.Drawing.Size(1, 76)
-        Me.btnColorType.TabIndex = 21
+        Me.divider1.Location = New System.Drawing.Point(795, 32)
+        Me.divider1.Name = "btnColorType"
+        Me.divider1.Size = New System.Drawing.Size(1, 76)
+        Me.divider1.TabIndex = 21
         '
-        'btnSend2
+        'divider2
         '
-        Me.btnSend2.Location = New System.Drawing.Point(599, 32)
-        Me.btnSend2.Name = "btnSend2"
-        Me.btnSend2.Size = New System.Drawing.Size(1, 76)
-        Me.btnSend2.TabIndex = 17
+        Me.divider2.Location = New System.Drawing.Point(599, 32)
+        Me.divider2.Name = "btnSend2"
+        Me.divider2.Size = New System.Drawing.Size(1, 76)
+        Me.divider2.TabIndex = 17
         '
-        'btnRotate
+        'divider3
         '
-        Me.btnRotate.Location = New System.Drawing.Point(469, 32)
-        Me.btnRotate.Name = "btnRotate"
-        Me.btnRotate.Size = New System.Drawing.Size(1, 76)
-        Me.btnRotate.TabIndex = 13
+        Me.divider3.Location = New System.Drawing.Point(469, 32)
+        Me.divider3.Name = "btnRotate"
+        Me.divider3.Size = New System.Drawing.Size(1, 76)
+        Me.divider3.TabIndex = 13
         '
-        'btnColorStyle
+        'divider4
         '
-        Me.btnColorStyle.Location = New System.Drawing.Point(197, 32)
-        Me.btnColorStyle.Name = "btnColorStyle"
-        Me.btnColorStyle.Size = New System.Drawing.Size(1, 76)
-        Me.btnColorStyle.TabIndex = 8
+        Me.divider4.Location = New System.Drawing.Point(197, 32)
+        Me.divider4.Name = "btnColorStyle"
+        Me.divider4.Size = New System.Drawing.Size(1, 76)
+        Me.divider4.TabIndex = 8
         '
         'btnAdd
         '
@@ -924,10 +924,10 @@ Partial Public Class MainForm
         Me.Controls.Add(Me.btnClear)
         Me.Controls.Add(Me.btnRemove)
         Me.Controls.Add(Me.btnAdd)
-        Me.Controls.Add(Me.btnColorType)
-        Me.Controls.Add(Me.btnSend2)
-        Me.Controls.Add(Me.btnRotate)
-        Me.Controls.Add(Me.btnColorStyle)
+        Me.Controls.Add(Me.divider1)
+        Me.Controls.Add(Me.divider2)
+        Me.Controls.Add(Me.divider3)
+        Me.Controls.Add(Me.divider4)
         Me.Controls.Add(Me.panRight)
         Me.Controls.Add(Me.lsvMain)
         Me.Controls.Add(Me.stsMain)
@@ -954,10 +954,10 @@ Partial Public Class MainForm
         Me.Controls.SetChildIndex(Me.stsMain, 0)
         Me.Controls.SetChildIndex(Me.lsvMain, 0)
         Me.Controls.SetChildIndex(Me.panRight, 0)
-        Me.Controls.SetChildIndex(Me.btnColorStyle, 0)
-        Me.Controls.SetChildIndex(Me.btnRotate, 0)
-        Me.Controls.SetChildIndex(Me.btnSend2, 0)
-        Me.Controls.SetChildIndex(Me.btnColorType, 0)
+        Me.Controls.SetChildIndex(Me.divider4, 0)
+        Me.Controls.SetChildIndex(Me.divider3, 0)
+        Me.Controls.SetChildIndex(Me.divider2, 0)
+        Me.Controls.SetChildIndex(Me.divider1, 0)
         Me.Controls.SetChildIndex(Me.btnAdd, 0)
         Me.Controls.SetChildIndex(Me.btnRemove, 0)
         Me.Controls.SetChildIndex(Me.btnClear, 0)

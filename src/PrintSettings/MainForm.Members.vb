@@ -69,10 +69,10 @@ Partial Public Class MainForm
     Friend dlgScan As FolderBrowserDialog
     Friend dlgToSave As SaveFileDialog
     Friend panTool As Panel
-    Friend btnColorType As Divider
-    Friend btnSend2 As Divider
-    Friend btnRotate As Divider
-    Friend btnColorStyle As Divider
+    Friend divider1 As Divider
+    Friend divider2 As Divider
+    Friend divider3 As Divider
+    Friend divider4 As Divider
     Friend btnAdd As ImageButton
     Friend btnRemove As ImageButton
     Friend btnClear As ImageButton
