@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Public Class MainFormTests
     <Fact>
     Public Sub DroppedFilesShowInTheListAndRemoveAndClearTakeThemOut()
@@ -10,7 +8,7 @@ Public Class MainFormTests
                     Assert.True(form.lblDrag.AllowDrop)
                     Dim files As String() = {"a.doc", "b.xls", "c.pdf"}
                     Dim drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, files), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
-                    GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.lsvMain, {drop})
+                    GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.lsvMain, {drop})
                     Assert.Equal(files, form.lsvMain.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
                     Assert.False(form.btnUp.Enabled)
 
