@@ -8,24 +8,24 @@ namespace OptionsDialogs
     // called without one give their own name as an opaque token (their text is not in the first commit).
     public partial class OptionsForm : Form
     {
-        private System.ComponentModel.IContainer dVA4tGjidb1;
-        private System.Windows.Forms.Button OUe4t5Hy5rV;
-        private System.Windows.Forms.Button SfH4tJoqiLt;
-        private System.Windows.Forms.TabControl uuh4tDeBEXU;
-        private System.Windows.Forms.TabPage hqy4tdJP2xn;
-        private System.Windows.Forms.CheckedListBox uaZ4t3CgACv;
-        private System.Windows.Forms.TabPage xeo4tYh6eZx;
-        private System.Windows.Forms.CheckedListBox kDS4tKbng5U;
-        private System.Windows.Forms.TabPage MjA4tFd65dH;
-        private System.Windows.Forms.CheckedListBox Evp4tPSrrmv;
-        private System.Windows.Forms.TabPage RMp4tNoK7fn;
-        private System.Windows.Forms.CheckBox XBn4tB3clHg;
-        private System.Windows.Forms.ToolTip ef74tkOcJLd;
-        private System.Windows.Forms.Button OJU4tTrKFnQ;
-        private System.Windows.Forms.CheckBox e7d4tAdX39H;
-        private System.Windows.Forms.CheckBox Xdm4tOh0ZyD;
-        private System.Windows.Forms.CheckBox Gks4tf1jMSO;
-        private System.Windows.Forms.CheckBox TeW4tSfpvrL;
+        private System.ComponentModel.IContainer components;
+        private System.Windows.Forms.Button cancelButton;
+        private System.Windows.Forms.Button okButton;
+        private System.Windows.Forms.TabControl tabControl;
+        private System.Windows.Forms.TabPage tabPage1;
+        private System.Windows.Forms.CheckedListBox checkedListBox1;
+        private System.Windows.Forms.TabPage tabPage2;
+        private System.Windows.Forms.CheckedListBox checkedListBox2;
+        private System.Windows.Forms.TabPage tabPage3;
+        private System.Windows.Forms.CheckedListBox checkedListBox3;
+        private System.Windows.Forms.TabPage tabPage4;
+        private System.Windows.Forms.CheckBox checkBox1;
+        private System.Windows.Forms.ToolTip toolTip;
+        private System.Windows.Forms.Button button1;
+        private System.Windows.Forms.CheckBox checkBox2;
+        private System.Windows.Forms.CheckBox checkBox3;
+        private System.Windows.Forms.CheckBox checkBox4;
+        private System.Windows.Forms.CheckBox checkBox5;
 
         public OptionsForm()
         {
@@ -34,9 +34,9 @@ namespace OptionsDialogs
 
         protected override void Dispose(bool disposing)
         {
-            if (disposing && (this.dVA4tGjidb1 != null))
+            if (disposing && (this.components != null))
             {
-                this.dVA4tGjidb1.Dispose();
+                this.components.Dispose();
             }
             base.Dispose(disposing);
         }
@@ -55,26 +55,26 @@ namespace OptionsDialogs
         // The three check lists show the item under the pointer in the dialog's tool tip.
         private void Qoe4k0OPmfP(object sender, MouseEventArgs e)
         {
-            this.ShowItemToolTip(this.uaZ4t3CgACv, e);
+            this.ShowItemToolTip(this.checkedListBox1, e);
         }
 
         private void qoq4BDBpNsp(object sender, MouseEventArgs e)
         {
-            this.ShowItemToolTip(this.kDS4tKbng5U, e);
+            this.ShowItemToolTip(this.checkedListBox2, e);
         }
 
         private void tpD4KldnKZ2(object sender, MouseEventArgs e)
         {
-            this.ShowItemToolTip(this.Evp4tPSrrmv, e);
+            this.ShowItemToolTip(this.checkedListBox3, e);
         }
 
         private void ShowItemToolTip(CheckedListBox list, MouseEventArgs e)
         {
             int index = list.IndexFromPoint(e.Location);
             string text = index < 0 ? string.Empty : list.GetItemText(list.Items[index]);
-            if (this.ef74tkOcJLd.GetToolTip(list) != text)
+            if (this.toolTip.GetToolTip(list) != text)
             {
-                this.ef74tkOcJLd.SetToolTip(list, text);
+                this.toolTip.SetToolTip(list, text);
             }
         }
 

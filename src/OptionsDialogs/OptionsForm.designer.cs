@@ -12,81 +12,81 @@ namespace OptionsDialogs
     {
         private void InitializeComponent()
         {
-            this.dVA4tGjidb1 = new System.ComponentModel.Container();
-            this.OUe4t5Hy5rV = new System.Windows.Forms.Button();
-            this.SfH4tJoqiLt = new System.Windows.Forms.Button();
-            this.uuh4tDeBEXU = new System.Windows.Forms.TabControl();
-            this.hqy4tdJP2xn = new System.Windows.Forms.TabPage();
-            this.uaZ4t3CgACv = new System.Windows.Forms.CheckedListBox();
-            this.xeo4tYh6eZx = new System.Windows.Forms.TabPage();
-            this.kDS4tKbng5U = new System.Windows.Forms.CheckedListBox();
-            this.MjA4tFd65dH = new System.Windows.Forms.TabPage();
-            this.Evp4tPSrrmv = new System.Windows.Forms.CheckedListBox();
-            this.RMp4tNoK7fn = new System.Windows.Forms.TabPage();
-            this.XBn4tB3clHg = new System.Windows.Forms.CheckBox();
-            this.ef74tkOcJLd = new System.Windows.Forms.ToolTip(this.dVA4tGjidb1);
-            this.OJU4tTrKFnQ = new System.Windows.Forms.Button();
-            this.e7d4tAdX39H = new System.Windows.Forms.CheckBox();
-            this.Xdm4tOh0ZyD = new System.Windows.Forms.CheckBox();
-            this.Gks4tf1jMSO = new System.Windows.Forms.CheckBox();
-            this.TeW4tSfpvrL = new System.Windows.Forms.CheckBox();
-            this.uuh4tDeBEXU.SuspendLayout();
-            this.hqy4tdJP2xn.SuspendLayout();
-            this.xeo4tYh6eZx.SuspendLayout();
-            this.MjA4tFd65dH.SuspendLayout();
-            this.RMp4tNoK7fn.SuspendLayout();
+            this.components = new System.ComponentModel.Container();
+            this.cancelButton = new System.Windows.Forms.Button();
+            this.okButton = new System.Windows.Forms.Button();
+            this.tabControl = new System.Windows.Forms.TabControl();
+            this.tabPage1 = new System.Windows.Forms.TabPage();
+            this.checkedListBox1 = new System.Windows.Forms.CheckedListBox();
+            this.tabPage2 = new System.Windows.Forms.TabPage();
+            this.checkedListBox2 = new System.Windows.Forms.CheckedListBox();
+            this.tabPage3 = new System.Windows.Forms.TabPage();
+            this.checkedListBox3 = new System.Windows.Forms.CheckedListBox();
+            this.tabPage4 = new System.Windows.Forms.TabPage();
+            this.checkBox1 = new System.Windows.Forms.CheckBox();
+            this.toolTip = new System.Windows.Forms.ToolTip(this.components);
+            this.button1 = new System.Windows.Forms.Button();
+            this.checkBox2 = new System.Windows.Forms.CheckBox();
+            this.checkBox3 = new System.Windows.Forms.CheckBox();
+            this.checkBox4 = new System.Windows.Forms.CheckBox();
+            this.checkBox5 = new System.Windows.Forms.CheckBox();
+            this.tabControl.SuspendLayout();
+            this.tabPage1.SuspendLayout();
+            this.tabPage2.SuspendLayout();
+            this.tabPage3.SuspendLayout();
+            this.tabPage4.SuspendLayout();
             this.SuspendLayout();
             //
-            // OUe4t5Hy5rV
+            // cancelButton
             //
-            this.OUe4t5Hy5rV.DialogResult = System.Windows.Forms.DialogResult.Cancel;
-            this.OUe4t5Hy5rV.FlatAppearance.BorderColor = System.Drawing.Color.DarkGray;
-            this.OUe4t5Hy5rV.Location = new System.Drawing.Point(421, 380);
-            this.OUe4t5Hy5rV.Name = Resources2.StringTable.GetString(9072);
-            this.OUe4t5Hy5rV.Size = new System.Drawing.Size(15, 75);
-            this.OUe4t5Hy5rV.TabIndex = 173;
-            this.OUe4t5Hy5rV.Text = this.y8v4yfItVk8(Resources2.StringTable.GetString(115304));
-            this.OUe4t5Hy5rV.UseVisualStyleBackColor = true;
-            this.OUe4t5Hy5rV.Click += new System.EventHandler(this.wwb4DvfHlIE);
+            this.cancelButton.DialogResult = System.Windows.Forms.DialogResult.Cancel;
+            this.cancelButton.FlatAppearance.BorderColor = System.Drawing.Color.DarkGray;
+            this.cancelButton.Location = new System.Drawing.Point(421, 380);
+            this.cancelButton.Name = Resources2.StringTable.GetString(9072);
+            this.cancelButton.Size = new System.Drawing.Size(15, 75);
+            this.cancelButton.TabIndex = 173;
+            this.cancelButton.Text = this.y8v4yfItVk8(Resources2.StringTable.GetString(115304));
+            this.cancelButton.UseVisualStyleBackColor = true;
+            this.cancelButton.Click += new System.EventHandler(this.wwb4DvfHlIE);
             //
-            // SfH4tJoqiLt
+            // okButton
             //
-            this.SfH4tJoqiLt.FlatAppearance.BorderColor = System.Drawing.Color.DarkGray;
-            this.SfH4tJoqiLt.Location = new System.Drawing.Point(332, 379);
-            this.SfH4tJoqiLt.Name = Resources2.StringTable.GetString(9088);
-            this.SfH4tJoqiLt.Size = new System.Drawing.Size(110, 84);
-            this.SfH4tJoqiLt.TabIndex = 36;
-            this.SfH4tJoqiLt.Text = this.AC442NRvMLf(Resources2.StringTable.GetString(115332));
-            this.SfH4tJoqiLt.UseVisualStyleBackColor = true;
-            this.SfH4tJoqiLt.Click += new System.EventHandler(this.sR54n545d34);
+            this.okButton.FlatAppearance.BorderColor = System.Drawing.Color.DarkGray;
+            this.okButton.Location = new System.Drawing.Point(332, 379);
+            this.okButton.Name = Resources2.StringTable.GetString(9088);
+            this.okButton.Size = new System.Drawing.Size(110, 84);
+            this.okButton.TabIndex = 36;
+            this.okButton.Text = this.AC442NRvMLf(Resources2.StringTable.GetString(115332));
+            this.okButton.UseVisualStyleBackColor = true;
+            this.okButton.Click += new System.EventHandler(this.sR54n545d34);
             //
-            // uuh4tDeBEXU
+            // tabControl
             //
-            this.uuh4tDeBEXU.Controls.Add(this.hqy4tdJP2xn);
-            this.uuh4tDeBEXU.Controls.Add(this.xeo4tYh6eZx);
-            this.uuh4tDeBEXU.Controls.Add(this.MjA4tFd65dH);
-            this.uuh4tDeBEXU.Controls.Add(this.RMp4tNoK7fn);
-            this.uuh4tDeBEXU.Location = new System.Drawing.Point(109, 142);
-            this.uuh4tDeBEXU.Name = Resources2.StringTable.GetString(9104);
-            this.uuh4tDeBEXU.SelectedIndex = 0;
-            this.uuh4tDeBEXU.Size = new System.Drawing.Size(487, 336);
-            this.uuh4tDeBEXU.TabIndex = 183;
+            this.tabControl.Controls.Add(this.tabPage1);
+            this.tabControl.Controls.Add(this.tabPage2);
+            this.tabControl.Controls.Add(this.tabPage3);
+            this.tabControl.Controls.Add(this.tabPage4);
+            this.tabControl.Location = new System.Drawing.Point(109, 142);
+            this.tabControl.Name = Resources2.StringTable.GetString(9104);
+            this.tabControl.SelectedIndex = 0;
+            this.tabControl.Size = new System.Drawing.Size(487, 336);
+            this.tabControl.TabIndex = 183;
             //
-            // hqy4tdJP2xn
+            // tabPage1
             //
-            this.hqy4tdJP2xn.Controls.Add(this.uaZ4t3CgACv);
-            this.hqy4tdJP2xn.Location = new System.Drawing.Point(164, 151);
-            this.hqy4tdJP2xn.Name = Resources2.StringTable.GetString(9172);
-            this.hqy4tdJP2xn.Padding = new System.Windows.Forms.Padding(157);
-            this.hqy4tdJP2xn.Size = new System.Drawing.Size(481, 312);
-            this.hqy4tdJP2xn.TabIndex = 162;
-            this.hqy4tdJP2xn.Text = this.cqK4WzYiiPT();
-            this.hqy4tdJP2xn.UseVisualStyleBackColor = true;
+            this.tabPage1.Controls.Add(this.checkedListBox1);
+            this.tabPage1.Location = new System.Drawing.Point(164, 151);
+            this.tabPage1.Name = Resources2.StringTable.GetString(9172);
+            this.tabPage1.Padding = new System.Windows.Forms.Padding(157);
+            this.tabPage1.Size = new System.Drawing.Size(481, 312);
+            this.tabPage1.TabIndex = 162;
+            this.tabPage1.Text = this.cqK4WzYiiPT();
+            this.tabPage1.UseVisualStyleBackColor = true;
             //
-            // uaZ4t3CgACv
+            // checkedListBox1
             //
-            this.uaZ4t3CgACv.FormattingEnabled = true;
-            this.uaZ4t3CgACv.Items.AddRange(new object[] {
+            this.checkedListBox1.FormattingEnabled = true;
+            this.checkedListBox1.Items.AddRange(new object[] {
             this.vRG4vUIhD0t(),
             this.L7c4pR1osSj(),
             this.XHs4xu7E0tu(Resources2.StringTable.GetString(115360)),
@@ -104,27 +104,27 @@ namespace OptionsDialogs
             this.Sti4Epl4Zsx(Resources2.StringTable.GetString(115516)),
             this.usq4bQAWM7b(),
             this.kFo4vcsBa6w()});
-            this.uaZ4t3CgACv.Location = new System.Drawing.Point(188, 40);
-            this.uaZ4t3CgACv.Name = Resources2.StringTable.GetString(9188);
-            this.uaZ4t3CgACv.Size = new System.Drawing.Size(469, 294);
-            this.uaZ4t3CgACv.TabIndex = 226;
-            this.uaZ4t3CgACv.MouseMove += new System.Windows.Forms.MouseEventHandler(this.Qoe4k0OPmfP);
+            this.checkedListBox1.Location = new System.Drawing.Point(188, 40);
+            this.checkedListBox1.Name = Resources2.StringTable.GetString(9188);
+            this.checkedListBox1.Size = new System.Drawing.Size(469, 294);
+            this.checkedListBox1.TabIndex = 226;
+            this.checkedListBox1.MouseMove += new System.Windows.Forms.MouseEventHandler(this.Qoe4k0OPmfP);
             //
-            // xeo4tYh6eZx
+            // tabPage2
             //
-            this.xeo4tYh6eZx.Controls.Add(this.kDS4tKbng5U);
-            this.xeo4tYh6eZx.Location = new System.Drawing.Point(149, 56);
-            this.xeo4tYh6eZx.Name = Resources2.StringTable.GetString(9256);
-            this.xeo4tYh6eZx.Padding = new System.Windows.Forms.Padding(94);
-            this.xeo4tYh6eZx.Size = new System.Drawing.Size(482, 310);
-            this.xeo4tYh6eZx.TabIndex = 22;
-            this.xeo4tYh6eZx.Text = this.t0842RBJHj2(Resources2.StringTable.GetString(115568));
-            this.xeo4tYh6eZx.UseVisualStyleBackColor = true;
+            this.tabPage2.Controls.Add(this.checkedListBox2);
+            this.tabPage2.Location = new System.Drawing.Point(149, 56);
+            this.tabPage2.Name = Resources2.StringTable.GetString(9256);
+            this.tabPage2.Padding = new System.Windows.Forms.Padding(94);
+            this.tabPage2.Size = new System.Drawing.Size(482, 310);
+            this.tabPage2.TabIndex = 22;
+            this.tabPage2.Text = this.t0842RBJHj2(Resources2.StringTable.GetString(115568));
+            this.tabPage2.UseVisualStyleBackColor = true;
             //
-            // kDS4tKbng5U
+            // checkedListBox2
             //
-            this.kDS4tKbng5U.FormattingEnabled = true;
-            this.kDS4tKbng5U.Items.AddRange(new object[] {
+            this.checkedListBox2.FormattingEnabled = true;
+            this.checkedListBox2.Items.AddRange(new object[] {
             this.muI4xICZaY6(Resources2.StringTable.GetString(115596)),
             this.lbH4vSjamrl(),
             this.yFR4Ec4QDs0(),
@@ -167,26 +167,26 @@ namespace OptionsDialogs
             this.UQY4RqoaylT(),
             this.M2Y4xpH6e6U(Resources2.StringTable.GetString(116532)),
             this.Gi14Xqrgbbf()});
-            this.kDS4tKbng5U.Location = new System.Drawing.Point(123, 104);
-            this.kDS4tKbng5U.Name = Resources2.StringTable.GetString(9310);
-            this.kDS4tKbng5U.Size = new System.Drawing.Size(471, 278);
-            this.kDS4tKbng5U.TabIndex = 47;
-            this.kDS4tKbng5U.MouseMove += new System.Windows.Forms.MouseEventHandler(this.qoq4BDBpNsp);
+            this.checkedListBox2.Location = new System.Drawing.Point(123, 104);
+            this.checkedListBox2.Name = Resources2.StringTable.GetString(9310);
+            this.checkedListBox2.Size = new System.Drawing.Size(471, 278);
+            this.checkedListBox2.TabIndex = 47;
+            this.checkedListBox2.MouseMove += new System.Windows.Forms.MouseEventHandler(this.qoq4BDBpNsp);
             //
-            // MjA4tFd65dH
+            // tabPage3
             //
-            this.MjA4tFd65dH.Controls.Add(this.Evp4tPSrrmv);
-            this.MjA4tFd65dH.Location = new System.Drawing.Point(98, 60);
-            this.MjA4tFd65dH.Name = Resources2.StringTable.GetString(9394);
-            this.MjA4tFd65dH.Size = new System.Drawing.Size(481, 312);
-            this.MjA4tFd65dH.TabIndex = 34;
-            this.MjA4tFd65dH.Text = this.dwC4yIIULuP();
-            this.MjA4tFd65dH.UseVisualStyleBackColor = true;
+            this.tabPage3.Controls.Add(this.checkedListBox3);
+            this.tabPage3.Location = new System.Drawing.Point(98, 60);
+            this.tabPage3.Name = Resources2.StringTable.GetString(9394);
+            this.tabPage3.Size = new System.Drawing.Size(481, 312);
+            this.tabPage3.TabIndex = 34;
+            this.tabPage3.Text = this.dwC4yIIULuP();
+            this.tabPage3.UseVisualStyleBackColor = true;
             //
-            // Evp4tPSrrmv
+            // checkedListBox3
             //
-            this.Evp4tPSrrmv.FormattingEnabled = true;
-            this.Evp4tPSrrmv.Items.AddRange(new object[] {
+            this.checkedListBox3.FormattingEnabled = true;
+            this.checkedListBox3.Items.AddRange(new object[] {
             this.lEC4W6apyZj(Resources2.StringTable.GetString(116584)),
             this.aTR4u8ejUSi(),
             this.k5N46xhACtZ(),
@@ -212,111 +212,111 @@ namespace OptionsDialogs
             this.aIL4WFgSc8A(),
             this.pJ54b5RNPIO(Resources2.StringTable.GetString(117000)),
             this.v5k4vieNm6V()});
-            this.Evp4tPSrrmv.Location = new System.Drawing.Point(34, 7);
-            this.Evp4tPSrrmv.Name = Resources2.StringTable.GetString(9502);
-            this.Evp4tPSrrmv.Size = new System.Drawing.Size(472, 278);
-            this.Evp4tPSrrmv.TabIndex = 115;
-            this.Evp4tPSrrmv.MouseMove += new System.Windows.Forms.MouseEventHandler(this.tpD4KldnKZ2);
+            this.checkedListBox3.Location = new System.Drawing.Point(34, 7);
+            this.checkedListBox3.Name = Resources2.StringTable.GetString(9502);
+            this.checkedListBox3.Size = new System.Drawing.Size(472, 278);
+            this.checkedListBox3.TabIndex = 115;
+            this.checkedListBox3.MouseMove += new System.Windows.Forms.MouseEventHandler(this.tpD4KldnKZ2);
             //
-            // RMp4tNoK7fn
+            // tabPage4
             //
-            this.RMp4tNoK7fn.Controls.Add(this.XBn4tB3clHg);
-            this.RMp4tNoK7fn.Location = new System.Drawing.Point(123, 100);
-            this.RMp4tNoK7fn.Name = Resources2.StringTable.GetString(9518);
-            this.RMp4tNoK7fn.Size = new System.Drawing.Size(478, 308);
-            this.RMp4tNoK7fn.TabIndex = 238;
-            this.RMp4tNoK7fn.Text = this.u7e4Yziy3Ov(Resources2.StringTable.GetString(117052));
-            this.RMp4tNoK7fn.UseVisualStyleBackColor = true;
+            this.tabPage4.Controls.Add(this.checkBox1);
+            this.tabPage4.Location = new System.Drawing.Point(123, 100);
+            this.tabPage4.Name = Resources2.StringTable.GetString(9518);
+            this.tabPage4.Size = new System.Drawing.Size(478, 308);
+            this.tabPage4.TabIndex = 238;
+            this.tabPage4.Text = this.u7e4Yziy3Ov(Resources2.StringTable.GetString(117052));
+            this.tabPage4.UseVisualStyleBackColor = true;
             //
-            // XBn4tB3clHg
+            // checkBox1
             //
-            this.XBn4tB3clHg.AutoSize = true;
-            this.XBn4tB3clHg.Checked = true;
-            this.XBn4tB3clHg.CheckState = System.Windows.Forms.CheckState.Checked;
-            this.XBn4tB3clHg.Location = new System.Drawing.Point(131, 19);
-            this.XBn4tB3clHg.Name = Resources2.StringTable.GetString(21406);
-            this.XBn4tB3clHg.Size = new System.Drawing.Size(91, 221);
-            this.XBn4tB3clHg.TabIndex = 231;
-            this.XBn4tB3clHg.Text = this.dcI4YSBy2EC();
-            this.XBn4tB3clHg.UseVisualStyleBackColor = true;
+            this.checkBox1.AutoSize = true;
+            this.checkBox1.Checked = true;
+            this.checkBox1.CheckState = System.Windows.Forms.CheckState.Checked;
+            this.checkBox1.Location = new System.Drawing.Point(131, 19);
+            this.checkBox1.Name = Resources2.StringTable.GetString(21406);
+            this.checkBox1.Size = new System.Drawing.Size(91, 221);
+            this.checkBox1.TabIndex = 231;
+            this.checkBox1.Text = this.dcI4YSBy2EC();
+            this.checkBox1.UseVisualStyleBackColor = true;
             //
-            // OJU4tTrKFnQ
+            // button1
             //
-            this.OJU4tTrKFnQ.FlatAppearance.BorderColor = System.Drawing.Color.DarkGray;
-            this.OJU4tTrKFnQ.Location = new System.Drawing.Point(67, 379);
-            this.OJU4tTrKFnQ.Name = Resources2.StringTable.GetString(21424);
-            this.OJU4tTrKFnQ.Size = new System.Drawing.Size(95, 192);
-            this.OJU4tTrKFnQ.TabIndex = 54;
-            this.OJU4tTrKFnQ.Text = this.ojY4wg4naaQ();
-            this.OJU4tTrKFnQ.UseVisualStyleBackColor = true;
-            this.OJU4tTrKFnQ.Click += new System.EventHandler(this.l2A45bWTUYg);
+            this.button1.FlatAppearance.BorderColor = System.Drawing.Color.DarkGray;
+            this.button1.Location = new System.Drawing.Point(67, 379);
+            this.button1.Name = Resources2.StringTable.GetString(21424);
+            this.button1.Size = new System.Drawing.Size(95, 192);
+            this.button1.TabIndex = 54;
+            this.button1.Text = this.ojY4wg4naaQ();
+            this.button1.UseVisualStyleBackColor = true;
+            this.button1.Click += new System.EventHandler(this.l2A45bWTUYg);
             //
-            // e7d4tAdX39H
+            // checkBox2
             //
-            this.e7d4tAdX39H.AutoSize = true;
-            this.e7d4tAdX39H.Checked = true;
-            this.e7d4tAdX39H.CheckState = System.Windows.Forms.CheckState.Checked;
-            this.e7d4tAdX39H.Location = new System.Drawing.Point(245, 74);
-            this.e7d4tAdX39H.Name = Resources2.StringTable.GetString(21442);
-            this.e7d4tAdX39H.Size = new System.Drawing.Size(251, 120);
-            this.e7d4tAdX39H.TabIndex = 212;
-            this.e7d4tAdX39H.Text = this.R3a4WrUbVC6();
-            this.e7d4tAdX39H.UseVisualStyleBackColor = true;
-            this.e7d4tAdX39H.CheckedChanged += new System.EventHandler(this.wwj4HVC9JiA);
+            this.checkBox2.AutoSize = true;
+            this.checkBox2.Checked = true;
+            this.checkBox2.CheckState = System.Windows.Forms.CheckState.Checked;
+            this.checkBox2.Location = new System.Drawing.Point(245, 74);
+            this.checkBox2.Name = Resources2.StringTable.GetString(21442);
+            this.checkBox2.Size = new System.Drawing.Size(251, 120);
+            this.checkBox2.TabIndex = 212;
+            this.checkBox2.Text = this.R3a4WrUbVC6();
+            this.checkBox2.UseVisualStyleBackColor = true;
+            this.checkBox2.CheckedChanged += new System.EventHandler(this.wwj4HVC9JiA);
             //
-            // Xdm4tOh0ZyD
+            // checkBox3
             //
-            this.Xdm4tOh0ZyD.AutoSize = true;
-            this.Xdm4tOh0ZyD.Checked = true;
-            this.Xdm4tOh0ZyD.CheckState = System.Windows.Forms.CheckState.Checked;
-            this.Xdm4tOh0ZyD.Location = new System.Drawing.Point(226, 229);
-            this.Xdm4tOh0ZyD.Name = Resources2.StringTable.GetString(21460);
-            this.Xdm4tOh0ZyD.Size = new System.Drawing.Size(31, 117);
-            this.Xdm4tOh0ZyD.TabIndex = 53;
-            this.Xdm4tOh0ZyD.Text = this.Lsp4YVvy0Y8();
-            this.Xdm4tOh0ZyD.UseVisualStyleBackColor = true;
-            this.Xdm4tOh0ZyD.CheckedChanged += new System.EventHandler(this.au949dS6FoC);
+            this.checkBox3.AutoSize = true;
+            this.checkBox3.Checked = true;
+            this.checkBox3.CheckState = System.Windows.Forms.CheckState.Checked;
+            this.checkBox3.Location = new System.Drawing.Point(226, 229);
+            this.checkBox3.Name = Resources2.StringTable.GetString(21460);
+            this.checkBox3.Size = new System.Drawing.Size(31, 117);
+            this.checkBox3.TabIndex = 53;
+            this.checkBox3.Text = this.Lsp4YVvy0Y8();
+            this.checkBox3.UseVisualStyleBackColor = true;
+            this.checkBox3.CheckedChanged += new System.EventHandler(this.au949dS6FoC);
             //
-            // Gks4tf1jMSO
+            // checkBox4
             //
-            this.Gks4tf1jMSO.AutoSize = true;
-            this.Gks4tf1jMSO.Checked = true;
-            this.Gks4tf1jMSO.CheckState = System.Windows.Forms.CheckState.Checked;
-            this.Gks4tf1jMSO.Location = new System.Drawing.Point(98, 8);
-            this.Gks4tf1jMSO.Name = Resources2.StringTable.GetString(21478);
-            this.Gks4tf1jMSO.Size = new System.Drawing.Size(20, 129);
-            this.Gks4tf1jMSO.TabIndex = 154;
-            this.Gks4tf1jMSO.Text = this.Y8N4Yh3lcK1();
-            this.Gks4tf1jMSO.UseVisualStyleBackColor = true;
-            this.Gks4tf1jMSO.CheckedChanged += new System.EventHandler(this.Rvo4fGHhIG6);
+            this.checkBox4.AutoSize = true;
+            this.checkBox4.Checked = true;
+            this.checkBox4.CheckState = System.Windows.Forms.CheckState.Checked;
+            this.checkBox4.Location = new System.Drawing.Point(98, 8);
+            this.checkBox4.Name = Resources2.StringTable.GetString(21478);
+            this.checkBox4.Size = new System.Drawing.Size(20, 129);
+            this.checkBox4.TabIndex = 154;
+            this.checkBox4.Text = this.Y8N4Yh3lcK1();
+            this.checkBox4.UseVisualStyleBackColor = true;
+            this.checkBox4.CheckedChanged += new System.EventHandler(this.Rvo4fGHhIG6);
             //
-            // TeW4tSfpvrL
+            // checkBox5
             //
-            this.TeW4tSfpvrL.AutoSize = true;
-            this.TeW4tSfpvrL.Checked = true;
-            this.TeW4tSfpvrL.CheckState = System.Windows.Forms.CheckState.Checked;
-            this.TeW4tSfpvrL.Location = new System.Drawing.Point(34, 109);
-            this.TeW4tSfpvrL.Name = Resources2.StringTable.GetString(21564);
-            this.TeW4tSfpvrL.Size = new System.Drawing.Size(220, 112);
-            this.TeW4tSfpvrL.TabIndex = 26;
-            this.TeW4tSfpvrL.Text = this.Arc4wrfd9yc(Resources2.StringTable.GetString(117080));
-            this.TeW4tSfpvrL.UseVisualStyleBackColor = true;
-            this.TeW4tSfpvrL.CheckedChanged += new System.EventHandler(this.YVk4kQgIxNc);
+            this.checkBox5.AutoSize = true;
+            this.checkBox5.Checked = true;
+            this.checkBox5.CheckState = System.Windows.Forms.CheckState.Checked;
+            this.checkBox5.Location = new System.Drawing.Point(34, 109);
+            this.checkBox5.Name = Resources2.StringTable.GetString(21564);
+            this.checkBox5.Size = new System.Drawing.Size(220, 112);
+            this.checkBox5.TabIndex = 26;
+            this.checkBox5.Text = this.Arc4wrfd9yc(Resources2.StringTable.GetString(117080));
+            this.checkBox5.UseVisualStyleBackColor = true;
+            this.checkBox5.CheckedChanged += new System.EventHandler(this.YVk4kQgIxNc);
             //
             // OptionsForm
             //
-            this.AcceptButton = this.SfH4tJoqiLt;
+            this.AcceptButton = this.okButton;
             this.BackColor = System.Drawing.Color.White;
-            this.CancelButton = this.OUe4t5Hy5rV;
+            this.CancelButton = this.cancelButton;
             this.ClientSize = new System.Drawing.Size(508, 414);
-            this.Controls.Add(this.TeW4tSfpvrL);
-            this.Controls.Add(this.Gks4tf1jMSO);
-            this.Controls.Add(this.Xdm4tOh0ZyD);
-            this.Controls.Add(this.e7d4tAdX39H);
-            this.Controls.Add(this.uuh4tDeBEXU);
-            this.Controls.Add(this.SfH4tJoqiLt);
-            this.Controls.Add(this.OJU4tTrKFnQ);
-            this.Controls.Add(this.OUe4t5Hy5rV);
+            this.Controls.Add(this.checkBox5);
+            this.Controls.Add(this.checkBox4);
+            this.Controls.Add(this.checkBox3);
+            this.Controls.Add(this.checkBox2);
+            this.Controls.Add(this.tabControl);
+            this.Controls.Add(this.okButton);
+            this.Controls.Add(this.button1);
+            this.Controls.Add(this.cancelButton);
             this.Font = new System.Drawing.Font(this.kaj4xeMpSNS(), 196.25F);
             this.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog;
             this.MaximizeBox = false;
@@ -326,12 +326,12 @@ namespace OptionsDialogs
             this.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent;
             this.Text = this.h024RE1ZIgt();
             this.Load += new System.EventHandler(this.wEY4fFgQw0d);
-            this.uuh4tDeBEXU.ResumeLayout(false);
-            this.hqy4tdJP2xn.ResumeLayout(false);
-            this.xeo4tYh6eZx.ResumeLayout(false);
-            this.MjA4tFd65dH.ResumeLayout(false);
-            this.RMp4tNoK7fn.ResumeLayout(false);
-            this.RMp4tNoK7fn.PerformLayout();
+            this.tabControl.ResumeLayout(false);
+            this.tabPage1.ResumeLayout(false);
+            this.tabPage2.ResumeLayout(false);
+            this.tabPage3.ResumeLayout(false);
+            this.tabPage4.ResumeLayout(false);
+            this.tabPage4.PerformLayout();
             this.ResumeLayout(false);
             this.PerformLayout();
 
