@@ -42,28 +42,28 @@ namespace OptionsDialogs
         }
 
         // Cancel: the button's own DialogResult closes the dialog.
-        private void wwb4DvfHlIE(object sender, EventArgs e)
+        private void cancelButton_Click(object sender, EventArgs e)
         {
         }
 
         // OK, the dialog's AcceptButton, has no DialogResult of its own: it closes the dialog with OK.
-        private void sR54n545d34(object sender, EventArgs e)
+        private void okButton_Click(object sender, EventArgs e)
         {
             this.DialogResult = System.Windows.Forms.DialogResult.OK;
         }
 
         // The three check lists show the item under the pointer in the dialog's tool tip.
-        private void Qoe4k0OPmfP(object sender, MouseEventArgs e)
+        private void checkedListBox1_MouseMove(object sender, MouseEventArgs e)
         {
             this.ShowItemToolTip(this.checkedListBox1, e);
         }
 
-        private void qoq4BDBpNsp(object sender, MouseEventArgs e)
+        private void checkedListBox2_MouseMove(object sender, MouseEventArgs e)
         {
             this.ShowItemToolTip(this.checkedListBox2, e);
         }
 
-        private void tpD4KldnKZ2(object sender, MouseEventArgs e)
+        private void checkedListBox3_MouseMove(object sender, MouseEventArgs e)
         {
             this.ShowItemToolTip(this.checkedListBox3, e);
         }
@@ -78,27 +78,27 @@ namespace OptionsDialogs
             }
         }
 
-        private void l2A45bWTUYg(object sender, EventArgs e)
+        private void button1_Click(object sender, EventArgs e)
         {
         }
 
-        private void wwj4HVC9JiA(object sender, EventArgs e)
+        private void checkBox2_CheckedChanged(object sender, EventArgs e)
         {
         }
 
-        private void au949dS6FoC(object sender, EventArgs e)
+        private void checkBox3_CheckedChanged(object sender, EventArgs e)
         {
         }
 
-        private void Rvo4fGHhIG6(object sender, EventArgs e)
+        private void checkBox4_CheckedChanged(object sender, EventArgs e)
         {
         }
 
-        private void YVk4kQgIxNc(object sender, EventArgs e)
+        private void checkBox5_CheckedChanged(object sender, EventArgs e)
         {
         }
 
-        private void wEY4fFgQw0d(object sender, EventArgs e)
+        private void OptionsForm_Load(object sender, EventArgs e)
         {
         }
 

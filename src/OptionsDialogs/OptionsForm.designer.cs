@@ -47,7 +47,7 @@ namespace OptionsDialogs
             this.cancelButton.TabIndex = 173;
             this.cancelButton.Text = this.y8v4yfItVk8(Resources2.StringTable.GetString(115304));
             this.cancelButton.UseVisualStyleBackColor = true;
-            this.cancelButton.Click += new System.EventHandler(this.wwb4DvfHlIE);
+            this.cancelButton.Click += new System.EventHandler(this.cancelButton_Click);
             //
             // okButton
             //
@@ -58,7 +58,7 @@ namespace OptionsDialogs
             this.okButton.TabIndex = 36;
             this.okButton.Text = this.AC442NRvMLf(Resources2.StringTable.GetString(115332));
             this.okButton.UseVisualStyleBackColor = true;
-            this.okButton.Click += new System.EventHandler(this.sR54n545d34);
+            this.okButton.Click += new System.EventHandler(this.okButton_Click);
             //
             // tabControl
             //
@@ -108,7 +108,7 @@ namespace OptionsDialogs
             this.checkedListBox1.Name = Resources2.StringTable.GetString(9188);
             this.checkedListBox1.Size = new System.Drawing.Size(469, 294);
             this.checkedListBox1.TabIndex = 226;
-            this.checkedListBox1.MouseMove += new System.Windows.Forms.MouseEventHandler(this.Qoe4k0OPmfP);
+            this.checkedListBox1.MouseMove += new System.Windows.Forms.MouseEventHandler(this.checkedListBox1_MouseMove);
             //
             // tabPage2
             //
@@ -171,7 +171,7 @@ namespace OptionsDialogs
             this.checkedListBox2.Name = Resources2.StringTable.GetString(9310);
             this.checkedListBox2.Size = new System.Drawing.Size(471, 278);
             this.checkedListBox2.TabIndex = 47;
-            this.checkedListBox2.MouseMove += new System.Windows.Forms.MouseEventHandler(this.qoq4BDBpNsp);
+            this.checkedListBox2.MouseMove += new System.Windows.Forms.MouseEventHandler(this.checkedListBox2_MouseMove);
             //
             // tabPage3
             //
@@ -216,7 +216,7 @@ namespace OptionsDialogs
             this.checkedListBox3.Name = Resources2.StringTable.GetString(9502);
             this.checkedListBox3.Size = new System.Drawing.Size(472, 278);
             this.checkedListBox3.TabIndex = 115;
-            this.checkedListBox3.MouseMove += new System.Windows.Forms.MouseEventHandler(this.tpD4KldnKZ2);
+            this.checkedListBox3.MouseMove += new System.Windows.Forms.MouseEventHandler(this.checkedListBox3_MouseMove);
             //
             // tabPage4
             //
@@ -249,7 +249,7 @@ namespace OptionsDialogs
             this.button1.TabIndex = 54;
             this.button1.Text = this.ojY4wg4naaQ();
             this.button1.UseVisualStyleBackColor = true;
-            this.button1.Click += new System.EventHandler(this.l2A45bWTUYg);
+            this.button1.Click += new System.EventHandler(this.button1_Click);
             //
             // checkBox2
             //
@@ -262,7 +262,7 @@ namespace OptionsDialogs
             this.checkBox2.TabIndex = 212;
             this.checkBox2.Text = this.R3a4WrUbVC6();
             this.checkBox2.UseVisualStyleBackColor = true;
-            this.checkBox2.CheckedChanged += new System.EventHandler(this.wwj4HVC9JiA);
+            this.checkBox2.CheckedChanged += new System.EventHandler(this.checkBox2_CheckedChanged);
             //
             // checkBox3
             //
@@ -275,7 +275,7 @@ namespace OptionsDialogs
             this.checkBox3.TabIndex = 53;
             this.checkBox3.Text = this.Lsp4YVvy0Y8();
             this.checkBox3.UseVisualStyleBackColor = true;
-            this.checkBox3.CheckedChanged += new System.EventHandler(this.au949dS6FoC);
+            this.checkBox3.CheckedChanged += new System.EventHandler(this.checkBox3_CheckedChanged);
             //
             // checkBox4
             //
@@ -288,7 +288,7 @@ namespace OptionsDialogs
             this.checkBox4.TabIndex = 154;
             this.checkBox4.Text = this.Y8N4Yh3lcK1();
             this.checkBox4.UseVisualStyleBackColor = true;
-            this.checkBox4.CheckedChanged += new System.EventHandler(this.Rvo4fGHhIG6);
+            this.checkBox4.CheckedChanged += new System.EventHandler(this.checkBox4_CheckedChanged);
             //
             // checkBox5
             //
@@ -301,7 +301,7 @@ namespace OptionsDialogs
             this.checkBox5.TabIndex = 26;
             this.checkBox5.Text = this.Arc4wrfd9yc(Resources2.StringTable.GetString(117080));
             this.checkBox5.UseVisualStyleBackColor = true;
-            this.checkBox5.CheckedChanged += new System.EventHandler(this.YVk4kQgIxNc);
+            this.checkBox5.CheckedChanged += new System.EventHandler(this.checkBox5_CheckedChanged);
             //
             // OptionsForm
             //
@@ -325,7 +325,7 @@ namespace OptionsDialogs
             this.ShowInTaskbar = false;
             this.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent;
             this.Text = this.h024RE1ZIgt();
-            this.Load += new System.EventHandler(this.wEY4fFgQw0d);
+            this.Load += new System.EventHandler(this.OptionsForm_Load);
             this.tabControl.ResumeLayout(false);
             this.tabPage1.ResumeLayout(false);
             this.tabPage2.ResumeLayout(false);
