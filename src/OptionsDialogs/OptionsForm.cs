@@ -102,103 +102,103 @@ namespace OptionsDialogs
         {
         }
 
-        private string y8v4yfItVk8(string value) { return value; }
-        private string AC442NRvMLf(string value) { return value; }
-        private string cqK4WzYiiPT() { return nameof(cqK4WzYiiPT); }
-        private string vRG4vUIhD0t() { return nameof(vRG4vUIhD0t); }
-        private string L7c4pR1osSj() { return nameof(L7c4pR1osSj); }
-        private string XHs4xu7E0tu(string value) { return value; }
-        private string NZe4ADt2jkt() { return nameof(NZe4ADt2jkt); }
-        private string FlS4wNnPtC4() { return nameof(FlS4wNnPtC4); }
-        private string oCe4AUWAjwQ() { return nameof(oCe4AUWAjwQ); }
-        private string HRG4EjlmSuK(string value) { return value; }
-        private string wBB46HiFSyi() { return nameof(wBB46HiFSyi); }
-        private string SE84us9IX6t(string value) { return value; }
-        private string ALi4ykihe7H() { return nameof(ALi4ykihe7H); }
-        private string ACH4w5oOeE1() { return nameof(ACH4w5oOeE1); }
-        private string aAA4YHdbHbD() { return nameof(aAA4YHdbHbD); }
-        private string cud4G1qquvq() { return nameof(cud4G1qquvq); }
-        private string YXe4bow5n6U() { return nameof(YXe4bow5n6U); }
-        private string Sti4Epl4Zsx(string value) { return value; }
-        private string usq4bQAWM7b() { return nameof(usq4bQAWM7b); }
-        private string kFo4vcsBa6w() { return nameof(kFo4vcsBa6w); }
-        private string t0842RBJHj2(string value) { return value; }
-        private string muI4xICZaY6(string value) { return value; }
-        private string lbH4vSjamrl() { return nameof(lbH4vSjamrl); }
-        private string yFR4Ec4QDs0() { return nameof(yFR4Ec4QDs0); }
-        private string L0R4sQYvFwd() { return nameof(L0R4sQYvFwd); }
-        private string kjX4vOBZJPT() { return nameof(kjX4vOBZJPT); }
-        private string c2p4pj61u0a() { return nameof(c2p4pj61u0a); }
-        private string TJM4xkoLjl0(string value) { return value; }
-        private string Q3P48IpajJO(string value) { return value; }
-        private string niV4pnUGBOM() { return nameof(niV4pnUGBOM); }
-        private string Rf54vryrFJW(string value) { return value; }
-        private string ia94y5ATJBs(string value) { return value; }
-        private string MTy4Yb5uepW(string value) { return value; }
-        private string z604AG3f40l() { return nameof(z604AG3f40l); }
-        private string Ubt4sy92gxd() { return nameof(Ubt4sy92gxd); }
-        private string HPi4yPYirIK() { return nameof(HPi4yPYirIK); }
-        private string dCv4R3IlIty(string value) { return value; }
-        private string l1R4Ga50sPv() { return nameof(l1R4Ga50sPv); }
-        private string UY24GNECnwd(string value) { return value; }
-        private string hk84xKtcIVR() { return nameof(hk84xKtcIVR); }
-        private string O6O4pEFx3v6() { return nameof(O6O4pEFx3v6); }
-        private string sH04bkIJDcp() { return nameof(sH04bkIJDcp); }
-        private string apW4v8LXEfO() { return nameof(apW4v8LXEfO); }
-        private string Yn64uQOteyV() { return nameof(Yn64uQOteyV); }
-        private string chR4YmraSpj(string value) { return value; }
-        private string g9E4yO9TMWR(string value) { return value; }
-        private string OZR4G8DuUiT() { return nameof(OZR4G8DuUiT); }
-        private string q9i4EwExl92(string value) { return value; }
-        private string orp46XxLB3d(string value) { return value; }
-        private string KPU4p04ODEd() { return nameof(KPU4p04ODEd); }
-        private string dya4pHH0W5e() { return nameof(dya4pHH0W5e); }
-        private string IuH4sAjiiny(string value) { return value; }
-        private string YCE4x6mmjo5() { return nameof(YCE4x6mmjo5); }
-        private string eHW4ys2LUGU(string value) { return value; }
-        private string Afx4XorgtNF(string value) { return value; }
-        private string WFh4Wmg9IoB(string value) { return value; }
-        private string hu84uDdHmYA(string value) { return value; }
-        private string TnS4wGGIlGQ(string value) { return value; }
-        private string ml44uS3LeuM() { return nameof(ml44uS3LeuM); }
-        private string lRE423abtXe() { return nameof(lRE423abtXe); }
-        private string UQY4RqoaylT() { return nameof(UQY4RqoaylT); }
-        private string M2Y4xpH6e6U(string value) { return value; }
-        private string Gi14Xqrgbbf() { return nameof(Gi14Xqrgbbf); }
-        private string dwC4yIIULuP() { return nameof(dwC4yIIULuP); }
-        private string lEC4W6apyZj(string value) { return value; }
-        private string aTR4u8ejUSi() { return nameof(aTR4u8ejUSi); }
-        private string k5N46xhACtZ() { return nameof(k5N46xhACtZ); }
-        private string dig4yaBoqX4() { return nameof(dig4yaBoqX4); }
-        private string LTB4vXUWgQH() { return nameof(LTB4vXUWgQH); }
-        private string akI4bOIEvx2() { return nameof(akI4bOIEvx2); }
-        private string EIb4wCUkhSQ() { return nameof(EIb4wCUkhSQ); }
-        private string K214b7iYgBL() { return nameof(K214b7iYgBL); }
-        private string YwO4xx7wWih(string value) { return value; }
-        private string rkB4XtS4111(string value) { return value; }
-        private string ThZ4Gic6bh5(string value) { return value; }
-        private string chs4wLDTNUC() { return nameof(chs4wLDTNUC); }
-        private string qME4bHXJalv(string value) { return value; }
-        private string u0N4sYW6bvw() { return nameof(u0N4sYW6bvw); }
-        private string tgL4s5dBsaJ() { return nameof(tgL4s5dBsaJ); }
-        private string ATR46d33fDA() { return nameof(ATR46d33fDA); }
-        private string KII4Y6MO6qX(string value) { return value; }
-        private string slv4E3mrb4y() { return nameof(slv4E3mrb4y); }
-        private string YCD4yGlEBWW() { return nameof(YCD4yGlEBWW); }
-        private string cfg4uPLtO6t(string value) { return value; }
-        private string zQ44MgytJjV() { return nameof(zQ44MgytJjV); }
-        private string qoI4uKRlxHJ(string value) { return value; }
-        private string aIL4WFgSc8A() { return nameof(aIL4WFgSc8A); }
-        private string pJ54b5RNPIO(string value) { return value; }
-        private string v5k4vieNm6V() { return nameof(v5k4vieNm6V); }
-        private string u7e4Yziy3Ov(string value) { return value; }
-        private string dcI4YSBy2EC() { return nameof(dcI4YSBy2EC); }
-        private string ojY4wg4naaQ() { return nameof(ojY4wg4naaQ); }
-        private string R3a4WrUbVC6() { return nameof(R3a4WrUbVC6); }
-        private string Lsp4YVvy0Y8() { return nameof(Lsp4YVvy0Y8); }
-        private string Y8N4Yh3lcK1() { return nameof(Y8N4Yh3lcK1); }
-        private string Arc4wrfd9yc(string value) { return value; }
-        private string kaj4xeMpSNS() { return nameof(kaj4xeMpSNS); }
-        private string h024RE1ZIgt() { return nameof(h024RE1ZIgt); }
+        private string CancelButtonText(string value) { return value; }
+        private string OkButtonText(string value) { return value; }
+        private string TabPage1Text() { return nameof(TabPage1Text); }
+        private string CheckedListBox1Item1() { return nameof(CheckedListBox1Item1); }
+        private string CheckedListBox1Item2() { return nameof(CheckedListBox1Item2); }
+        private string CheckedListBox1Item3(string value) { return value; }
+        private string CheckedListBox1Item4() { return nameof(CheckedListBox1Item4); }
+        private string CheckedListBox1Item5() { return nameof(CheckedListBox1Item5); }
+        private string CheckedListBox1Item6() { return nameof(CheckedListBox1Item6); }
+        private string CheckedListBox1Item7(string value) { return value; }
+        private string CheckedListBox1Item8() { return nameof(CheckedListBox1Item8); }
+        private string CheckedListBox1Item9(string value) { return value; }
+        private string CheckedListBox1Item10() { return nameof(CheckedListBox1Item10); }
+        private string CheckedListBox1Item11() { return nameof(CheckedListBox1Item11); }
+        private string CheckedListBox1Item12() { return nameof(CheckedListBox1Item12); }
+        private string CheckedListBox1Item13() { return nameof(CheckedListBox1Item13); }
+        private string CheckedListBox1Item14() { return nameof(CheckedListBox1Item14); }
+        private string CheckedListBox1Item15(string value) { return value; }
+        private string CheckedListBox1Item16() { return nameof(CheckedListBox1Item16); }
+        private string CheckedListBox1Item17() { return nameof(CheckedListBox1Item17); }
+        private string TabPage2Text(string value) { return value; }
+        private string CheckedListBox2Item1(string value) { return value; }
+        private string CheckedListBox2Item2() { return nameof(CheckedListBox2Item2); }
+        private string CheckedListBox2Item3() { return nameof(CheckedListBox2Item3); }
+        private string CheckedListBox2Item4() { return nameof(CheckedListBox2Item4); }
+        private string CheckedListBox2Item5() { return nameof(CheckedListBox2Item5); }
+        private string CheckedListBox2Item6() { return nameof(CheckedListBox2Item6); }
+        private string CheckedListBox2Item7(string value) { return value; }
+        private string CheckedListBox2Item8(string value) { return value; }
+        private string CheckedListBox2Item9() { return nameof(CheckedListBox2Item9); }
+        private string CheckedListBox2Item10(string value) { return value; }
+        private string CheckedListBox2Item11(string value) { return value; }
+        private string CheckedListBox2Item12(string value) { return value; }
+        private string CheckedListBox2Item13() { return nameof(CheckedListBox2Item13); }
+        private string CheckedListBox2Item14() { return nameof(CheckedListBox2Item14); }
+        private string CheckedListBox2Item15() { return nameof(CheckedListBox2Item15); }
+        private string CheckedListBox2Item16(string value) { return value; }
+        private string CheckedListBox2Item17() { return nameof(CheckedListBox2Item17); }
+        private string CheckedListBox2Item18(string value) { return value; }
+        private string CheckedListBox2Item19() { return nameof(CheckedListBox2Item19); }
+        private string CheckedListBox2Item20() { return nameof(CheckedListBox2Item20); }
+        private string CheckedListBox2Item21() { return nameof(CheckedListBox2Item21); }
+        private string CheckedListBox2Item22() { return nameof(CheckedListBox2Item22); }
+        private string CheckedListBox2Item23() { return nameof(CheckedListBox2Item23); }
+        private string CheckedListBox2Item24(string value) { return value; }
+        private string CheckedListBox2Item25(string value) { return value; }
+        private string CheckedListBox2Item26() { return nameof(CheckedListBox2Item26); }
+        private string CheckedListBox2Item27(string value) { return value; }
+        private string CheckedListBox2Item28(string value) { return value; }
+        private string CheckedListBox2Item29() { return nameof(CheckedListBox2Item29); }
+        private string CheckedListBox2Item30() { return nameof(CheckedListBox2Item30); }
+        private string CheckedListBox2Item31(string value) { return value; }
+        private string CheckedListBox2Item32() { return nameof(CheckedListBox2Item32); }
+        private string CheckedListBox2Item33(string value) { return value; }
+        private string CheckedListBox2Item34(string value) { return value; }
+        private string CheckedListBox2Item35(string value) { return value; }
+        private string CheckedListBox2Item36(string value) { return value; }
+        private string CheckedListBox2Item37(string value) { return value; }
+        private string CheckedListBox2Item38() { return nameof(CheckedListBox2Item38); }
+        private string CheckedListBox2Item39() { return nameof(CheckedListBox2Item39); }
+        private string CheckedListBox2Item40() { return nameof(CheckedListBox2Item40); }
+        private string CheckedListBox2Item41(string value) { return value; }
+        private string CheckedListBox2Item42() { return nameof(CheckedListBox2Item42); }
+        private string TabPage3Text() { return nameof(TabPage3Text); }
+        private string CheckedListBox3Item1(string value) { return value; }
+        private string CheckedListBox3Item2() { return nameof(CheckedListBox3Item2); }
+        private string CheckedListBox3Item3() { return nameof(CheckedListBox3Item3); }
+        private string CheckedListBox3Item4() { return nameof(CheckedListBox3Item4); }
+        private string CheckedListBox3Item5() { return nameof(CheckedListBox3Item5); }
+        private string CheckedListBox3Item6() { return nameof(CheckedListBox3Item6); }
+        private string CheckedListBox3Item7() { return nameof(CheckedListBox3Item7); }
+        private string CheckedListBox3Item8() { return nameof(CheckedListBox3Item8); }
+        private string CheckedListBox3Item9(string value) { return value; }
+        private string CheckedListBox3Item10(string value) { return value; }
+        private string CheckedListBox3Item11(string value) { return value; }
+        private string CheckedListBox3Item12() { return nameof(CheckedListBox3Item12); }
+        private string CheckedListBox3Item13(string value) { return value; }
+        private string CheckedListBox3Item14() { return nameof(CheckedListBox3Item14); }
+        private string CheckedListBox3Item15() { return nameof(CheckedListBox3Item15); }
+        private string CheckedListBox3Item16() { return nameof(CheckedListBox3Item16); }
+        private string CheckedListBox3Item17(string value) { return value; }
+        private string CheckedListBox3Item18() { return nameof(CheckedListBox3Item18); }
+        private string CheckedListBox3Item19() { return nameof(CheckedListBox3Item19); }
+        private string CheckedListBox3Item20(string value) { return value; }
+        private string CheckedListBox3Item21() { return nameof(CheckedListBox3Item21); }
+        private string CheckedListBox3Item22(string value) { return value; }
+        private string CheckedListBox3Item23() { return nameof(CheckedListBox3Item23); }
+        private string CheckedListBox3Item24(string value) { return value; }
+        private string CheckedListBox3Item25() { return nameof(CheckedListBox3Item25); }
+        private string TabPage4Text(string value) { return value; }
+        private string CheckBox1Text() { return nameof(CheckBox1Text); }
+        private string Button1Text() { return nameof(Button1Text); }
+        private string CheckBox2Text() { return nameof(CheckBox2Text); }
+        private string CheckBox3Text() { return nameof(CheckBox3Text); }
+        private string CheckBox4Text() { return nameof(CheckBox4Text); }
+        private string CheckBox5Text(string value) { return value; }
+        private string FormFontName() { return nameof(FormFontName); }
+        private string FormTitle() { return nameof(FormTitle); }
     }
 }

@@ -45,7 +45,7 @@ namespace OptionsDialogs
             this.cancelButton.Name = Resources2.StringTable.GetString(9072);
             this.cancelButton.Size = new System.Drawing.Size(15, 75);
             this.cancelButton.TabIndex = 173;
-            this.cancelButton.Text = this.y8v4yfItVk8(Resources2.StringTable.GetString(115304));
+            this.cancelButton.Text = this.CancelButtonText(Resources2.StringTable.GetString(115304));
             this.cancelButton.UseVisualStyleBackColor = true;
             this.cancelButton.Click += new System.EventHandler(this.cancelButton_Click);
             //
@@ -56,7 +56,7 @@ namespace OptionsDialogs
             this.okButton.Name = Resources2.StringTable.GetString(9088);
             this.okButton.Size = new System.Drawing.Size(110, 84);
             this.okButton.TabIndex = 36;
-            this.okButton.Text = this.AC442NRvMLf(Resources2.StringTable.GetString(115332));
+            this.okButton.Text = this.OkButtonText(Resources2.StringTable.GetString(115332));
             this.okButton.UseVisualStyleBackColor = true;
             this.okButton.Click += new System.EventHandler(this.okButton_Click);
             //
@@ -80,30 +80,30 @@ namespace OptionsDialogs
             this.tabPage1.Padding = new System.Windows.Forms.Padding(157);
             this.tabPage1.Size = new System.Drawing.Size(481, 312);
             this.tabPage1.TabIndex = 162;
-            this.tabPage1.Text = this.cqK4WzYiiPT();
+            this.tabPage1.Text = this.TabPage1Text();
             this.tabPage1.UseVisualStyleBackColor = true;
             //
             // checkedListBox1
             //
             this.checkedListBox1.FormattingEnabled = true;
             this.checkedListBox1.Items.AddRange(new object[] {
-            this.vRG4vUIhD0t(),
-            this.L7c4pR1osSj(),
-            this.XHs4xu7E0tu(Resources2.StringTable.GetString(115360)),
-            this.NZe4ADt2jkt(),
-            this.FlS4wNnPtC4(),
-            this.oCe4AUWAjwQ(),
-            this.HRG4EjlmSuK(Resources2.StringTable.GetString(115412)),
-            this.wBB46HiFSyi(),
-            this.SE84us9IX6t(Resources2.StringTable.GetString(115464)),
-            this.ALi4ykihe7H(),
-            this.ACH4w5oOeE1(),
-            this.aAA4YHdbHbD(),
-            this.cud4G1qquvq(),
-            this.YXe4bow5n6U(),
-            this.Sti4Epl4Zsx(Resources2.StringTable.GetString(115516)),
-            this.usq4bQAWM7b(),
-            this.kFo4vcsBa6w()});
+            this.CheckedListBox1Item1(),
+            this.CheckedListBox1Item2(),
+            this.CheckedListBox1Item3(Resources2.StringTable.GetString(115360)),
+            this.CheckedListBox1Item4(),
+            this.CheckedListBox1Item5(),
+            this.CheckedListBox1Item6(),
+            this.CheckedListBox1Item7(Resources2.StringTable.GetString(115412)),
+            this.CheckedListBox1Item8(),
+            this.CheckedListBox1Item9(Resources2.StringTable.GetString(115464)),
+            this.CheckedListBox1Item10(),
+            this.CheckedListBox1Item11(),
+            this.CheckedListBox1Item12(),
+            this.CheckedListBox1Item13(),
+            this.CheckedListBox1Item14(),
+            this.CheckedListBox1Item15(Resources2.StringTable.GetString(115516)),
+            this.CheckedListBox1Item16(),
+            this.CheckedListBox1Item17()});
             this.checkedListBox1.Location = new System.Drawing.Point(188, 40);
             this.checkedListBox1.Name = Resources2.StringTable.GetString(9188);
             this.checkedListBox1.Size = new System.Drawing.Size(469, 294);
@@ -118,55 +118,55 @@ namespace OptionsDialogs
             this.tabPage2.Padding = new System.Windows.Forms.Padding(94);
             this.tabPage2.Size = new System.Drawing.Size(482, 310);
             this.tabPage2.TabIndex = 22;
-            this.tabPage2.Text = this.t0842RBJHj2(Resources2.StringTable.GetString(115568));
+            this.tabPage2.Text = this.TabPage2Text(Resources2.StringTable.GetString(115568));
             this.tabPage2.UseVisualStyleBackColor = true;
             //
             // checkedListBox2
             //
             this.checkedListBox2.FormattingEnabled = true;
             this.checkedListBox2.Items.AddRange(new object[] {
-            this.muI4xICZaY6(Resources2.StringTable.GetString(115596)),
-            this.lbH4vSjamrl(),
-            this.yFR4Ec4QDs0(),
-            this.L0R4sQYvFwd(),
-            this.kjX4vOBZJPT(),
-            this.c2p4pj61u0a(),
-            this.TJM4xkoLjl0(Resources2.StringTable.GetString(115648)),
-            this.Q3P48IpajJO(Resources2.StringTable.GetString(115700)),
-            this.niV4pnUGBOM(),
-            this.Rf54vryrFJW(Resources2.StringTable.GetString(115752)),
-            this.ia94y5ATJBs(Resources2.StringTable.GetString(115804)),
-            this.MTy4Yb5uepW(Resources2.StringTable.GetString(115856)),
-            this.z604AG3f40l(),
-            this.Ubt4sy92gxd(),
-            this.HPi4yPYirIK(),
-            this.dCv4R3IlIty(Resources2.StringTable.GetString(115908)),
-            this.l1R4Ga50sPv(),
-            this.UY24GNECnwd(Resources2.StringTable.GetString(115960)),
-            this.hk84xKtcIVR(),
-            this.O6O4pEFx3v6(),
-            this.sH04bkIJDcp(),
-            this.apW4v8LXEfO(),
-            this.Yn64uQOteyV(),
-            this.chR4YmraSpj(Resources2.StringTable.GetString(116012)),
-            this.g9E4yO9TMWR(Resources2.StringTable.GetString(116064)),
-            this.OZR4G8DuUiT(),
-            this.q9i4EwExl92(Resources2.StringTable.GetString(116116)),
-            this.orp46XxLB3d(Resources2.StringTable.GetString(116168)),
-            this.KPU4p04ODEd(),
-            this.dya4pHH0W5e(),
-            this.IuH4sAjiiny(Resources2.StringTable.GetString(116220)),
-            this.YCE4x6mmjo5(),
-            this.eHW4ys2LUGU(Resources2.StringTable.GetString(116272)),
-            this.Afx4XorgtNF(Resources2.StringTable.GetString(116324)),
-            this.WFh4Wmg9IoB(Resources2.StringTable.GetString(116376)),
-            this.hu84uDdHmYA(Resources2.StringTable.GetString(116428)),
-            this.TnS4wGGIlGQ(Resources2.StringTable.GetString(116480)),
-            this.ml44uS3LeuM(),
-            this.lRE423abtXe(),
-            this.UQY4RqoaylT(),
-            this.M2Y4xpH6e6U(Resources2.StringTable.GetString(116532)),
-            this.Gi14Xqrgbbf()});
+            this.CheckedListBox2Item1(Resources2.StringTable.GetString(115596)),
+            this.CheckedListBox2Item2(),
+            this.CheckedListBox2Item3(),
+            this.CheckedListBox2Item4(),
+            this.CheckedListBox2Item5(),
+            this.CheckedListBox2Item6(),
+            this.CheckedListBox2Item7(Resources2.StringTable.GetString(115648)),
+            this.CheckedListBox2Item8(Resources2.StringTable.GetString(115700)),
+            this.CheckedListBox2Item9(),
+            this.CheckedListBox2Item10(Resources2.StringTable.GetString(115752)),
+            this.CheckedListBox2Item11(Resources2.StringTable.GetString(115804)),
+            this.CheckedListBox2Item12(Resources2.StringTable.GetString(115856)),
+            this.CheckedListBox2Item13(),
+            this.CheckedListBox2Item14(),
+            this.CheckedListBox2Item15(),
+            this.CheckedListBox2Item16(Resources2.StringTable.GetString(115908)),
+            this.CheckedListBox2Item17(),
+            this.CheckedListBox2Item18(Resources2.StringTable.GetString(115960)),
+            this.CheckedListBox2Item19(),
+            this.CheckedListBox2Item20(),
+            this.CheckedListBox2Item21(),
+            this.CheckedListBox2Item22(),
+            this.CheckedListBox2Item23(),
+            this.CheckedListBox2Item24(Resources2.StringTable.GetString(116012)),
+            this.CheckedListBox2Item25(Resources2.StringTable.GetString(116064)),
+            this.CheckedListBox2Item26(),
+            this.CheckedListBox2Item27(Resources2.StringTable.GetString(116116)),
+            this.CheckedListBox2Item28(Resources2.StringTable.GetString(116168)),
+            this.CheckedListBox2Item29(),
+            this.CheckedListBox2Item30(),
+            this.CheckedListBox2Item31(Resources2.StringTable.GetString(116220)),
+            this.CheckedListBox2Item32(),
+            this.CheckedListBox2Item33(Resources2.StringTable.GetString(116272)),
+            this.CheckedListBox2Item34(Resources2.StringTable.GetString(116324)),
+            this.CheckedListBox2Item35(Resources2.StringTable.GetString(116376)),
+            this.CheckedListBox2Item36(Resources2.StringTable.GetString(116428)),
+            this.CheckedListBox2Item37(Resources2.StringTable.GetString(116480)),
+            this.CheckedListBox2Item38(),
+            this.CheckedListBox2Item39(),
+            this.CheckedListBox2Item40(),
+            this.CheckedListBox2Item41(Resources2.StringTable.GetString(116532)),
+            this.CheckedListBox2Item42()});
             this.checkedListBox2.Location = new System.Drawing.Point(123, 104);
             this.checkedListBox2.Name = Resources2.StringTable.GetString(9310);
             this.checkedListBox2.Size = new System.Drawing.Size(471, 278);
@@ -180,38 +180,38 @@ namespace OptionsDialogs
             this.tabPage3.Name = Resources2.StringTable.GetString(9394);
             this.tabPage3.Size = new System.Drawing.Size(481, 312);
             this.tabPage3.TabIndex = 34;
-            this.tabPage3.Text = this.dwC4yIIULuP();
+            this.tabPage3.Text = this.TabPage3Text();
             this.tabPage3.UseVisualStyleBackColor = true;
             //
             // checkedListBox3
             //
             this.checkedListBox3.FormattingEnabled = true;
             this.checkedListBox3.Items.AddRange(new object[] {
-            this.lEC4W6apyZj(Resources2.StringTable.GetString(116584)),
-            this.aTR4u8ejUSi(),
-            this.k5N46xhACtZ(),
-            this.dig4yaBoqX4(),
-            this.LTB4vXUWgQH(),
-            this.akI4bOIEvx2(),
-            this.EIb4wCUkhSQ(),
-            this.K214b7iYgBL(),
-            this.YwO4xx7wWih(Resources2.StringTable.GetString(116636)),
-            this.rkB4XtS4111(Resources2.StringTable.GetString(116688)),
-            this.ThZ4Gic6bh5(Resources2.StringTable.GetString(116740)),
-            this.chs4wLDTNUC(),
-            this.qME4bHXJalv(Resources2.StringTable.GetString(116792)),
-            this.u0N4sYW6bvw(),
-            this.tgL4s5dBsaJ(),
-            this.ATR46d33fDA(),
-            this.KII4Y6MO6qX(Resources2.StringTable.GetString(116844)),
-            this.slv4E3mrb4y(),
-            this.YCD4yGlEBWW(),
-            this.cfg4uPLtO6t(Resources2.StringTable.GetString(116896)),
-            this.zQ44MgytJjV(),
-            this.qoI4uKRlxHJ(Resources2.StringTable.GetString(116948)),
-            this.aIL4WFgSc8A(),
-            this.pJ54b5RNPIO(Resources2.StringTable.GetString(117000)),
-            this.v5k4vieNm6V()});
+            this.CheckedListBox3Item1(Resources2.StringTable.GetString(116584)),
+            this.CheckedListBox3Item2(),
+            this.CheckedListBox3Item3(),
+            this.CheckedListBox3Item4(),
+            this.CheckedListBox3Item5(),
+            this.CheckedListBox3Item6(),
+            this.CheckedListBox3Item7(),
+            this.CheckedListBox3Item8(),
+            this.CheckedListBox3Item9(Resources2.StringTable.GetString(116636)),
+            this.CheckedListBox3Item10(Resources2.StringTable.GetString(116688)),
+            this.CheckedListBox3Item11(Resources2.StringTable.GetString(116740)),
+            this.CheckedListBox3Item12(),
+            this.CheckedListBox3Item13(Resources2.StringTable.GetString(116792)),
+            this.CheckedListBox3Item14(),
+            this.CheckedListBox3Item15(),
+            this.CheckedListBox3Item16(),
+            this.CheckedListBox3Item17(Resources2.StringTable.GetString(116844)),
+            this.CheckedListBox3Item18(),
+            this.CheckedListBox3Item19(),
+            this.CheckedListBox3Item20(Resources2.StringTable.GetString(116896)),
+            this.CheckedListBox3Item21(),
+            this.CheckedListBox3Item22(Resources2.StringTable.GetString(116948)),
+            this.CheckedListBox3Item23(),
+            this.CheckedListBox3Item24(Resources2.StringTable.GetString(117000)),
+            this.CheckedListBox3Item25()});
             this.checkedListBox3.Location = new System.Drawing.Point(34, 7);
             this.checkedListBox3.Name = Resources2.StringTable.GetString(9502);
             this.checkedListBox3.Size = new System.Drawing.Size(472, 278);
@@ -225,7 +225,7 @@ namespace OptionsDialogs
             this.tabPage4.Name = Resources2.StringTable.GetString(9518);
             this.tabPage4.Size = new System.Drawing.Size(478, 308);
             this.tabPage4.TabIndex = 238;
-            this.tabPage4.Text = this.u7e4Yziy3Ov(Resources2.StringTable.GetString(117052));
+            this.tabPage4.Text = this.TabPage4Text(Resources2.StringTable.GetString(117052));
             this.tabPage4.UseVisualStyleBackColor = true;
             //
             // checkBox1
@@ -237,7 +237,7 @@ namespace OptionsDialogs
             this.checkBox1.Name = Resources2.StringTable.GetString(21406);
             this.checkBox1.Size = new System.Drawing.Size(91, 221);
             this.checkBox1.TabIndex = 231;
-            this.checkBox1.Text = this.dcI4YSBy2EC();
+            this.checkBox1.Text = this.CheckBox1Text();
             this.checkBox1.UseVisualStyleBackColor = true;
             //
             // button1
@@ -247,7 +247,7 @@ namespace OptionsDialogs
             this.button1.Name = Resources2.StringTable.GetString(21424);
             this.button1.Size = new System.Drawing.Size(95, 192);
             this.button1.TabIndex = 54;
-            this.button1.Text = this.ojY4wg4naaQ();
+            this.button1.Text = this.Button1Text();
             this.button1.UseVisualStyleBackColor = true;
             this.button1.Click += new System.EventHandler(this.button1_Click);
             //
@@ -260,7 +260,7 @@ namespace OptionsDialogs
             this.checkBox2.Name = Resources2.StringTable.GetString(21442);
             this.checkBox2.Size = new System.Drawing.Size(251, 120);
             this.checkBox2.TabIndex = 212;
-            this.checkBox2.Text = this.R3a4WrUbVC6();
+            this.checkBox2.Text = this.CheckBox2Text();
             this.checkBox2.UseVisualStyleBackColor = true;
             this.checkBox2.CheckedChanged += new System.EventHandler(this.checkBox2_CheckedChanged);
             //
@@ -273,7 +273,7 @@ namespace OptionsDialogs
             this.checkBox3.Name = Resources2.StringTable.GetString(21460);
             this.checkBox3.Size = new System.Drawing.Size(31, 117);
             this.checkBox3.TabIndex = 53;
-            this.checkBox3.Text = this.Lsp4YVvy0Y8();
+            this.checkBox3.Text = this.CheckBox3Text();
             this.checkBox3.UseVisualStyleBackColor = true;
             this.checkBox3.CheckedChanged += new System.EventHandler(this.checkBox3_CheckedChanged);
             //
@@ -286,7 +286,7 @@ namespace OptionsDialogs
             this.checkBox4.Name = Resources2.StringTable.GetString(21478);
             this.checkBox4.Size = new System.Drawing.Size(20, 129);
             this.checkBox4.TabIndex = 154;
-            this.checkBox4.Text = this.Y8N4Yh3lcK1();
+            this.checkBox4.Text = this.CheckBox4Text();
             this.checkBox4.UseVisualStyleBackColor = true;
             this.checkBox4.CheckedChanged += new System.EventHandler(this.checkBox4_CheckedChanged);
             //
@@ -299,7 +299,7 @@ namespace OptionsDialogs
             this.checkBox5.Name = Resources2.StringTable.GetString(21564);
             this.checkBox5.Size = new System.Drawing.Size(220, 112);
             this.checkBox5.TabIndex = 26;
-            this.checkBox5.Text = this.Arc4wrfd9yc(Resources2.StringTable.GetString(117080));
+            this.checkBox5.Text = this.CheckBox5Text(Resources2.StringTable.GetString(117080));
             this.checkBox5.UseVisualStyleBackColor = true;
             this.checkBox5.CheckedChanged += new System.EventHandler(this.checkBox5_CheckedChanged);
             //
@@ -317,14 +317,14 @@ namespace OptionsDialogs
             this.Controls.Add(this.okButton);
             this.Controls.Add(this.button1);
             this.Controls.Add(this.cancelButton);
-            this.Font = new System.Drawing.Font(this.kaj4xeMpSNS(), 196.25F);
+            this.Font = new System.Drawing.Font(this.FormFontName(), 196.25F);
             this.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog;
             this.MaximizeBox = false;
             this.MinimizeBox = false;
             this.Name = Resources2.StringTable.GetString(21582);
             this.ShowInTaskbar = false;
             this.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent;
-            this.Text = this.h024RE1ZIgt();
+            this.Text = this.FormTitle();
             this.Load += new System.EventHandler(this.OptionsForm_Load);
             this.tabControl.ResumeLayout(false);
             this.tabPage1.ResumeLayout(false);
