@@ -40,8 +40,8 @@ namespace FormsUi
 
         private void fileList_DragOver(object sender, DragEventArgs e) => fileList_DragEnter(sender, e);
         private void fileList_DragDrop(object sender, DragEventArgs e) => AddFiles((string[])e.Data.GetData(DataFormats.FileDrop));
-        private void convertStatusLabel_DragEnter(object sender, DragEventArgs e) => fileList_DragEnter(sender, e);
-        private void convertStatusLabel_DragDrop(object sender, DragEventArgs e) => fileList_DragDrop(sender, e);
+        private void dropHintLabel_DragEnter(object sender, DragEventArgs e) => fileList_DragEnter(sender, e);
+        private void dropHintLabel_DragDrop(object sender, DragEventArgs e) => fileList_DragDrop(sender, e);
         private void fileList_ItemDrag(object sender, ItemDragEventArgs e) => fileList.DoDragDrop(e.Item, DragDropEffects.Move);
 
         // The first four list menu items start disabled and work on the selected files.
@@ -171,7 +171,7 @@ namespace FormsUi
         private static string OutputSelectMenuItemText(string value) => value;
         private static string SaveFileMenuItemText() => string.Empty;
         private static string OutputOptionMenuItemText() => string.Empty;
-        private static string ConvertStatusLabelText() => string.Empty;
+        private static string DropHintLabelText() => string.Empty;
         private static string ExecButtonText() => string.Empty;
         private static string ExecAudioButtonText() => string.Empty;
         private static string LinkLabelText() => string.Empty;
@@ -238,7 +238,7 @@ namespace FormsUi
         private static string OpenFileDialogFileName(string value) => value;
         // Font family names: an unknown name falls back to the default family.
         private static string FormFontName(string value) => value;
-        private static string ConvertStatusFontName() => DefaultFont.Name;
+        private static string DropHintFontName() => DefaultFont.Name;
         // The form's icon key in its resources (the designer's key).
         private static string IconResourceName() => "$this.Icon";
     }
