@@ -8,6 +8,6 @@ namespace Automation.Processing
 	[ComVisible(true)]
 	public interface IProcessor
 	{
-		bool Process(ProcessContext p0, ProcessOptions p1);
+		bool Process(ProcessContext context, ProcessOptions options);
 	}
 }

@@ -10,12 +10,12 @@ namespace Collections.Support
 	[ComVisible(true)]
 	public interface IObjectSet : ICollection
 	{
-        void Add(Object p0);
-        void AddAll(IEnumerable p0);
+        void Add(Object item);
+        void AddAll(IEnumerable items);
         void Clear();
-        bool Contains(Object p0);
+        bool Contains(Object item);
         bool IsEmpty { get;}
-        void Remove(Object p0);
-        void RemoveAll(IEnumerable p0);
+        void Remove(Object item);
+        void RemoveAll(IEnumerable items);
 	}
 }

@@ -6,15 +6,15 @@ namespace Collections.Support
     [ComVisible(true)]
     public interface IObjectSet : ICollection, IEnumerable
     {
-        void Add(object p0);
+        void Add(object item);
         /// <summary>
         /// AddAll and RemoveAll take any IEnumerable, including another set.
         /// </summary>
-        void AddAll(IEnumerable p0);
+        void AddAll(IEnumerable items);
         void Clear();
-        bool Contains(object p0);
+        bool Contains(object item);
         bool IsEmpty { get; }
-        void Remove(object p0);
-        void RemoveAll(IEnumerable p0);
+        void Remove(object item);
+        void RemoveAll(IEnumerable items);
     }
 }

@@ -13,7 +13,7 @@ namespace Security.Certificates
         /// Still callable, but each use produces a compiler warning.
         /// </summary>
         [Obsolete("Use version taking a DerObjectIdentifier instead")]
-        IResolvedValue GetValue(String p0);
-        IResolvedValue GetValue(IValueKey p0);
+        IResolvedValue GetValue(String oid);
+        IResolvedValue GetValue(IValueKey oid);
     }
 }

@@ -13,7 +13,7 @@ namespace Security.Certificates
         /// Calling this overload raises a compiler warning; new code should pass an IValueKey.
         /// </summary>
         [Obsolete("Use version taking a DerObjectIdentifier instead")]
-        IResolvedValue GetValue(string p0);
-        IResolvedValue GetValue(IValueKey p0);
+        IResolvedValue GetValue(string oid);
+        IResolvedValue GetValue(IValueKey oid);
     }
 }
