@@ -13,7 +13,7 @@ namespace DocumentPermissions
     /// </summary>
     [System.Runtime.InteropServices.ComImport]
     [System.Runtime.InteropServices.Guid("000C0376-0000-0000-C000-000000000046")]
-    [System.Runtime.InteropServices.TypeLibType((short)4288)]
+    [System.Runtime.InteropServices.TypeLibType(4288)]
     [System.Runtime.InteropServices.ComVisible(true)]
     public interface IPermissionCollection : IOfficeObject, System.Collections.IEnumerable
     {
@@ -137,7 +137,7 @@ namespace DocumentPermissions
         /// enumerator as an IEnumerator, which is what lets foreach walk the collection.
         /// </summary>
         [System.Runtime.InteropServices.DispId(-4)]
-        [System.Runtime.InteropServices.TypeLibFunc((short)1024)]
+        [System.Runtime.InteropServices.TypeLibFunc(1024)]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.CustomMarshaler, MarshalType = "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         System.Collections.IEnumerator GetEnumerator();
     }
@@ -152,7 +152,7 @@ namespace NamedRanges
     [System.Runtime.InteropServices.ComImport]
     [System.Runtime.InteropServices.Guid("0002093F-0000-0000-C000-000000000046")]
     [System.Runtime.InteropServices.ComVisible(true)]
-    [System.Runtime.InteropServices.TypeLibType((short)4288)]
+    [System.Runtime.InteropServices.TypeLibType(4288)]
     public interface INamedItem
     {
         /// <summary>

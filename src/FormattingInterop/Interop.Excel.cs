@@ -18,7 +18,7 @@ namespace FormattingInterop
     /// removing a member shifts every later slot, and calls then reach the wrong native method. The
     /// TypeLibType and TypeLibFunc flags are metadata only and do not change marshalling.
     /// </summary>
-    [ComImport, TypeLibType(((short)(4112)))]
+    [ComImport, TypeLibType(4112)]
     [ComVisible(true)]
     [Guid("0002084C-0001-0000-C000-000000000046")]
     public interface IFormattedCell
@@ -67,7 +67,7 @@ namespace FormattingInterop
         CellBorder Border
         {
             [return: MarshalAs(UnmanagedType.Interface)]
-            [TypeLibFunc(((short)(64)))]
+            [TypeLibFunc(64)]
             [MethodImpl(MethodImplOptions.InternalCall)]
             get;
         }
@@ -80,7 +80,7 @@ namespace FormattingInterop
         CellInterior Interior
         {
             [return: MarshalAs(UnmanagedType.Interface)]
-            [TypeLibFunc(((short)(64)))]
+            [TypeLibFunc(64)]
             [MethodImpl(MethodImplOptions.InternalCall)]
             get;
         }
@@ -89,7 +89,7 @@ namespace FormattingInterop
         FillFormat Fill
         {
             [return: MarshalAs(UnmanagedType.Interface)]
-            [TypeLibFunc(((short)(64)))]
+            [TypeLibFunc(64)]
             [MethodImpl(MethodImplOptions.InternalCall)]
             get;
         }
@@ -123,7 +123,7 @@ namespace FormattingInterop
         IFontFormat Font
         {
             [return: MarshalAs(UnmanagedType.Interface)]
-            [TypeLibFunc(((short)(64)))]
+            [TypeLibFunc(64)]
             [MethodImpl(MethodImplOptions.InternalCall)]
             get;
         }
@@ -220,11 +220,11 @@ namespace FormattingInterop
         object AutoScaleFont
         {
             [return : MarshalAs(UnmanagedType.Struct)]
-            [TypeLibFunc(((short)(64)))]
+            [TypeLibFunc(64)]
             [MethodImpl(MethodImplOptions.InternalCall)]
             get;
             [param: In, MarshalAs(UnmanagedType.Struct)]
-            [TypeLibFunc(((short)(64)))]
+            [TypeLibFunc(64)]
             [MethodImpl(MethodImplOptions.InternalCall)]
             set;
         }
@@ -233,7 +233,7 @@ namespace FormattingInterop
         /// This placeholder holds a vtable slot. Removing it moves Position and Format one slot
         /// earlier. Because of PreserveSig, a failing HRESULT here would not become an exception.
         /// </summary>
-        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), TypeLibFunc(((short)(1089)))]
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), TypeLibFunc(1089)]
         void _Dummy21();
         
         [DispId(133)]
@@ -271,7 +271,7 @@ namespace SheetCollectionInterop
     /// The same slot-order rule applies here: members, including the _Dummy7 placeholder, map to
     /// vtable slots in the order written.
     /// </summary>
-    [ComImport, ComVisible(true), TypeLibType(((short)(4112))), Guid("0002086D-0001-0000-C000-000000000046")]
+    [ComImport, ComVisible(true), TypeLibType(4112), Guid("0002086D-0001-0000-C000-000000000046")]
     public interface ISheetCollection : IEnumerable
     {
         [DispId(148)]
@@ -306,7 +306,7 @@ namespace SheetCollectionInterop
         [MethodImpl(MethodImplOptions.InternalCall)]
         void Delete();
 
-        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), TypeLibFunc(((short)(1089)))]
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), TypeLibFunc(1089)]
         void _Dummy7();
 
         /// <summary>
@@ -326,7 +326,7 @@ namespace SheetCollectionInterop
         /// marshalled. "new" hides IEnumerable.GetEnumerator, so calls through this interface use
         /// this slot.
         /// </summary>
-        [TypeLibFunc(((short)(1024)))]
+        [TypeLibFunc(1024)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalCookie = "", MarshalType = "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         [MethodImpl(MethodImplOptions.InternalCall)]
         new IEnumerator GetEnumerator();
@@ -335,7 +335,7 @@ namespace SheetCollectionInterop
         /// The locale ID is appended after the seven print arguments. This method holds its own
         /// vtable slot between GetEnumerator and PrintPreview.
         /// </summary>
-        [TypeLibFunc(((short)(1088))), LCIDConversion(7)]
+        [TypeLibFunc(1088), LCIDConversion(7)]
         [MethodImpl(MethodImplOptions.InternalCall)]
         void _PrintOut([In, Optional, MarshalAs(UnmanagedType.Struct)] object From, [In, Optional, MarshalAs(UnmanagedType.Struct)] object To, [In, Optional, MarshalAs(UnmanagedType.Struct)] object Copies, [In, Optional, MarshalAs(UnmanagedType.Struct)] object Preview, [In, Optional, MarshalAs(UnmanagedType.Struct)] object ActivePrinter, [In, Optional, MarshalAs(UnmanagedType.Struct)] object PrintToFile, [In, Optional, MarshalAs(UnmanagedType.Struct)] object Collate);
 
@@ -374,7 +374,7 @@ namespace SheetCollectionInterop
         /// This reaches the same default member as the indexer but occupies its own slot, so its
         /// position must not change.
         /// </summary>
-        [SpecialName, TypeLibFunc(((short)(1024)))]
+        [SpecialName, TypeLibFunc(1024)]
         [MethodImpl(MethodImplOptions.InternalCall)]
         [return: MarshalAs(UnmanagedType.IDispatch)]
         object get__Default([In, MarshalAs(UnmanagedType.Struct)] object Index);
@@ -385,7 +385,7 @@ namespace SheetCollectionInterop
         /// </summary>
         [MethodImpl(MethodImplOptions.InternalCall)]
         [LCIDConversion(8)]
-        [TypeLibFunc(((short)(1088)))]
+        [TypeLibFunc(1088)]
         void PrintOut([In, Optional, MarshalAs(UnmanagedType.Struct)] object From, [In, Optional, MarshalAs(UnmanagedType.Struct)] object To, [In, Optional, MarshalAs(UnmanagedType.Struct)] object Copies, [In, Optional, MarshalAs(UnmanagedType.Struct)] object Preview, [In, Optional, MarshalAs(UnmanagedType.Struct)] object ActivePrinter, [In, Optional, MarshalAs(UnmanagedType.Struct)] object PrintToFile, [In, Optional, MarshalAs(UnmanagedType.Struct)] object Collate, [In, Optional, MarshalAs(UnmanagedType.Struct)] object PrToFileName);
 
         /// <summary>

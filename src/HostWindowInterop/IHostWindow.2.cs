@@ -6,7 +6,7 @@ namespace HostWindowInterop
 	/// </summary>
 	[System.Runtime.InteropServices.ComImport]
 	[System.Runtime.InteropServices.Guid("B9F1A4E2-0D0A-43B7-8495-139E7ACBD840")]
-	[System.Runtime.InteropServices.TypeLibType((short)4288)]
+	[System.Runtime.InteropServices.TypeLibType(4288)]
 	[System.Runtime.InteropServices.ComVisible(true)]
 	public interface IHostWindow
 	{

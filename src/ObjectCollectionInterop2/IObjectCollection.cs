@@ -14,7 +14,7 @@ namespace ObjectCollectionInterop2
     /// to this vtable, so only the members written here are bound.
     /// </summary>
     [Guid("000C0369-0000-0000-C000-000000000046")]
-    [TypeLibType(((short)(4160)))]
+    [TypeLibType(4160)]
     [ComVisible(true)]
     [ComImport]
     public interface IObjectCollection : IOfficeObject, IEnumerable
@@ -61,7 +61,7 @@ namespace ObjectCollectionInterop2
         /// DispId -4 is the standard enumerator member. The marshaler turns the returned
         /// IEnumVARIANT into an IEnumerator.
         /// </summary>
-        [MethodImpl(MethodImplOptions.InternalCall)] [TypeLibFunc(((short)(1024)))] [DispId(-4)] [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalCookie = "", MarshalType = "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
+        [MethodImpl(MethodImplOptions.InternalCall)] [TypeLibFunc(1024)] [DispId(-4)] [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalCookie = "", MarshalType = "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         new System.Collections.IEnumerator GetEnumerator();
     }
 

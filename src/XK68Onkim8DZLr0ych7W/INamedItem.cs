@@ -6,7 +6,7 @@ namespace XK68Onkim8DZLr0ych7W
     /// application's type library.
     /// </summary>
     [System.Runtime.InteropServices.ComImport]
-    [System.Runtime.InteropServices.TypeLibType((short) 4288)]
+    [System.Runtime.InteropServices.TypeLibType(4288)]
     [System.Reflection.DefaultMember("Name")]
     [System.Runtime.InteropServices.ComVisible(true)]
     [System.Runtime.InteropServices.Guid("000209AB-0000-0000-C000-000000000046")]

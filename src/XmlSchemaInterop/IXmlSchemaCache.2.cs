@@ -11,7 +11,7 @@ namespace XmlSchemaInterop
     /// COM import of an Office dual interface; the GUID must match the registered type library or
     /// the cast from the runtime object fails with InvalidCastException.
     /// </summary>
-    [ComVisible(true), ComImport, Guid("000CDB09-0000-0000-C000-000000000046"), TypeLibType((short) 0x10d0)]
+    [ComVisible(true), ComImport, Guid("000CDB09-0000-0000-C000-000000000046"), TypeLibType(0x10d0)]
     public interface IXmlSchemaCache : IOfficeObject, IEnumerable
     {
         /// <summary>

@@ -8,7 +8,7 @@ namespace XmlSchemaInterop
     /// Dispatch-only events interface: the sender calls each handler by its DispId, so those
     /// numbers must match the sender's, whatever the method order.
     /// </summary>
-    [ComImport, TypeLibType((short) 0x10d0), ComVisible(true), Guid("000CDB09-0000-0000-C000-000000000046")]
+    [ComImport, TypeLibType(0x10d0), ComVisible(true), Guid("000CDB09-0000-0000-C000-000000000046")]
     public interface IXmlSchemaCache : IOfficeObject, System.Collections.IEnumerable
     {
         /// <summary>
@@ -24,7 +24,7 @@ namespace XmlSchemaInterop
         /// DispId -4 marks the standard enumerator member, and the custom marshaler wraps the
         /// native enumerator so foreach works over the collection.
         /// </summary>
-        [MethodImpl(MethodImplOptions.InternalCall), DispId(-4), TypeLibFunc((short) 0x400)][return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
+        [MethodImpl(MethodImplOptions.InternalCall), DispId(-4), TypeLibFunc(0x400)][return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         System.Collections.IEnumerator GetEnumerator();
     }
 }

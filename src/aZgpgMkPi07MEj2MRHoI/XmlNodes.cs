@@ -14,7 +14,7 @@ namespace aZgpgMkPi07MEj2MRHoI
 		ComVisible(true)
 	]
 	[
-		TypeLibType((short) (TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable)),
+		TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable),
 		Guid("914934D9-5A91-11CF-8700-00AA0060263B")
 	]
 	public interface XmlNodes : IEnumerable
@@ -51,7 +51,7 @@ namespace aZgpgMkPi07MEj2MRHoI
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		[
 			DispId(-4),
-			TypeLibFunc((short) TypeLibFuncFlags.FNonBrowsable)
+			TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)
 		]
 		[return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType = "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
 		new IEnumerator GetEnumerator();

@@ -11,7 +11,7 @@ namespace Accessibility.Interop {
     /// </summary>
     [ComImport()]
     [Guid("618736E0-3C3D-11CF-810C-00AA00389B71")]
-    [TypeLibType(((short)(4176)))]
+    [TypeLibType(4176)]
     [ComVisible(true)]
     public interface IAccessibleElement {
         
@@ -23,13 +23,13 @@ namespace Accessibility.Interop {
         [DispId(-5003)]
         [MethodImpl(MethodImplOptions.InternalCall)]
         [return: MarshalAs(UnmanagedType.BStr)]
-        [TypeLibFunc(((short)(1088)))]
+        [TypeLibFunc(1088)]
         [SpecialName()]
         string get_accName([Optional()] [MarshalAs(UnmanagedType.Struct)] [In()] object varChild);
         
         [MethodImpl(MethodImplOptions.InternalCall)]
         [return: MarshalAs(UnmanagedType.BStr)]
-        [TypeLibFunc(((short)(1088)))]
+        [TypeLibFunc(1088)]
         [SpecialName()]
         [DispId(-5004)]
         string get_accValue([Optional()] [MarshalAs(UnmanagedType.Struct)] [In()] object varChild);
@@ -37,7 +37,7 @@ namespace Accessibility.Interop {
         [DispId(-5005)]
         [MethodImpl(MethodImplOptions.InternalCall)]
         [return: MarshalAs(UnmanagedType.BStr)]
-        [TypeLibFunc(((short)(1088)))]
+        [TypeLibFunc(1088)]
         [SpecialName()]
         string get_accDescription([Optional()] [MarshalAs(UnmanagedType.Struct)] [In()] object varChild);
         
@@ -48,20 +48,20 @@ namespace Accessibility.Interop {
         [DispId(-5006)]
         [MethodImpl(MethodImplOptions.InternalCall)]
         [return: MarshalAs(UnmanagedType.Struct)]
-        [TypeLibFunc(((short)(1088)))]
+        [TypeLibFunc(1088)]
         [SpecialName()]
         object get_accRole([Optional()] [MarshalAs(UnmanagedType.Struct)] [In()] object varChild);
         
         [DispId(-5007)]
         [MethodImpl(MethodImplOptions.InternalCall)]
         [return: MarshalAs(UnmanagedType.Struct)]
-        [TypeLibFunc(((short)(1088)))]
+        [TypeLibFunc(1088)]
         [SpecialName()]
         object get_accState([Optional()] [MarshalAs(UnmanagedType.Struct)] [In()] object varChild);
         
         [MethodImpl(MethodImplOptions.InternalCall)]
         [return: MarshalAs(UnmanagedType.BStr)]
-        [TypeLibFunc(((short)(1088)))]
+        [TypeLibFunc(1088)]
         [SpecialName()]
         [DispId(-5008)]
         string get_accHelp([Optional()] [MarshalAs(UnmanagedType.Struct)] [In()] object varChild);
@@ -71,28 +71,28 @@ namespace Accessibility.Interop {
         /// parameter comes before varChild, and the slot signature depends on this order.
         /// </summary>
         [MethodImpl(MethodImplOptions.InternalCall)]
-        [TypeLibFunc(((short)(1088)))]
+        [TypeLibFunc(1088)]
         [SpecialName()]
         [DispId(-5009)]
         int get_accHelpTopic([MarshalAs(UnmanagedType.BStr)] out string pszHelpFile, [Optional()] [MarshalAs(UnmanagedType.Struct)] [In()] object varChild);
         
         [MethodImpl(MethodImplOptions.InternalCall)]
         [return: MarshalAs(UnmanagedType.BStr)]
-        [TypeLibFunc(((short)(1088)))]
+        [TypeLibFunc(1088)]
         [SpecialName()]
         [DispId(-5010)]
         string get_accKeyboardShortcut([Optional()] [MarshalAs(UnmanagedType.Struct)] [In()] object varChild);
         
         [MethodImpl(MethodImplOptions.InternalCall)]
         [return: MarshalAs(UnmanagedType.BStr)]
-        [TypeLibFunc(((short)(1088)))]
+        [TypeLibFunc(1088)]
         [SpecialName()]
         [DispId(-5013)]
         string get_accDefaultAction([Optional()] [MarshalAs(UnmanagedType.Struct)] [In()] object varChild);
         
         [DispId(-5014)]
         [MethodImpl(MethodImplOptions.InternalCall)]
-        [TypeLibFunc(((short)(1088)))]
+        [TypeLibFunc(1088)]
         void accSelect([In()] int flagsSelect, [Optional()] [MarshalAs(UnmanagedType.Struct)] [In()] object varChild);
         
         /// <summary>
@@ -101,23 +101,23 @@ namespace Accessibility.Interop {
         /// </summary>
         [DispId(-5015)]
         [MethodImpl(MethodImplOptions.InternalCall)]
-        [TypeLibFunc(((short)(1088)))]
+        [TypeLibFunc(1088)]
         void accLocation([Out()] out int pxLeft, [Out()] out int pyTop, [Out()] out int pcxWidth, [Out()] out int pcyHeight, [Optional()] [MarshalAs(UnmanagedType.Struct)] [In()] object varChild);
         
         [MethodImpl(MethodImplOptions.InternalCall)]
         [return: MarshalAs(UnmanagedType.Struct)]
-        [TypeLibFunc(((short)(1088)))]
+        [TypeLibFunc(1088)]
         [DispId(-5016)]
         object accNavigate([In()] int navDir, [Optional()] [MarshalAs(UnmanagedType.Struct)] [In()] object varStart);
         
         [MethodImpl(MethodImplOptions.InternalCall)]
         [return: MarshalAs(UnmanagedType.Struct)]
-        [TypeLibFunc(((short)(1088)))]
+        [TypeLibFunc(1088)]
         [DispId(-5017)]
         object accHitTest([In()] int xLeft, [In()] int yTop);
         
         [MethodImpl(MethodImplOptions.InternalCall)]
-        [TypeLibFunc(((short)(1088)))]
+        [TypeLibFunc(1088)]
         [DispId(-5018)]
         void accDoDefaultAction([Optional()] [MarshalAs(UnmanagedType.Struct)] [In()] object varChild);
         
@@ -127,12 +127,12 @@ namespace Accessibility.Interop {
         /// </summary>
         [DispId(-5003)]
         [MethodImpl(MethodImplOptions.InternalCall)]
-        [TypeLibFunc(((short)(1088)))]
+        [TypeLibFunc(1088)]
         [SpecialName()]
         void set_accName([Optional()] [MarshalAs(UnmanagedType.Struct)] [In()] object varChild, [Optional()] [MarshalAs(UnmanagedType.BStr)] [In()] string pszName);
         
         [MethodImpl(MethodImplOptions.InternalCall)]
-        [TypeLibFunc(((short)(1088)))]
+        [TypeLibFunc(1088)]
         [SpecialName()]
         [DispId(-5004)]
         void set_accValue([Optional()] [MarshalAs(UnmanagedType.Struct)] [In()] object varChild, [Optional()] [MarshalAs(UnmanagedType.BStr)] [In()] string pszValue);

@@ -8,7 +8,7 @@ namespace App.Collections
 	/// Members carry no DispId on their accessors, so calls go through vtable order; adding or
 	/// reordering members shifts every later slot.
 	/// </summary>
-	[ComImport, Guid("000244A0-0001-0000-C000-000000000046"), TypeLibType((short)4112), ComVisible(true)]
+	[ComImport, Guid("000244A0-0001-0000-C000-000000000046"), TypeLibType(4112), ComVisible(true)]
 	public interface IItemCollection : IEnumerable
 	{
 		[DispId(148)]
@@ -41,7 +41,7 @@ namespace App.Collections
 		[IndexerName("_Default"), DispId(0)]
 		IItemEntry this[[In, MarshalAs(UnmanagedType.Struct)] object Index]
 		{
-			[TypeLibFunc((short)1024), MethodImpl(MethodImplOptions.InternalCall)]
+			[TypeLibFunc(1024), MethodImpl(MethodImplOptions.InternalCall)]
 			[return: MarshalAs(UnmanagedType.Interface)]
 			get;
 		}
@@ -49,7 +49,7 @@ namespace App.Collections
 		/// <summary>
 		/// The custom marshaler wraps the host's IEnumVARIANT so foreach works over the collection.
 		/// </summary>
-		[TypeLibFunc((short)1024), MethodImpl(MethodImplOptions.InternalCall)]
+		[TypeLibFunc(1024), MethodImpl(MethodImplOptions.InternalCall)]
 		[return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType = "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
 		new IEnumerator GetEnumerator();
 

@@ -8,7 +8,7 @@ namespace App.Connectors
 	/// Members are bound to the host's interface by DispId, so the numbers and member order must
 	/// stay as the host defines them; renaming a member is harmless, renumbering breaks the call.
 	/// </summary>
-	[ComImport, Guid("000209C7-0000-0000-C000-000000000046"), ComVisible(true), TypeLibType((short)4304)]
+	[ComImport, Guid("000209C7-0000-0000-C000-000000000046"), ComVisible(true), TypeLibType(4304)]
 	public interface IConnectorFormat
 	{
 		[DispId(1000)]

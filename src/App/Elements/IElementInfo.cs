@@ -7,7 +7,7 @@ namespace App.Elements
 	/// Type, Subtype and Reveal are settable; DispIds 2001 to 2005 must match the host's numbering
 	/// exactly for the set calls to reach the right property.
 	/// </summary>
-	[ComImport, Guid("914934F0-5A91-11CF-8700-00AA0060263B"), TypeLibType((short)4288), ComVisible(true)]
+	[ComImport, Guid("914934F0-5A91-11CF-8700-00AA0060263B"), TypeLibType(4288), ComVisible(true)]
 	public interface IElementInfo
 	{
 		[DispId(2001)]

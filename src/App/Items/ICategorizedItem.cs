@@ -7,7 +7,7 @@ namespace App.Items
 	/// Creator is a plain int here, unlike interfaces that expose a CreatorCode, so callers compare
 	/// raw numbers.
 	/// </summary>
-	[ComImport, TypeLibType((short)4288), Guid("817F99FA-CCC4-4971-8E9D-1238F735AAFF"), ComVisible(true)]
+	[ComImport, TypeLibType(4288), Guid("817F99FA-CCC4-4971-8E9D-1238F735AAFF"), ComVisible(true)]
 	public interface ICategorizedItem
 	{
 		[DispId(1000)]

@@ -11,7 +11,7 @@ namespace Interop.DrawingShapes {
     /// </summary>
     [ComImport()]
     [Guid("9149347F-5A91-11CF-8700-00AA0060263B")]
-    [TypeLibType(((short)(4288)))]
+    [TypeLibType(4288)]
     [ComVisible(true)]
     public interface IDrawingShape {
         /// <summary>

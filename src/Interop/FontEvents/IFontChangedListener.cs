@@ -9,8 +9,8 @@ namespace Interop.FontEvents {
     /// </summary>
     [ComImport()]
     [Guid("4EF6100A-AF88-11D0-9846-00C04FC29993")]
-    [InterfaceType(((short)(2)))]
-    [TypeLibType(((short)(4112)))]
+    [InterfaceType(2)]
+    [TypeLibType(4112)]
     [ComVisible(true)]
     public interface IFontChangedListener {
         /// <summary>

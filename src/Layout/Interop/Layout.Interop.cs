@@ -9,7 +9,7 @@ namespace Layout.Interop
     /// position and not by name. Flags 4288 mark it dual, dispatchable and non-extensible.
     /// </summary>
     [ComImport]
-    [TypeLibType((short)4288)]
+    [TypeLibType(4288)]
     [Guid("000209DE-0000-0000-C000-000000000046")]
     [ComVisible(true)]
     public interface IFrameLayout

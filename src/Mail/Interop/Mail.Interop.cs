@@ -11,7 +11,7 @@ namespace Mail.Interop
     [ComImport]
     [ComVisible(true)]
     [Guid("000208AA-0001-0000-C000-000000000046")]
-    [TypeLibType((short)4112)]
+    [TypeLibType(4112)]
     public interface IMailMessage
     {
         [DispId(148)]

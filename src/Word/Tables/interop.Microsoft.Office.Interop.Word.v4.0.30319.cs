@@ -7,7 +7,7 @@ namespace Word.Tables {
     /// 4288 is 0x10C0, which is FDispatchable, FNonExtensible and FDual: callable both through
     /// IDispatch and through the vtable.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4288)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4288)]
     [System.Runtime.InteropServices.GuidAttribute("0002094B-0000-0000-C000-000000000046")]
     [System.Runtime.InteropServices.ComVisibleAttribute(true)]
     [System.Runtime.InteropServices.ComImport()]
@@ -18,7 +18,7 @@ namespace Word.Tables {
         /// 1024 (0x400) is FNonBrowsable.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(-4)]
-        [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(1024)))]
+        [System.Runtime.InteropServices.TypeLibFuncAttribute(1024)]
         [return: System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler" +
             ", CustomMarshalers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f1" +
             "1d50a3a")]
@@ -208,7 +208,7 @@ namespace Word.NodeEvents {
     /// 4304 is 0x10D0: FDual, FNonExtensible, FDispatchable and FHidden, which hides the type from
     /// browsers.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4304)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4304)]
     [System.Runtime.InteropServices.GuidAttribute("000CDB06-0000-0000-C000-000000000046")]
     [System.Runtime.InteropServices.ComVisibleAttribute(true)]
     [System.Runtime.InteropServices.ComImport()]
@@ -239,7 +239,7 @@ namespace Word.SmartArt {
     using ComInteropCollections;
     
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4304)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4304)]
     [System.Runtime.InteropServices.GuidAttribute("000C036D-0000-0000-C000-000000000046")]
     [System.Runtime.InteropServices.ComVisibleAttribute(true)]
     [System.Runtime.InteropServices.ComImport()]
@@ -344,7 +344,7 @@ namespace Word.SmartArt {
 namespace Word.Fonts {
     
     
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4304)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4304)]
     [System.Runtime.InteropServices.GuidAttribute("000C1718-0000-0000-C000-000000000046")]
     [System.Runtime.InteropServices.ComVisibleAttribute(true)]
     [System.Runtime.InteropServices.ComImport()]

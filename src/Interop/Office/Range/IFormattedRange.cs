@@ -7,7 +7,7 @@ namespace Interop.Office.Range
     /// </summary>
     [System.Runtime.InteropServices.ComImport]
     [System.Runtime.InteropServices.Guid("000C172A-0000-0000-C000-000000000046")]
-    [System.Runtime.InteropServices.TypeLibType((short) 4304)]
+    [System.Runtime.InteropServices.TypeLibType(4304)]
     [System.Runtime.InteropServices.ComVisible(true)]
     public interface IFormattedRange
     {
