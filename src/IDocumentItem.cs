@@ -10,8 +10,8 @@ using System.Runtime.InteropServices;
 /// InterfaceType 2 makes this a pure dispinterface, so every call is late bound through
 /// IDispatch.Invoke. The DispIds matter here; member order does not.
 /// </summary>
-[InterfaceType(2)]
-[TypeLibType(4096)]
+[InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
+[TypeLibType(TypeLibTypeFlags.FDispatchable)]
 [Guid("00024407-0000-0000-C000-000000000046")]
 [ComVisible(true)]
 [ComImport]

@@ -7,9 +7,9 @@ using System.Runtime.InteropServices;
 /// A pure dispinterface (InterfaceType 2), so calls bind by DispId, not by position.
 /// </summary>
 [ComVisible(true)]
-[TypeLibType(4096)]
+[TypeLibType(TypeLibTypeFlags.FDispatchable)]
 [Guid("00024480-0000-0000-C000-000000000046")]
-[InterfaceType(2)]
+[InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
 [ComImport]
 public interface ILineItem
 {

@@ -19,7 +19,7 @@ public interface IRangeCollection : IEnumerable
 	/// so that foreach works. TypeLibFunc 1024 hides it from browsing.
 	/// </summary>
 	[DispId(-4)]
-	[TypeLibFunc(1024)]
+	[TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
 	[MethodImpl(MethodImplOptions.InternalCall)]
 	[return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalTypeRef = typeof(EnumeratorToEnumVariantMarshaler), MarshalCookie = "")]
 	new IEnumerator GetEnumerator();

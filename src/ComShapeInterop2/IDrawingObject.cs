@@ -76,7 +76,7 @@ namespace ComShapeInterop2
         void _Dummy15();
 
         [DispId(0x254)]
-        string OnAction { [MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(0x40)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(0x40)] set; }
+        string OnAction { [MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(TypeLibFuncFlags.FHidden)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(TypeLibFuncFlags.FHidden)] set; }
 
         [DispId(0x269)]
         object Placement { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Struct)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
@@ -127,7 +127,7 @@ namespace ComShapeInterop2
         /// the object without naming a member.
         /// </summary>
         [DispId(0)]
-        int _Default { [MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(0x400)] get; [MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(0x400)] set; }
+        int _Default { [MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)] get; [MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)] set; }
 
         [DispId(0x422)]
         string LinkedCell { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
@@ -218,7 +218,7 @@ namespace ComShapeInterop2
         /// The custom marshaler wraps the native enumerator as an IEnumerator, which is what lets
         /// foreach over IEnumerable work on this object.
         /// </summary>
-        [MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(0x400)]
+        [MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         IEnumerator GetEnumerator();
     }

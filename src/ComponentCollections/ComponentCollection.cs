@@ -26,7 +26,7 @@ namespace ComponentCollections
         [MethodImpl(MethodImplOptions.InternalCall)]
         [return: MarshalAs(UnmanagedType.Interface)]
         [DispId(0)]
-        [TypeLibFunc(0x40)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern IComponent Item([In][MarshalAs(UnmanagedType.Struct)] object index);
         /// <summary>
         /// DispId -4 is the standard enumerator slot; the custom marshaler wraps the COM
@@ -34,7 +34,7 @@ namespace ComponentCollections
         /// </summary>
         [MethodImpl(MethodImplOptions.InternalCall)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType = "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
-        [TypeLibFunc(1)]
+        [TypeLibFunc(TypeLibFuncFlags.FRestricted)]
         [DispId(-4)]
         public virtual extern IEnumerator GetEnumerator();
         /// <summary>

@@ -67,7 +67,7 @@ namespace FormattingInterop
         CellBorder Border
         {
             [return: MarshalAs(UnmanagedType.Interface)]
-            [TypeLibFunc(64)]
+            [TypeLibFunc(TypeLibFuncFlags.FHidden)]
             [MethodImpl(MethodImplOptions.InternalCall)]
             get;
         }
@@ -80,7 +80,7 @@ namespace FormattingInterop
         CellInterior Interior
         {
             [return: MarshalAs(UnmanagedType.Interface)]
-            [TypeLibFunc(64)]
+            [TypeLibFunc(TypeLibFuncFlags.FHidden)]
             [MethodImpl(MethodImplOptions.InternalCall)]
             get;
         }
@@ -89,7 +89,7 @@ namespace FormattingInterop
         FillFormat Fill
         {
             [return: MarshalAs(UnmanagedType.Interface)]
-            [TypeLibFunc(64)]
+            [TypeLibFunc(TypeLibFuncFlags.FHidden)]
             [MethodImpl(MethodImplOptions.InternalCall)]
             get;
         }
@@ -123,7 +123,7 @@ namespace FormattingInterop
         IFontFormat Font
         {
             [return: MarshalAs(UnmanagedType.Interface)]
-            [TypeLibFunc(64)]
+            [TypeLibFunc(TypeLibFuncFlags.FHidden)]
             [MethodImpl(MethodImplOptions.InternalCall)]
             get;
         }
@@ -220,11 +220,11 @@ namespace FormattingInterop
         object AutoScaleFont
         {
             [return : MarshalAs(UnmanagedType.Struct)]
-            [TypeLibFunc(64)]
+            [TypeLibFunc(TypeLibFuncFlags.FHidden)]
             [MethodImpl(MethodImplOptions.InternalCall)]
             get;
             [param: In, MarshalAs(UnmanagedType.Struct)]
-            [TypeLibFunc(64)]
+            [TypeLibFunc(TypeLibFuncFlags.FHidden)]
             [MethodImpl(MethodImplOptions.InternalCall)]
             set;
         }
@@ -326,7 +326,7 @@ namespace SheetCollectionInterop
         /// marshalled. "new" hides IEnumerable.GetEnumerator, so calls through this interface use
         /// this slot.
         /// </summary>
-        [TypeLibFunc(1024)]
+        [TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalCookie = "", MarshalType = "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         [MethodImpl(MethodImplOptions.InternalCall)]
         new IEnumerator GetEnumerator();
@@ -374,7 +374,7 @@ namespace SheetCollectionInterop
         /// This reaches the same default member as the indexer but occupies its own slot, so its
         /// position must not change.
         /// </summary>
-        [SpecialName, TypeLibFunc(1024)]
+        [SpecialName, TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
         [MethodImpl(MethodImplOptions.InternalCall)]
         [return: MarshalAs(UnmanagedType.IDispatch)]
         object get__Default([In, MarshalAs(UnmanagedType.Struct)] object Index);

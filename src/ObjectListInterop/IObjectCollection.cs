@@ -66,7 +66,7 @@ namespace ObjectListInterop
 		IElement this[[In][MarshalAs(UnmanagedType.Struct)] object Index]
 		{
 			[MethodImpl(MethodImplOptions.InternalCall)]
-			[TypeLibFunc(1024)]
+			[TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
 			[return: MarshalAs(UnmanagedType.Interface)]
 			get;
 		}
@@ -75,7 +75,7 @@ namespace ObjectListInterop
 		void Delete();
 
 		[MethodImpl(MethodImplOptions.InternalCall)]
-		[TypeLibFunc(1024)]
+		[TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
 		[return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType = "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
 		new IEnumerator GetEnumerator();
 	}

@@ -209,7 +209,7 @@ namespace WordWindowInterop
 		{
 			[MethodImpl(MethodImplOptions.InternalCall)]
 			[DispId(2020)]
-			[TypeLibFunc(1)]
+			[TypeLibFunc(TypeLibFuncFlags.FRestricted)]
 			get;
 		}
 

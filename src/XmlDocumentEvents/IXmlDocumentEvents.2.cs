@@ -9,7 +9,7 @@ namespace XmlDocumentEvents
     /// InterfaceType 2 makes this a dispatch-only source interface; Office calls its members by
     /// DispId, so those ids must stay fixed.
     /// </summary>
-    [ComImport, ComVisible(true), TypeLibType(0x1010), InterfaceType(2), Guid("000CDB0B-0000-0000-C000-000000000046")]
+    [ComImport, ComVisible(true), TypeLibType(0x1010), InterfaceType(ComInterfaceType.InterfaceIsIDispatch), Guid("000CDB0B-0000-0000-C000-000000000046")]
     public interface IXmlDocumentEvents
     {
         [DispId(1), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]

@@ -9,7 +9,7 @@ namespace XmlDocumentEvents
     /// Dispatch-only events interface: the sender calls each handler by its DispId, so those
     /// numbers must match the sender's, whatever the method order.
     /// </summary>
-    [ComImport, ComVisible(true), TypeLibType(0x1010), Guid("000CDB0B-0000-0000-C000-000000000046"), InterfaceType(2)]
+    [ComImport, ComVisible(true), TypeLibType(0x1010), Guid("000CDB0B-0000-0000-C000-000000000046"), InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     public interface IXmlDocumentEvents
     {
         [PreserveSig, MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(1)]

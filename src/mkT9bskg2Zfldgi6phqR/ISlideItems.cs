@@ -9,7 +9,7 @@ namespace mkT9bskg2Zfldgi6phqR
 	/// sets no slots.
 	/// </summary>
 	[Guid("00024446-0000-0000-C000-000000000046")]
-	[InterfaceType(2), TypeLibType(4096), ComVisible(true)]
+	[InterfaceType(ComInterfaceType.InterfaceIsIDispatch), TypeLibType(TypeLibTypeFlags.FDispatchable), ComVisible(true)]
 	[ComImport]
 	public interface ISlideItems
 	{
@@ -61,7 +61,7 @@ namespace mkT9bskg2Zfldgi6phqR
 		SlideItem this[[In] int Index]
 		{
 			[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
-			[TypeLibFunc(1024)]
+			[TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
 			[DispId(0)]
 			[return: MarshalAs(UnmanagedType.Interface)]
 			get;
@@ -71,7 +71,7 @@ namespace mkT9bskg2Zfldgi6phqR
 		/// DispId -4 returns the COM enumerator, which the custom marshaler wraps so foreach works
 		/// over the items.
 		/// </summary>
-		[TypeLibFunc(1024)]
+		[TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
 		[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
 		[DispId(-4)]
 		[return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType = "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]

@@ -41,7 +41,7 @@ namespace App.Collections
 		[IndexerName("_Default"), DispId(0)]
 		IItemEntry this[[In, MarshalAs(UnmanagedType.Struct)] object Index]
 		{
-			[TypeLibFunc(1024), MethodImpl(MethodImplOptions.InternalCall)]
+			[TypeLibFunc(TypeLibFuncFlags.FNonBrowsable), MethodImpl(MethodImplOptions.InternalCall)]
 			[return: MarshalAs(UnmanagedType.Interface)]
 			get;
 		}
@@ -49,7 +49,7 @@ namespace App.Collections
 		/// <summary>
 		/// The custom marshaler wraps the host's IEnumVARIANT so foreach works over the collection.
 		/// </summary>
-		[TypeLibFunc(1024), MethodImpl(MethodImplOptions.InternalCall)]
+		[TypeLibFunc(TypeLibFuncFlags.FNonBrowsable), MethodImpl(MethodImplOptions.InternalCall)]
 		[return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType = "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
 		new IEnumerator GetEnumerator();
 

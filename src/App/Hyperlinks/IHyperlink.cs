@@ -9,7 +9,7 @@ namespace App.Hyperlinks
 	/// by DispId rather than a vtable slot.
 	/// </summary>
 	[ComImport, DefaultMember("_Default"), Guid("00024476-0000-0000-C000-000000000046")]
-	[TypeLibType(4096), ComVisible(true), InterfaceType(2)]
+	[TypeLibType(TypeLibTypeFlags.FDispatchable), ComVisible(true), InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
 	public interface IHyperlink
 	{
 		[DispId(148)]
@@ -44,7 +44,7 @@ namespace App.Hyperlinks
 		[DispId(0)]
 		string _Default
 		{
-			[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0), TypeLibFunc(1024)]
+			[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0), TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
 			[return: MarshalAs(UnmanagedType.BStr)]
 			get;
 		}

@@ -7,7 +7,7 @@ namespace App.Sync
 	/// Dispatch-only interface; PreserveSig means failures of RefreshData or RestartServers return
 	/// silently instead of raising.
 	/// </summary>
-	[ComImport, TypeLibType(4096), ComVisible(true), Guid("0002446E-0000-0000-C000-000000000046"), InterfaceType(2)]
+	[ComImport, TypeLibType(TypeLibTypeFlags.FDispatchable), ComVisible(true), Guid("0002446E-0000-0000-C000-000000000046"), InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
 	public interface IRefreshableService
 	{
 		[DispId(2240)]

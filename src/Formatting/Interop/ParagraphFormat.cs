@@ -8,7 +8,7 @@ namespace Formatting.Interop
     /// Method bodies come from the COM runtime. Each extern call is dispatched to the word
     /// processor by its DispId, so these numbers must not change.
     /// </summary>
-    [ComImport, ClassInterface(ClassInterfaceType.None), TypeLibType(2), Guid("000209F4-0000-0000-C000-000000000046"), ComVisible(true)]
+    [ComImport, ClassInterface(ClassInterfaceType.None), TypeLibType(TypeLibTypeFlags.FCanCreate), Guid("000209F4-0000-0000-C000-000000000046"), ComVisible(true)]
     public class ParagraphFormat : FormatBase, IFormatSource
     {
         /// <summary>

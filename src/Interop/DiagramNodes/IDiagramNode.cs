@@ -45,7 +45,7 @@ namespace Interop.DiagramNodes
         /// </returns>
         [DispId(10)]
         [return: MarshalAs(UnmanagedType.Interface)]
-        IDiagramNode AddNode([In] w0ggrPsiRnWgPlwrKrX.NodePosition pos = (w0ggrPsiRnWgPlwrKrX.NodePosition)2, [In] aZgpgMkPi07MEj2MRHoI.XmlNodeType nodeType = (aZgpgMkPi07MEj2MRHoI.XmlNodeType)1);
+        IDiagramNode AddNode([In] w0ggrPsiRnWgPlwrKrX.NodePosition pos = (w0ggrPsiRnWgPlwrKrX.NodePosition)2, [In] aZgpgMkPi07MEj2MRHoI.XmlNodeType nodeType = aZgpgMkPi07MEj2MRHoI.XmlNodeType.Element);
 
         /// <summary>
         /// Deletes an organization chart node object.

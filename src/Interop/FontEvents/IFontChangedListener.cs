@@ -9,7 +9,7 @@ namespace Interop.FontEvents {
     /// </summary>
     [ComImport()]
     [Guid("4EF6100A-AF88-11D0-9846-00C04FC29993")]
-    [InterfaceType(2)]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     [TypeLibType(4112)]
     [ComVisible(true)]
     public interface IFontChangedListener {

@@ -16,14 +16,14 @@ namespace Interop.ItemCollections
         /// Returns an enumerator that iterates through a collection.
         /// </summary>
         /// <returns> An enumerator that can be used to iterate through a collection.</returns>
-        [DispId(-4), TypeLibFunc(1)]
+        [DispId(-4), TypeLibFunc(TypeLibFuncFlags.FRestricted)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalTypeRef=typeof(global::System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler))]
         IEnumerator GetEnumerator();
 
         /// <summary>
         /// Gets an item of the collection by its index.
         /// </summary>
-        [DispId(10), TypeLibFunc(1)]
+        [DispId(10), TypeLibFunc(TypeLibFuncFlags.FRestricted)]
         [return: MarshalAs(UnmanagedType.Struct)]
         object _Index([In] int Index);
         

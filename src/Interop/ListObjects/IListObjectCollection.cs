@@ -70,14 +70,14 @@ namespace Interop.ListObjects
             // leaves it callable. The index travels as a VARIANT, so it may hold a number or a
             // name.
             [return: MarshalAs(UnmanagedType.Interface)]
-            [TypeLibFunc(0x400)]
+            [TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
             get;
         }
         
         /// <summary>
         /// Returns the enumeration of this collection.
         /// </summary>
-        [TypeLibFunc(0x400)]
+        [TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalTypeRef=typeof(EnumeratorToEnumVariantMarshaler))]
         IEnumerator GetEnumerator();
         
