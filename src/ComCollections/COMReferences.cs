@@ -409,14 +409,6 @@ namespace ComShapeObjects {
     [System.Runtime.InteropServices.ComVisibleAttribute(true)]
     public interface IPositionedObject : IOfficeObject {
         
-        [System.Runtime.InteropServices.DispIdAttribute(1)]
-        object Parent {
-            [System.Runtime.InteropServices.DispIdAttribute(1)]
-            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-            [return: System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.IDispatch)]
-            get;
-        }
-
         /// <summary>
         /// Application comes back as a bare IDispatch here, while the other interfaces return a
         /// typed object. Callers must cast it or use dynamic to reach its members.
@@ -433,6 +425,14 @@ namespace ComShapeObjects {
         int Creator {
             [System.Runtime.InteropServices.DispIdAttribute(1610743809)]
             [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            get;
+        }
+
+        [System.Runtime.InteropServices.DispIdAttribute(1)]
+        object Parent {
+            [System.Runtime.InteropServices.DispIdAttribute(1)]
+            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+            [return: System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.IDispatch)]
             get;
         }
 
