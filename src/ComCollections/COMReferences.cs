@@ -6,13 +6,12 @@ namespace ComCollections {
     
     
     /// <summary>
-    /// This is a dual interface. Early-bound calls go through the vtable in declaration order, so
-    /// the members must keep this order and nothing may be inserted between them. Late-bound
-    /// callers use the DispIds instead.
+    /// Pure dispatch interface, as the type library has it: every call goes through IDispatch by
+    /// the DispIds shown, so the DispIds must match the server; declaration order sets no slots.
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.GuidAttribute("000244A3-0000-0000-C000-000000000046")]
-    [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsDual)]
+    [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
     [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [System.Runtime.InteropServices.ComVisibleAttribute(true)]
     public interface IIndexedCollection {
@@ -149,7 +148,7 @@ namespace ComFormattableItems {
     
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.GuidAttribute("000208C2-0000-0000-C000-000000000046")]
-    [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsDual)]
+    [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
     [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [System.Runtime.InteropServices.ComVisibleAttribute(true)]
     public interface IFormattableElement {
