@@ -566,7 +566,7 @@ namespace FormsUi
                 //
                 numericUpDownPosReceipt.Location = new System.Drawing.Point(160, 250);
                 // These four-int arrays use the Decimal(int[]) layout of low, middle and high 32
-                // bits followed by a flags word. They are kept exactly as they are.
+                // bits followed by a flags word, 0 here: positive, scale 0.
                 numericUpDownPosReceipt.Maximum = new decimal(new int[] {
             100004,
             29,
